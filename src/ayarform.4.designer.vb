@@ -1,0 +1,4 @@
+Partial Class ayarform
+    Inherits DevExpress.XtraEditors.XtraForm
+
+End Class

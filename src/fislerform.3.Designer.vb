@@ -1,0 +1,4 @@
+Partial Class fislerform
+    Inherits DevExpress.XtraEditors.XtraForm
+
+End Class

@@ -1146,4 +1146,32 @@ As Integer
     End Function
 
 
+    ''' <summary>
+    ''' The day's receipt file of this till, Haraket\<year>\FIS_dd.MM.yyyy_kkk (the name the sync
+    ''' uploads). It holds a DataSet written as XML with its schema: table FIS, a row a receipt, and
+    ''' table FISDETAY, its lines, joined by REF.
+    ''' </summary>
+    Public Function fisdosyasi(tarih As Date) As String
+        Return Application.StartupPath & "\Haraket\" & CStr(tarih.Year) & "\FIS_" & Format(tarih, "dd.MM.yyyy") & "_" & Format(CInt(kasa), "000")
+    End Function
+    ''' <summary>
+    ''' Reads the day's receipts into ds (tables 0 FIS and 1 FISDETAY); a missing file gives empty tables.
+    ''' </summary>
+    Public Sub fislerioku(ds As DataSet, tarih As Date)
+        ds.Clear()
+        ds.Tables.Clear()
+        If File.Exists(fisdosyasi(tarih)) Then
+            ds.ReadXml(fisdosyasi(tarih), XmlReadMode.ReadSchema)
+        Else
+            Dim fis As DataTable = ds.Tables.Add("FIS")
+            For Each c In {"REF", "tur", "fisno", "tarih", "crkod", "unvan", "efat", "tutar", "ind", "ths", "kul", "nakit", "banka", "veresiye", "puan", "okcFNo", "okcZNo", "okcEJNo"}
+                fis.Columns.Add(c)
+            Next
+            Dim detay As DataTable = ds.Tables.Add("FISDETAY")
+            For Each c In {"REF", "stokkod", "stokack", "barkod", "birim", "kdv", "fiyat", "miktar", "ind", "nettutar"}
+                detay.Columns.Add(c)
+            Next
+        End If
+    End Sub
+
 End Module

@@ -77,4 +77,43 @@ Partial Public Class fislerform
         yukle()
     End Sub
 
+
+    ''' <summary>
+    ''' Sets up data1, the list's table, with the columns that the grid shows.
+    ''' </summary>
+    Sub dataayarla()
+        data1.Columns.Clear()
+        For Each c In {"tur", "fisno", "tarih", "crkod", "unvan", "efat", "tutar", "ind", "ths", "kul", "ref"}
+            data1.Columns.Add(c)
+        Next
+        GridControl1.DataSource = data1
+        gridayar(1)
+    End Sub
+    ''' <summary>
+    ''' Applies the list font and colour kept in Setting.ini's [FISLISTFONT].
+    ''' </summary>
+    Sub listfontyukle()
+        Try
+            GridView1.Appearance.Row.Font = DirectCast(New FontConverter().ConvertFromString(ReadINI("FISLISTFONT", "Value", Application.StartupPath & "\Setting.ini")), Font)
+            GridView1.Appearance.Row.ForeColor = Color.FromName(ReadINI("FISLISTFONT", "Color", Application.StartupPath & "\Setting.ini"))
+            GridView1.Appearance.EvenRow.ForeColor = GridView1.Appearance.Row.ForeColor
+        Catch
+        End Try
+    End Sub
+    ''' <summary>
+    ''' Loads the day's receipts from the receipt file, only the kind chosen in "Fiş Türü" when one is.
+    ''' </summary>
+    Sub yukle()
+        fislerioku(dataset1, Now)
+        data1.Rows.Clear()
+        Dim secim As String = CStr(BarEditItem4.EditValue)
+        For Each row As DataRow In dataset1.Tables(0).Rows
+            If secim = "Satış Fişleri" And row("ths") = "iade" Then Continue For
+            If secim = "İade Fişleri" And row("ths") <> "iade" Then Continue For
+            If secim = "Nakit Satış" And row("ths") <> "nakit" Then Continue For
+            If secim = "Kredi Kartı Satış" And row("ths") <> "kredi" Then Continue For
+            data1.Rows.Add(row("tur"), row("fisno"), row("tarih"), row("crkod"), row("unvan"), row("efat"), row("tutar"), row("ind"), row("ths"), row("kul"), row("REF"))
+        Next
+    End Sub
+
 End Class

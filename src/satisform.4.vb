@@ -268,4 +268,53 @@ Partial Public Class satisform
         tahsilatyapildimi = ""
     End Sub
 
+
+    ''' <summary>
+    ''' Saves the sale of the current slot as a receipt in the day's receipt file (Module1.fisdosyasi),
+    ''' with the payments of the payment dialog, then starts a new sale.
+    ''' </summary>
+    Public Sub kaydet()
+        Dim iade As Boolean = iadecek.CheckState = CheckState.Checked
+        Dim ref As String = Guid.NewGuid.ToString
+        fislerioku(dataset1, Now)
+        Dim fis As DataRow = dataset1.Tables(0).NewRow
+        fis("REF") = ref
+        fis("tur") = If(iade, "İade", "Satış")
+        fis("fisno") = fisno.Text
+        fis("tarih") = Now.ToString("dd.MM.yyyy HH:mm:ss")
+        fis("crkod") = ckod.Text
+        fis("unvan") = unvan.Text
+        fis("efat") = If(EfatCek.CheckState = CheckState.Checked, "1", "0")
+        fis("tutar") = netlabel2.Text
+        fis("ind") = indlabel.Text
+        fis("ths") = If(iade, "iade", If(tahsilatbanka > 0, "kredi", If(tahsilatveresiye > 0, "veresiye", "nakit")))
+        fis("kul") = girisuser
+        fis("nakit") = If(iade, netlabel2.Text, tahsilatnakit)
+        fis("banka") = tahsilatbanka
+        fis("veresiye") = tahsilatveresiye
+        fis("puan") = tahsilatpuan
+        fis("okcFNo") = okcFNo
+        fis("okcZNo") = okcZNo
+        fis("okcEJNo") = okcEJNo
+        dataset1.Tables(0).Rows.Add(fis)
+        For Each row As DataRow In satdataset1.Tables(satvalue).Rows
+            dataset1.Tables(1).Rows.Add(ref, row("MKOD"), row("MACK"), row("BARKOD"), row("BIRIM"), row("KDV"), row("BRFIYAT"), row("MIKTAR"), row("IND"), row("NETTUTAR"))
+        Next
+        IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(fisdosyasi(Now)))
+        dataset1.WriteXml(fisdosyasi(Now), XmlWriteMode.WriteSchema)
+
+        sonfistutari = netlabel2.Text
+        sonfistutartex.Text = sonfistutari
+        okcFNo = ""
+        okcZNo = ""
+        okcEJNo = ""
+        satdataset1.Tables(satvalue).Rows.Clear()
+        For Each t As DevExpress.XtraEditors.TextEdit In {ckod, yetkili, tel, vno, vd, il, email, unvan, adres}
+            t.Text = ""
+        Next
+        iadecek.CheckState = CheckState.Unchecked
+        fisno.Text = dataset1.Tables(0).Rows.Count + 1
+        hesapla()
+    End Sub
+
 End Class

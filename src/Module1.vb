@@ -445,24 +445,6 @@ Module Module1
         Dim Rep2 As String = Replace(Rep1, vbCrLf, "")
         Return Rep2
     End Function
-    ''' <summary>
-    ''' The ANSI entry point converts text to the system code page, so characters outside it are not
-    ''' written as given.
-    ''' </summary>
-    Public Declare Ansi Function WritePrivateProfileString Lib "kernel32" Alias "WritePrivateProfileStringA" ( _
-        ByVal lpApplicationname As String, _
-        ByVal lpKeyname As String, _
-        ByVal lpString As String, _
-        ByVal lpFileName As String) _
-       As Integer
-    Public Declare Auto Function GetPrivateProfileString Lib "kernel32" ( _
-    ByVal lpAppName As String, _
-    ByVal lpKeyName As String, _
-    ByVal lpDefault As String, _
-    ByVal lpReturnedString As Text.StringBuilder, _
-    ByVal nSize As Integer, _
-    ByVal lpFileName As String) _
-As Integer
     Public Function ReadINI(ByVal iSection As String, ByVal iKeyName As String, ByVal iFileName As String) As String
         Try
             Dim i As Integer

@@ -53,6 +53,36 @@ Namespace DevExpress.Utils
         Public Property UseImageAlign As Boolean
     End Class
 
+    Public Enum FormatType
+        None
+        Numeric
+        DateTime
+        Custom
+    End Enum
+
+    Public Enum EditorShowMode
+        [Default]
+        MouseDown
+        MouseUp
+        Click
+    End Enum
+
+    Public Partial Class FormatInfo
+        Public Property FormatType As FormatType = FormatType.None
+        Public Property FormatString As String = ""
+    End Class
+
+    Public Partial Class OptionsLayoutBase
+        Public Shared ReadOnly Property FullLayout As New OptionsLayoutBase
+    End Class
+
+    Public Partial Class KeyShortcut
+        Public Sub New(key As Keys)
+            Me.Key = key
+        End Sub
+        Public ReadOnly Property Key As Keys
+    End Class
+
     Public Partial Class AppearanceObject
         Private _font As Font
         Private _fore As Color = Color.Empty
@@ -62,6 +92,7 @@ Namespace DevExpress.Utils
         Public Event Changed As EventHandler
         Public Property Font As Font
             Get
+                If _font Is Nothing Then Return Control.DefaultFont
                 Return _font
             End Get
             Set(value As Font)
@@ -97,5 +128,19 @@ Namespace DevExpress.Utils
         Protected Sub OnChanged()
             RaiseEvent Changed(Me, EventArgs.Empty)
         End Sub
+        ' Puts the values this appearance uses onto a plain control.
+        Friend Sub ApplyTo(c As Control)
+            If Options.UseFont AndAlso _font IsNot Nothing Then c.Font = _font
+            If Options.UseForeColor AndAlso Not _fore.IsEmpty Then c.ForeColor = _fore
+            If Options.UseBackColor AndAlso Not _back.IsEmpty Then c.BackColor = _back
+        End Sub
+        Friend Function Alignment(vertical As VertAlignment) As ContentAlignment
+            Dim h As HorzAlignment = If(Options.UseTextOptions, TextOptions.HAlignment, HorzAlignment.Default)
+            Dim v As VertAlignment = If(Options.UseTextOptions AndAlso TextOptions.VAlignment <> VertAlignment.Default, TextOptions.VAlignment, vertical)
+            Dim col As Integer = If(h = HorzAlignment.Center, 1, If(h = HorzAlignment.Far, 2, 0))
+            Dim row As Integer = If(v = VertAlignment.Top, 0, If(v = VertAlignment.Bottom, 2, 1))
+            Dim all As ContentAlignment() = {ContentAlignment.TopLeft, ContentAlignment.TopCenter, ContentAlignment.TopRight, ContentAlignment.MiddleLeft, ContentAlignment.MiddleCenter, ContentAlignment.MiddleRight, ContentAlignment.BottomLeft, ContentAlignment.BottomCenter, ContentAlignment.BottomRight}
+            Return all(row * 3 + col)
+        End Function
     End Class
 End Namespace

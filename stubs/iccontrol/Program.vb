@@ -1,0 +1,185 @@
+' iccontrol: a stand-in for the control program of the Ingenico cash register (ÖKC). The program
+' (src/ingenicomodul.vb) starts it from its own folder and talks to it over a WebSocket on
+' 127.0.0.1 (port from iccontrol.ini, default 9190). It acts as one register: it answers a scan,
+' pairs, reports its banks and VAT departments, takes a sale and its payments and closes the
+' receipt. Its register, banks, departments and counters are kept in iccontrol.ini beside the exe
+' (a plain default is written on first start); closed and cancelled receipts go to iccontrol_EJ.txt.
+'
+' Wire protocol, one text message per line:
+'   program -> register: the commands as the program writes them, fields joined by "|"
+'     ("CihazList|", "Esleme|<device>|", "satis|SatisEkle|...", "Nakit|12,50|", ...)
+'   register -> program: "EVENT|arg|arg", EVENT being the name of the module's event without
+'     "icc_" (Message, AlertMessage, Error, Cihazlist, Esleme, BankaListClear, BankaList,
+'     DepartmanListClear, DepartmanList, OdemeListesiClear, OdemeListesi, FisBilgileri).
+'
+' Optional argument: the id of the process that started it; it ends itself when that one ends.
+Imports System.IO
+Imports WebSocketSharp
+Imports WebSocketSharp.Server
+
+Module Program
+    Public klasor As String = AppDomain.CurrentDomain.BaseDirectory
+
+    Sub Main(ByVal args() As String)
+        Dim port As Integer = 9190
+        Try
+            Ayarlar.Oku(Path.Combine(klasor, "iccontrol.ini"))
+            Dim p As String = Ayarlar.Deger("Cihaz", "Port")
+            If p <> "" Then port = CInt(p)
+            Dim sunucu As New WebSocketServer(System.Net.IPAddress.Loopback, port)
+            sunucu.Log.Level = LogLevel.Fatal
+            sunucu.AddWebSocketService(Of Baglanti)("/")
+            sunucu.Start()
+            Console.WriteLine("iccontrol: ws://127.0.0.1:" & port & "/")
+        Catch ex As Exception
+            Console.WriteLine("iccontrol: " & ex.Message)
+            Environment.Exit(1)
+        End Try
+        If args.Length > 0 AndAlso IsNumeric(args(0)) Then
+            Dim izle As New Threading.Thread(AddressOf SahibiIzle)
+            izle.IsBackground = True
+            izle.Start(CInt(args(0)))
+        End If
+        Threading.Thread.Sleep(Threading.Timeout.Infinite)
+    End Sub
+
+    ''' <summary>Ends this process once the program that started it is gone.</summary>
+    Sub SahibiIzle(ByVal pid As Object)
+        Do
+            Threading.Thread.Sleep(2000)
+            Try
+                Dim p As Process = Process.GetProcessById(CInt(pid))
+                If p.HasExited Then Environment.Exit(0)
+            Catch
+                Environment.Exit(0)
+            End Try
+        Loop
+    End Sub
+End Module
+
+''' <summary>One connection of the program. Every message is a command for the register.</summary>
+Public Class Baglanti
+    Inherits WebSocketBehavior
+
+    Protected Overrides Sub OnMessage(ByVal e As MessageEventArgs)
+        If Not e.IsText Then Exit Sub
+        Console.WriteLine("> " & e.Data)
+        For Each satir As String In Yazarkasa.Isle(e.Data)
+            Console.WriteLine("< " & satir)
+            Send(satir)
+        Next
+    End Sub
+End Class
+
+''' <summary>
+''' The settings file, read whole and written back line by line, so comments and order stay.
+''' </summary>
+Module Ayarlar
+    Dim dosya As String
+    Dim satirlar As New List(Of String)
+
+    Public Sub Oku(ByVal yol As String)
+        dosya = yol
+        If Not File.Exists(dosya) Then
+            File.WriteAllText(dosya, Varsayilan(), Text.Encoding.UTF8)
+        End If
+        satirlar = New List(Of String)(File.ReadAllLines(dosya, Text.Encoding.UTF8))
+    End Sub
+
+    Function Varsayilan() As String
+        Return "; iccontrol.ini: settings of the cash register stand-in (iccontrol.exe)." & vbNewLine &
+            "; Port must match [ICC] Adres in the program's PosParametre.ini (default ws://127.0.0.1:9190/)." & vbNewLine &
+            "[Cihaz]" & vbNewLine &
+            "Port=9190" & vbNewLine &
+            "Kimlik=ICC1" & vbNewLine &
+            "Model=Ingenico OKC" & vbNewLine &
+            "SeriNo=JI20000001" & vbNewLine &
+            "; the device the program paired with (set by pairing)" & vbNewLine &
+            "Eslenen=" & vbNewLine &
+            "; name#BKM id" & vbNewLine &
+            "[Bankalar]" & vbNewLine &
+            "Banka1=ZIRAAT BANKASI#10" & vbNewLine &
+            "Banka2=HALKBANK#12" & vbNewLine &
+            "Banka3=VAKIFBANK#15" & vbNewLine &
+            "Banka4=AKBANK#46" & vbNewLine &
+            "Banka5=GARANTI BBVA#62" & vbNewLine &
+            "Banka6=IS BANKASI#64" & vbNewLine &
+            "Banka7=YAPI KREDI#67" & vbNewLine &
+            "; name#VAT rate" & vbNewLine &
+            "[Departmanlar]" & vbNewLine &
+            "Departman1=KDV %0#0" & vbNewLine &
+            "Departman2=KDV %1#1" & vbNewLine &
+            "Departman3=KDV %8#8" & vbNewLine &
+            "Departman4=KDV %10#10" & vbNewLine &
+            "Departman5=KDV %18#18" & vbNewLine &
+            "Departman6=KDV %20#20" & vbNewLine &
+            "; last receipt number, Z number, EJ number" & vbNewLine &
+            "[Sayac]" & vbNewLine &
+            "FisNo=0" & vbNewLine &
+            "ZNo=1" & vbNewLine &
+            "EJNo=1" & vbNewLine
+    End Function
+
+    ''' <summary>The value of a key, "" when the section or the key is missing.</summary>
+    Public Function Deger(ByVal bolum As String, ByVal anahtar As String) As String
+        Dim icinde As Boolean = False
+        For Each s As String In satirlar
+            Dim t As String = s.Trim
+            If t.StartsWith("[") Then
+                icinde = String.Equals(t.Trim("["c, "]"c), bolum, StringComparison.OrdinalIgnoreCase)
+            ElseIf icinde AndAlso t.Contains("=") AndAlso Not t.StartsWith(";") Then
+                If String.Equals(t.Substring(0, t.IndexOf("=")).Trim, anahtar, StringComparison.OrdinalIgnoreCase) Then
+                    Return t.Substring(t.IndexOf("=") + 1).Trim
+                End If
+            End If
+        Next
+        Return ""
+    End Function
+
+    ''' <summary>Numbered keys of a section in order (Banka1, Banka2, ...) up to the first gap.</summary>
+    Public Function Liste(ByVal bolum As String, ByVal anahtar As String) As List(Of String)
+        Dim l As New List(Of String)
+        Dim i As Integer = 1
+        Do
+            Dim d As String = Deger(bolum, anahtar & i)
+            If d = "" Then Exit Do
+            l.Add(d)
+            i += 1
+        Loop
+        Return l
+    End Function
+
+    Public Sub Yaz(ByVal bolum As String, ByVal anahtar As String, ByVal deger As String)
+        Dim icinde As Boolean = False
+        Dim son As Integer = -1
+        For i As Integer = 0 To satirlar.Count - 1
+            Dim t As String = satirlar(i).Trim
+            If t.StartsWith("[") Then
+                icinde = String.Equals(t.Trim("["c, "]"c), bolum, StringComparison.OrdinalIgnoreCase)
+                If icinde Then son = i
+            ElseIf icinde Then
+                If t <> "" AndAlso Not t.StartsWith(";") Then son = i
+                If t.Contains("=") AndAlso Not t.StartsWith(";") AndAlso String.Equals(t.Substring(0, t.IndexOf("=")).Trim, anahtar, StringComparison.OrdinalIgnoreCase) Then
+                    satirlar(i) = anahtar & "=" & deger
+                    Kaydet()
+                    Exit Sub
+                End If
+            End If
+        Next
+        If son = -1 Then
+            satirlar.Add("[" & bolum & "]")
+            satirlar.Add(anahtar & "=" & deger)
+        Else
+            satirlar.Insert(son + 1, anahtar & "=" & deger)
+        End If
+        Kaydet()
+    End Sub
+
+    Sub Kaydet()
+        Try
+            File.WriteAllLines(dosya, satirlar.ToArray, Text.Encoding.UTF8)
+        Catch ex As Exception
+            Console.WriteLine("iccontrol.ini: " & ex.Message)
+        End Try
+    End Sub
+End Module

@@ -9,8 +9,8 @@ Partial Public Class ayarform
         End Try
 
         Try
-            ' Assigning these controls raises their change handlers further down. Loading can
-            ' therefore write the same values back to the file.
+            ' Assigning these controls raises their change handlers further down; while the form
+            ' loads (yukleniyor) they write nothing, so loading leaves the file as it is.
             fislimittutar.Text = ReadINI("OKCINGENICO", "LIMIT", Application.StartupPath & "\PosParametre.ini")
         Catch
         End Try
@@ -79,8 +79,8 @@ Partial Public Class ayarform
                 rposbanka10.EditValue = ReadINI("OKCINGENICO", "THSBANKNO10", Application.StartupPath & "\PosParametre.ini")
             End If
 
-            ' With no bankdef stored, the first option "1" is chosen. Its change handler may then
-            ' persist that default.
+            ' With no bankdef stored, the first option "1" is shown; it is written once the user
+            ' picks a default.
             If ReadINI("OKCINGENICO", "bankdef", Application.StartupPath & "\PosParametre.ini") = "" Then
                 bankdef.EditValue = "1"
             Else
@@ -254,25 +254,31 @@ Partial Public Class ayarform
     End Sub
 
     Private Sub onflag_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles onflag.CheckedChanged
+        ' Loading puts the stored value in the field; only the user's changes are written.
+        If yukleniyor Then Exit Sub
         ' The CheckState is stored as its number so oku can cast it straight back.
         WriteINI("OKCINGENICO", "ONFLAG", CStr(CInt(onflag.CheckState)), Application.StartupPath & "\PosParametre.ini")
     End Sub
 
     Private Sub satcekmece_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles satcekmece.CheckedChanged
+        If yukleniyor Then Exit Sub
         WriteINI("OKCINGENICO", "CEKMECE", CStr(CInt(satcekmece.CheckState)), Application.StartupPath & "\PosParametre.ini")
     End Sub
 
     Private Sub barkodcek_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles barkodcek.CheckedChanged
+        If yukleniyor Then Exit Sub
         WriteINI("OKCINGENICO", "BARKOD", CStr(CInt(barkodcek.CheckState)), Application.StartupPath & "\PosParametre.ini")
     End Sub
 
     Private Sub fislimittutar_EditValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles fislimittutar.EditValueChanged
+        If yukleniyor Then Exit Sub
         ' The raw text is stored unvalidated on every edit, so partial input is written while
         ' typing.
         WriteINI("OKCINGENICO", "LIMIT", fislimittutar.Text, Application.StartupPath & "\PosParametre.ini")
     End Sub
 
     Private Sub bankdef_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bankdef.SelectedIndexChanged
+        If yukleniyor Then Exit Sub
         ' The RadioGroup's EditValue is stored as text, matching the "1" default that oku assumes.
         WriteINI("OKCINGENICO", "bankdef", CStr(bankdef.EditValue), Application.StartupPath & "\PosParametre.ini")
     End Sub

@@ -3,7 +3,7 @@ Imports System.IO
 Partial Public Class ayarform
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private Sub ayarform_FormClosed(sender As Object, e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub ayarform_FormClosed(sender As Object, e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         ' This list must match the AddHandler list in Load one for one. The event source is not
         ' owned by this form, so a handler that is not removed keeps the closed form reachable and
         ' still receiving terminal events.
@@ -17,7 +17,7 @@ Partial Public Class ayarform
         RemoveHandler ingenicomodul.icc_Message, AddressOf icc_Message
     End Sub
 
-    Private Sub ayarform_Load(sender As Object, e As EventArgs)
+    Private Sub ayarform_Load(sender As Object, e As EventArgs) Handles Me.Load
         ' This is a shared setting: it turns off the cross-thread check for every control in the
         ' process, not just this form, and it stays off after the form closes.
         Control.CheckForIllegalCrossThreadCalls = False
@@ -46,6 +46,33 @@ Partial Public Class ayarform
         ' already in the dropdowns.
         bilgifisitasarimyukle()
         ayaryukle()
+
+        ' From here on a change in a field is the user's, and the register tab writes it.
+        yukleniyor = False
+        servissifretex.Properties.PasswordChar = "*"c
+        SimpleButton9.Text = "X"
+        Me.AcceptButton = SimpleButton10
+        Me.ActiveControl = servissifretex
+    End Sub
+
+    ''' <summary>
+    ''' True while the form is built and loaded, so that the values loading puts in the fields are
+    ''' not written back to PosParametre.ini by their change handlers.
+    ''' </summary>
+    Private yukleniyor As Boolean = True
+
+    ''' <summary>
+    ''' The service password is kept in Setting.ini as [Setting] ServisSifre, as it is typed. A new
+    ''' install keeps none, so an empty field opens the settings.
+    ''' </summary>
+    Private Sub SimpleButton10_Click(sender As System.Object, e As System.EventArgs) Handles SimpleButton10.Click
+        If servissifretex.Text = ReadINI("Setting", "ServisSifre", Application.StartupPath & "\Setting.ini") Then
+            Panel1.Visible = False
+            Me.AcceptButton = Nothing
+        Else
+            MsgBox("Servis Şifresi Hatalı")
+            servissifretex.Text = ""
+        End If
     End Sub
     Sub ayaryukle()
 
@@ -70,10 +97,18 @@ Partial Public Class ayarform
             ServerPort.Text = ReadINI("Setting", "ServerPort", Application.StartupPath & "\Setting.ini")
             ServerUser.Text = ReadINI("Setting", "ServerUser", Application.StartupPath & "\Setting.ini")
             ServerPassword.Text = ReadINI("Setting", "ServerPassword", Application.StartupPath & "\Setting.ini")
-            ' These two CheckState reads have no inner Try, so a bad value here skips every field
-            ' from this point on.
-            musekran.CheckState = ReadINI("Setting", "CliFuulScreen", Application.StartupPath & "\Setting.ini")
-            musekrancek.CheckState = ReadINI("Setting", "CliScreenFlag", Application.StartupPath & "\Setting.ini")
+            ' These two CheckState reads have their own Try, as the two further down: a missing
+            ' value (a new install) leaves the box unticked and the fields after it still load.
+            Try
+                musekran.CheckState = ReadINI("Setting", "CliFuulScreen", Application.StartupPath & "\Setting.ini")
+            Catch
+                musekran.CheckState = CheckState.Unchecked
+            End Try
+            Try
+                musekrancek.CheckState = ReadINI("Setting", "CliScreenFlag", Application.StartupPath & "\Setting.ini")
+            Catch
+                musekrancek.CheckState = CheckState.Unchecked
+            End Try
             gnctime.EditValue = ReadINI("Setting", "ServerGncTime", Application.StartupPath & "\Setting.ini")
             bilgifis.Text = ReadINI("BILGIFISI", "Bilgifisi", Application.StartupPath & "\Setting.ini")
             bilgifisprnt.EditValue = ReadINI("BILGIFISI", "Bilgifisiprnt", Application.StartupPath & "\Setting.ini")
@@ -266,6 +301,173 @@ Partial Public Class ayarform
             rposbanka9.Properties.Items.Add(New DevExpress.XtraEditors.Controls.ImageComboBoxItem(UCase(Replace(ımageCollection1.Images.Keys(i - 1), ".jpg", "")), i.ToString(), i - 1))
             rposbanka10.Properties.Items.Add(New DevExpress.XtraEditors.Controls.ImageComboBoxItem(UCase(Replace(ımageCollection1.Images.Keys(i - 1), ".jpg", "")), i.ToString(), i - 1))
         Next
+    End Sub
+
+    ''' <summary>
+    ''' A connection to the server typed in the dialog, made as the connection test makes it. A
+    ''' failed connect throws.
+    ''' </summary>
+    Function ftpbaglan() As EnterpriseDT.Net.Ftp.FTPConnection
+        Dim ftp As New EnterpriseDT.Net.Ftp.FTPConnection
+        ftp.ConnectMode = EnterpriseDT.Net.Ftp.FTPConnectMode.PASV
+        ftp.TransferType = EnterpriseDT.Net.Ftp.FTPTransferType.BINARY
+        ftp.ServerAddress = Serverip.Text
+        If Trim(ServerPort.Text) <> "" Then
+            ftp.ServerPort = ServerPort.Text
+        End If
+        ftp.UserName = ServerUser.Text
+        ftp.Password = ServerPassword.Text
+        ftp.Connect()
+        Return ftp
+    End Function
+
+    ''' <summary>
+    ''' Keeps a copy of this till's Setting.ini on the server as \Yedek\Setting_kkk_dd.MM.yyyy_HH.mm.ini,
+    ''' so that the list of copies tells the till and the time. For example, till 7 on 15 December
+    ''' 2026 at 10:30 gives Setting_007_15.12.2026_10.30.ini. The Yedek folder is made when missing.
+    ''' </summary>
+    Private Sub SimpleButton3_Click(sender As System.Object, e As System.EventArgs) Handles SimpleButton3.Click
+        Dim ayardosyasi As String = Application.StartupPath & "\Setting.ini"
+        Dim kasano As String = ReadINI("Setting", "kasa", ayardosyasi)
+        If kasano = "" Then
+            MsgBox("Yedek Alınamadı" & vbCrLf & "Önce kasayı seçip ayarları kaydediniz.")
+            Exit Sub
+        End If
+        If IsNumeric(kasano) Then kasano = Format(CInt(kasano), "000")
+        Dim ad As String = "Setting_" & kasano & "_" & Now.ToString("dd.MM.yyyy_HH.mm") & ".ini"
+
+        Dim ftp As EnterpriseDT.Net.Ftp.FTPConnection = Nothing
+        Try
+            ftp = ftpbaglan()
+            If Not ftp.DirectoryExists("\Yedek") Then
+                ftp.CreateDirectory("\Yedek")
+            End If
+            ftp.UploadFile(ayardosyasi, "\Yedek\" & ad)
+        Catch
+            MsgBox("Yedek Alınamadı" & vbCrLf & Err.Description)
+            Exit Sub
+        Finally
+            If ftp IsNot Nothing Then ftp.Close()
+        End Try
+        MsgBox("Ayarlar Yedeklendi" & vbCrLf & ad)
+    End Sub
+
+    ''' <summary>
+    ''' Shows the Yedekler group with the copies kept in \Yedek on the server, newest first. The
+    ''' copies of every till are listed, so a new till can take over the settings of another.
+    ''' </summary>
+    Private Sub SimpleButton7_Click(sender As System.Object, e As System.EventArgs) Handles SimpleButton7.Click
+        Dim yedekler As New List(Of String)
+        Dim ftp As EnterpriseDT.Net.Ftp.FTPConnection = Nothing
+        Try
+            ftp = ftpbaglan()
+            If ftp.DirectoryExists("\Yedek") Then
+                For Each dosya As String In ftp.GetFiles("\Yedek")
+                    Dim ad As String = dosya.Substring(dosya.LastIndexOfAny({"/"c, "\"c}) + 1)
+                    If ad Like "Setting_*.ini" Then yedekler.Add(ad)
+                Next
+            End If
+        Catch
+            MsgBox("Bağlantı Kurulamadı" & vbCrLf & Err.Description)
+            Exit Sub
+        Finally
+            If ftp IsNot Nothing Then ftp.Close()
+        End Try
+
+        yedekler.Sort(Function(a, b) yedektarihi(b).CompareTo(yedektarihi(a)))
+        ftpliste.Items.Clear()
+        For Each dosya As String In yedekler
+            ftpliste.Items.Add(dosya)
+        Next
+        GroupControl3.Visible = True
+        GroupControl3.BringToFront()
+        If yedekler.Count = 0 Then
+            MsgBox("Sunucuda Yedek Bulunamadı")
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The time in a copy's name, Setting_kkk_dd.MM.yyyy_HH.mm.ini; a name not made so gives the
+    ''' earliest date and goes to the end of the list.
+    ''' </summary>
+    Function yedektarihi(ad As String) As Date
+        Try
+            Dim parca() As String = Split(Replace(ad, ".ini", ""), "_")
+            Return Date.ParseExact(parca(2) & "_" & parca(3), "dd.MM.yyyy_HH.mm", Globalization.CultureInfo.InvariantCulture)
+        Catch
+            Return Date.MinValue
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' Puts the chosen copy back as Setting.ini, shows it in the dialog and reads the settings
+    ''' again. The copy is downloaded aside first, so a failed download leaves Setting.ini as it was.
+    ''' </summary>
+    Private Sub SimpleButton8_Click(sender As System.Object, e As System.EventArgs) Handles SimpleButton8.Click
+        If ftpliste.SelectedItem Is Nothing Then
+            MsgBox("Geri Yüklenecek Yedeği Seçiniz")
+            Exit Sub
+        End If
+        Dim ad As String = ftpliste.SelectedItem.ToString
+        Dim gecici As String = Path.GetTempFileName()
+
+        Dim ftp As EnterpriseDT.Net.Ftp.FTPConnection = Nothing
+        Try
+            ftp = ftpbaglan()
+            ftp.DownloadFile(gecici, "\Yedek\" & ad)
+        Catch
+            MsgBox("Geri Yüklenemedi" & vbCrLf & Err.Description)
+            File.Delete(gecici)
+            Exit Sub
+        Finally
+            If ftp IsNot Nothing Then ftp.Close()
+        End Try
+        File.Copy(gecici, Application.StartupPath & "\Setting.ini", True)
+        File.Delete(gecici)
+
+        yukleniyor = True
+        ayaryukle()
+        yukleniyor = False
+        ayaroku()
+        GroupControl3.Visible = False
+        MsgBox("Yedek Geri Yüklendi" & vbCrLf & ad)
+    End Sub
+
+    ''' <summary>
+    ''' The small button in the Yedekler group's caption closes the group.
+    ''' </summary>
+    Private Sub SimpleButton9_Click(sender As System.Object, e As System.EventArgs) Handles SimpleButton9.Click
+        GroupControl3.Visible = False
+    End Sub
+
+    Private Sub bilgifis_SelectedIndexChanged(sender As Object, e As EventArgs) Handles bilgifis.SelectedIndexChanged
+        raporyeri(bilgifis, bilgifisprnt)
+    End Sub
+
+    Private Sub fatfisrapor_SelectedIndexChanged(sender As Object, e As EventArgs) Handles fatfisrapor.SelectedIndexChanged
+        raporyeri(fatfisrapor, fatfisraporprnt)
+    End Sub
+
+    Private Sub earrapor_SelectedIndexChanged(sender As Object, e As EventArgs) Handles earrapor.SelectedIndexChanged
+        raporyeri(earrapor, earraporprnt)
+    End Sub
+
+    Private Sub efatycrapor_SelectedIndexChanged(sender As Object, e As EventArgs) Handles efatycrapor.SelectedIndexChanged
+        raporyeri(efatycrapor, efatycraporprnt)
+    End Sub
+
+    ''' <summary>
+    ''' A report layout and where it goes (Ekran "1", Yazıcı "2") belong together: a layout chosen
+    ''' while its place is still unset ("0") goes to the screen, and with no layout no place is
+    ''' kept. A place already chosen stays. Values loaded from Setting.ini are shown as they are.
+    ''' </summary>
+    Sub raporyeri(rapor As DevExpress.XtraEditors.ComboBoxEdit, yer As DevExpress.XtraEditors.RadioGroup)
+        If yukleniyor Then Exit Sub
+        If rapor.Text = "" Then
+            yer.EditValue = "0"
+        ElseIf CStr(yer.EditValue) <> "1" And CStr(yer.EditValue) <> "2" Then
+            yer.EditValue = "1"
+        End If
     End Sub
 
 End Class

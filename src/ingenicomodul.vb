@@ -35,7 +35,7 @@ Module ingenicomodul
     Dim denemetimer As Threading.Timer
     Dim uictx As Threading.SynchronizationContext
 
-    Function iccadres() As String
+    Private Function iccadres() As String
         Dim adres As String = ""
         Try
             adres = ReadINI("ICC", "Adres", Application.StartupPath & "\PosParametre.ini")
@@ -89,7 +89,7 @@ Module ingenicomodul
     End Sub
 
     ''' <summary>Events are raised on the thread of the first window that used the link.</summary>
-    Sub uiyakala()
+    Private Sub uiyakala()
         If uictx Is Nothing AndAlso TypeOf Threading.SynchronizationContext.Current Is WindowsFormsSynchronizationContext Then
             uictx = Threading.SynchronizationContext.Current
         End If
@@ -100,7 +100,7 @@ Module ingenicomodul
     ''' address is not on this machine, something already answers on its port, or the copy started
     ''' earlier is still running. The program's id goes along, so it can end when the program ends.
     ''' </summary>
-    Sub programbaslat()
+    Private Sub programbaslat()
         Try
             Dim adres As New Uri(iccadres())
             If Not adres.IsLoopback Then Exit Sub
@@ -136,7 +136,7 @@ Module ingenicomodul
     End Sub
 
     ''' <summary>Opens the link unless it is open or opening; deneme = attempts allowed.</summary>
-    Sub baglan(ByVal deneme As Integer)
+    Private Sub baglan(ByVal deneme As Integer)
         Try
             SyncLock kilit
                 If deneme > denemekalan Then denemekalan = deneme
@@ -160,7 +160,7 @@ Module ingenicomodul
         End Try
     End Sub
 
-    Sub ws_Opened(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ws_Opened(ByVal sender As Object, ByVal e As EventArgs)
         Try
             SyncLock kilit
                 If sender IsNot ws Then Exit Sub
@@ -177,16 +177,16 @@ Module ingenicomodul
         End Try
     End Sub
 
-    Sub ws_Error(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ws_Error(ByVal sender As Object, ByVal e As EventArgs)
         Dim metin As String = ""
         Try
-            metin = e.Exception.Message
+            metin = CObj(e).Exception.Message
         Catch
         End Try
         baglantibitti(sender, metin)
     End Sub
 
-    Sub ws_Closed(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ws_Closed(ByVal sender As Object, ByVal e As EventArgs)
         baglantibitti(sender, "")
     End Sub
 
@@ -194,7 +194,7 @@ Module ingenicomodul
     ''' A failed or closed link: tries again in a second while attempts are left, otherwise drops
     ''' the waiting commands and reports it. Only the first report of each socket counts.
     ''' </summary>
-    Sub baglantibitti(ByVal sender As Object, ByVal metin As String)
+    Private Sub baglantibitti(ByVal sender As Object, ByVal metin As String)
         Dim hata As String = ""
         Dim uyari As Boolean = False
         Try
@@ -229,13 +229,13 @@ Module ingenicomodul
         End If
     End Sub
 
-    Sub ws_MessageReceived(ByVal sender As Object, ByVal e As MessageReceivedEventArgs)
+    Private Sub ws_MessageReceived(ByVal sender As Object, ByVal e As MessageReceivedEventArgs)
         If sender IsNot ws Then Exit Sub
         OkcLog("ICC< " & e.Message)
         olay(e.Message)
     End Sub
 
-    Sub olay(ByVal satir As String)
+    Private Sub olay(ByVal satir As String)
         Try
             If uictx IsNot Nothing Then
                 uictx.Post(AddressOf olayisle, satir)
@@ -248,7 +248,7 @@ Module ingenicomodul
     End Sub
 
     ''' <summary>"EVENT|rest": rest is the whole argument; FisBilgileri's is "type|value".</summary>
-    Sub olayisle(ByVal durum As Object)
+    Private Sub olayisle(ByVal durum As Object)
         Dim satir As String = CStr(durum)
         Try
             Dim ad As String = satir

@@ -138,7 +138,7 @@ Namespace DevExpress.XtraBars
         Protected Friend Overridable Function CreateView(link As BarItemLink, inMenu As Boolean) As ToolStripItem
             Dim v As ToolStripItem
             If inMenu Then v = New ToolStripMenuItem() Else v = New ToolStripButton()
-            AddHandler v.Click, Sub() OnClick(link)
+            AddHandler v.Click, Sub() If _enabled Then OnClick(link)
             Return v
         End Function
 
@@ -256,7 +256,7 @@ Namespace DevExpress.XtraBars
         Inherits BarItem
         Protected Friend Overrides Function CreateView(link As BarItemLink, inMenu As Boolean) As ToolStripItem
             Dim v As New ToolStripLabel()
-            AddHandler v.Click, Sub() OnClick(link)
+            AddHandler v.Click, Sub() If Enabled Then OnClick(link)
             Return v
         End Function
 
@@ -284,7 +284,7 @@ Namespace DevExpress.XtraBars
                                               BarStrips.Clear(v.DropDownItems)
                                               BarStrips.Fill(v.DropDownItems, ItemLinks, True)
                                           End Sub
-            AddHandler v.Click, Sub() OnClick(link)
+            AddHandler v.Click, Sub() If Enabled Then OnClick(link)
             Return v
         End Function
 
@@ -340,8 +340,8 @@ Namespace DevExpress.XtraBars
 
         Protected Friend Overrides Function CreateView(link As BarItemLink, inMenu As Boolean) As ToolStripItem
             Dim editor = BarEditors.Create(Me)
-            Dim box As New Panel With {.Height = Math.Max(editor.Height, 20), .BackColor = Color.Transparent}
-            Dim lbl As New Label With {.AutoSize = True, .Dock = DockStyle.Left, .TextAlign = ContentAlignment.MiddleLeft, .Padding = New Padding(0, 4, 4, 0)}
+            Dim box As New BarEditBox With {.Height = Math.Max(editor.Height, 20)}
+            Dim lbl As New Label With {.AutoSize = True, .Dock = DockStyle.Left, .TextAlign = ContentAlignment.MiddleLeft, .Padding = New Padding(0, 3, 4, 0)}
             editor.Dock = DockStyle.Fill
             box.Controls.Add(editor)
             box.Controls.Add(lbl)
@@ -603,19 +603,24 @@ Namespace DevExpress.XtraBars
                 Dim strip = b.BuildStrip()
                 dc.Controls.Add(strip)
                 strip.BringToFront()
-                FitDock(dc)
                 AddHandler strip.SizeChanged, Sub() FitDock(dc)
+            Next
+            For Each dc In DockControls
+                FitDock(dc)
             Next
         End Sub
 
-        ' A top or bottom dock control is as high as its strips.
+        ' A top or bottom dock control is as high as its strips; a side one without strips takes no room.
         Private Sub FitDock(dc As BarDockControl)
-            If dc.Dock <> DockStyle.Top AndAlso dc.Dock <> DockStyle.Bottom Then Return
             Dim h = 0
             For Each c As Control In dc.Controls
                 If TypeOf c Is ToolStrip Then h += Math.Max(c.Height, c.PreferredSize.Height)
             Next
-            dc.Height = h
+            If dc.Dock = DockStyle.Top OrElse dc.Dock = DockStyle.Bottom Then
+                dc.Height = h
+            ElseIf h = 0 Then
+                dc.Width = 0
+            End If
         End Sub
     End Class
 
@@ -741,6 +746,14 @@ Namespace DevExpress.XtraBars
             End If
         End Sub
     End Module
+
+    ' The panel that holds a bar editor and its caption; it asks for the size it was given.
+    Friend Class BarEditBox
+        Inherits Panel
+        Public Overrides Function GetPreferredSize(proposedSize As Size) As Size
+            Return Size
+        End Function
+    End Class
 
     ' A plain progress bar that can show its percentage as a title.
     Friend Class BarProgressView

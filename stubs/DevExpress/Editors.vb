@@ -50,22 +50,24 @@ Namespace DevExpress.XtraEditors
         End Sub
         Public ReadOnly Property Appearance As New DevExpress.Utils.AppearanceObject
         Public ReadOnly Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel
+        Private _skinned As Boolean
         Friend Sub ApplySkin()
             Dim skin = DevExpress.Skins.SkinManager.Default.GetSkin(LookAndFeel.SkinName)
             If Appearance.Options.UseBackColor AndAlso Not Appearance.BackColor.IsEmpty Then
                 BackColor = Appearance.BackColor
             ElseIf skin IsNot Nothing Then
                 BackColor = skin.BackColor
-            Else
-                BackColor = SystemColors.Control
+            ElseIf _skinned Then
+                ResetBackColor()
             End If
             If Appearance.Options.UseForeColor AndAlso Not Appearance.ForeColor.IsEmpty Then
                 ForeColor = Appearance.ForeColor
             ElseIf skin IsNot Nothing Then
                 ForeColor = skin.ForeColor
-            Else
-                ForeColor = SystemColors.ControlText
+            ElseIf _skinned Then
+                ResetForeColor()
             End If
+            _skinned = skin IsNot Nothing
         End Sub
         Protected Overrides Sub OnLoad(e As EventArgs)
             ApplySkin()
@@ -110,7 +112,7 @@ Namespace DevExpress.XtraEditors
         Protected Overrides Sub OnHandleCreated(e As EventArgs)
             MyBase.OnHandleCreated(e)
             Appearance.ApplyTo(Me)
-            TextAlign = Appearance.Alignment(DevExpress.Utils.VertAlignment.Center)
+            TextAlign = Appearance.Alignment(DevExpress.Utils.HorzAlignment.Center, DevExpress.Utils.VertAlignment.Center)
             If ImageOptions.Image IsNot Nothing Then
                 Image = ImageOptions.Image
                 Select Case ImageOptions.Location
@@ -194,7 +196,7 @@ Namespace DevExpress.XtraEditors
         Protected Overrides Sub OnHandleCreated(e As EventArgs)
             MyBase.OnHandleCreated(e)
             Appearance.ApplyTo(Me)
-            If Appearance.Options.UseTextOptions Then TextAlign = Appearance.Alignment(DevExpress.Utils.VertAlignment.Center)
+            If Appearance.Options.UseTextOptions Then TextAlign = Appearance.Alignment(DevExpress.Utils.HorzAlignment.Near, DevExpress.Utils.VertAlignment.Center)
         End Sub
     End Class
 
@@ -233,7 +235,7 @@ Namespace DevExpress.XtraEditors
         Protected Overrides Sub OnPaint(e As PaintEventArgs)
             MyBase.OnPaint(e)
             Dim band As New Rectangle(0, 0, ClientSize.Width - 1, CaptionHeight)
-            Using b As New SolidBrush(ControlPaint.Dark(BackColor, 0.05F))
+            Using b As New SolidBrush(Color.FromArgb(BackColor.R * 9 \ 10, BackColor.G * 9 \ 10, BackColor.B * 9 \ 10))
                 e.Graphics.FillRectangle(b, band)
             End Using
             Dim x As Integer = 4
@@ -303,8 +305,10 @@ Namespace DevExpress.XtraEditors
             End Try
             _applying = False
         End Sub
-        Protected Overrides Sub OnSplitterMoved(e As SplitterEventArgs)
-            MyBase.OnSplitterMoved(e)
+        Public Sub New()
+            AddHandler SplitterMoved, AddressOf KeepPosition
+        End Sub
+        Private Sub KeepPosition(sender As Object, e As SplitterEventArgs)
             If _applying Then Return
             Dim total As Integer = If(Orientation = Orientation.Vertical, Width, Height)
             _position = If(_fixed = SplitFixedPanel.Panel2, total - SplitterDistance - SplitterWidth, SplitterDistance)

@@ -96,6 +96,7 @@ Namespace DevExpress.XtraEditors.Repository
     Public Partial Class RepositoryItemPopupBase
         Inherits RepositoryItemButtonEdit
         Public Property CloseUpKey As DevExpress.Utils.KeyShortcut
+        Public ReadOnly Property AppearanceDropDown As New DevExpress.Utils.AppearanceObject
         Public Property PopupSizeable As Boolean = True
         Public Property ShowPopupShadow As Boolean = True
         Public Property SuppressMouseEventOnOuterMouseClick As Boolean

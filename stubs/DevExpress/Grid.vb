@@ -19,6 +19,7 @@ Namespace DevExpress.XtraGrid
         Private _list As IList
         Private _init As Integer
         Private _building As Boolean
+        Private _rowHeight As Integer = 22
 
         Public ReadOnly Property ViewCollection As New List(Of BaseView)
         Public ReadOnly Property RepositoryItems As New DevExpress.XtraEditors.Repository.RepositoryItemCollection
@@ -38,7 +39,6 @@ Namespace DevExpress.XtraGrid
             _table.EnableHeadersVisualStyles = False
             _table.RowHeadersWidthSizeMode = DataGridViewRowHeadersWidthSizeMode.DisableResizing
             _table.ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.DisableResizing
-            _table.AutoSizeRowsMode = DataGridViewAutoSizeRowsMode.AllCells
             _table.BackgroundColor = SystemColors.Window
             _caption.Dock = DockStyle.Top
             _caption.TextAlign = ContentAlignment.MiddleLeft
@@ -56,6 +56,7 @@ Namespace DevExpress.XtraGrid
             AddHandler _table.CellDoubleClick, AddressOf Table_CellDoubleClick
             AddHandler _table.RowHeaderMouseDoubleClick, AddressOf Table_RowHeaderMouseDoubleClick
             AddHandler _table.KeyDown, AddressOf Table_KeyDown
+            AddHandler _table.RowsAdded, AddressOf Table_RowsAdded
             AddHandler _table.ColumnWidthChanged, AddressOf Table_ColumnWidthChanged
             AddHandler _table.ColumnDisplayIndexChanged, AddressOf Table_ColumnDisplayIndexChanged
         End Sub
@@ -206,11 +207,7 @@ Namespace DevExpress.XtraGrid
                         dc.Width = Math.Max(5, c.Width)
                     End If
                     dc.ReadOnly = Not (v.OptionsBehavior.Editable AndAlso c.OptionsColumn.AllowEdit)
-                    dc.DefaultCellStyle.Alignment = ToAlignment(c.AppearanceCell.TextOptions.HAlignment)
                     dc.HeaderCell.Style.Alignment = ToAlignment(c.AppearanceHeader.TextOptions.HAlignment)
-                    If c.AppearanceCell.Font IsNot Nothing Then dc.DefaultCellStyle.Font = c.AppearanceCell.Font
-                    If Not c.AppearanceCell.ForeColor.IsEmpty Then dc.DefaultCellStyle.ForeColor = c.AppearanceCell.ForeColor
-                    If Not c.AppearanceCell.BackColor.IsEmpty Then dc.DefaultCellStyle.BackColor = c.AppearanceCell.BackColor
                     _table.Columns.Add(dc)
                 Next
                 _table.ReadOnly = Not v.OptionsBehavior.Editable
@@ -238,24 +235,35 @@ Namespace DevExpress.XtraGrid
             Dim v As GridView = TryCast(_view, GridView)
             If v Is Nothing Then Return
             Dim a As GridViewAppearances = v.Appearance
-            Dim rowStyle As DataGridViewCellStyle = _table.DefaultCellStyle
-            rowStyle.Font = If(a.Row.Font, Font)
+            Dim rowStyle As New DataGridViewCellStyle(_table.DefaultCellStyle)
+            rowStyle.Font = If(FontOf(a.Row), Font)
             rowStyle.ForeColor = If(a.Row.ForeColor.IsEmpty, SystemColors.ControlText, a.Row.ForeColor)
             rowStyle.BackColor = If(a.Row.BackColor.IsEmpty, SystemColors.Window, a.Row.BackColor)
             rowStyle.SelectionBackColor = If(a.FocusedRow.BackColor.IsEmpty, SystemColors.Highlight, a.FocusedRow.BackColor)
             rowStyle.SelectionForeColor = If(a.FocusedRow.ForeColor.IsEmpty, SystemColors.HighlightText, a.FocusedRow.ForeColor)
+            _table.DefaultCellStyle = rowStyle
+            _table.Font = rowStyle.Font
+            For Each dc As DataGridViewColumn In _table.Columns
+                Dim c As GridColumn = TryCast(dc.Tag, GridColumn)
+                If c Is Nothing Then Continue For
+                Dim cs As New DataGridViewCellStyle With {.Alignment = ToAlignment(c.AppearanceCell.TextOptions.HAlignment), .Font = If(FontOf(c.AppearanceCell), rowStyle.Font)}
+                If Not c.AppearanceCell.ForeColor.IsEmpty Then cs.ForeColor = c.AppearanceCell.ForeColor
+                If Not c.AppearanceCell.BackColor.IsEmpty Then cs.BackColor = c.AppearanceCell.BackColor
+                dc.DefaultCellStyle = cs
+            Next
             Dim even As New DataGridViewCellStyle
             If v.OptionsView.EnableAppearanceEvenRow Then
-                If a.EvenRow.Font IsNot Nothing Then even.Font = a.EvenRow.Font
+                If FontOf(a.EvenRow) IsNot Nothing Then even.Font = FontOf(a.EvenRow)
                 If Not a.EvenRow.ForeColor.IsEmpty Then even.ForeColor = a.EvenRow.ForeColor
                 If Not a.EvenRow.BackColor.IsEmpty Then even.BackColor = a.EvenRow.BackColor
             End If
             _table.AlternatingRowsDefaultCellStyle = even
-            Dim head As DataGridViewCellStyle = _table.ColumnHeadersDefaultCellStyle
-            head.Font = If(a.HeaderPanel.Font, Font)
+            Dim head As New DataGridViewCellStyle(_table.ColumnHeadersDefaultCellStyle)
+            head.Font = If(FontOf(a.HeaderPanel), Font)
             head.ForeColor = If(a.HeaderPanel.ForeColor.IsEmpty, SystemColors.ControlText, a.HeaderPanel.ForeColor)
             head.BackColor = If(a.HeaderPanel.BackColor.IsEmpty, SystemColors.Control, a.HeaderPanel.BackColor)
-            _table.RowHeadersDefaultCellStyle.BackColor = head.BackColor
+            _table.ColumnHeadersDefaultCellStyle = head
+            _table.RowHeadersDefaultCellStyle = New DataGridViewCellStyle(_table.RowHeadersDefaultCellStyle) With {.BackColor = head.BackColor}
             _table.ColumnHeadersHeight = If(v.ColumnPanelRowHeight > 0, v.ColumnPanelRowHeight, head.Font.Height + 10)
             If Not a.HorzLine.BackColor.IsEmpty Then _table.GridColor = a.HorzLine.BackColor
             If Not a.Empty.BackColor.IsEmpty Then _table.BackgroundColor = a.Empty.BackColor
@@ -263,12 +271,21 @@ Namespace DevExpress.XtraGrid
             _table.AutoSizeColumnsMode = If(v.OptionsView.ColumnAutoWidth, DataGridViewAutoSizeColumnsMode.Fill, DataGridViewAutoSizeColumnsMode.None)
             _caption.Visible = v.OptionsView.ShowViewCaption
             _caption.Text = v.ViewCaption
-            _caption.Font = If(a.ViewCaption.Font, New Font(Font, FontStyle.Bold))
+            _caption.Font = If(FontOf(a.ViewCaption), New Font(Font, FontStyle.Bold))
             _caption.ForeColor = If(a.ViewCaption.ForeColor.IsEmpty, SystemColors.ControlText, a.ViewCaption.ForeColor)
             _caption.Height = If(v.ViewCaptionHeight > 0, v.ViewCaptionHeight, _caption.Font.Height + 8)
             _footer.Visible = v.OptionsView.ShowFooter
             _footer.Height = Font.Height + 8
+            _rowHeight = Math.Max(rowStyle.Font.Height, If(even.Font IsNot Nothing, even.Font.Height, 0)) + 6
+            _table.RowTemplate.Height = _rowHeight
+            For Each r As DataGridViewRow In _table.Rows
+                If r.Height <> _rowHeight Then r.Height = _rowHeight
+            Next
         End Sub
+
+        Private Shared Function FontOf(a As DevExpress.Utils.AppearanceObject) As Font
+            Return If(a.Options.UseFont, a.Font, Nothing)
+        End Function
 
         Friend Sub UpdateIndicatorWidth()
             Dim v As GridView = TryCast(_view, GridView)
@@ -352,6 +369,12 @@ Namespace DevExpress.XtraGrid
 
         Private Sub Table_RowHeaderMouseDoubleClick(sender As Object, e As DataGridViewCellMouseEventArgs)
             If e.RowIndex >= 0 AndAlso TypeOf _view Is GridView Then DirectCast(_view, GridView).RaiseDoubleClick()
+        End Sub
+
+        Private Sub Table_RowsAdded(sender As Object, e As DataGridViewRowsAddedEventArgs)
+            For i As Integer = e.RowIndex To Math.Min(_table.Rows.Count, e.RowIndex + e.RowCount) - 1
+                If _table.Rows(i).Height <> _rowHeight Then _table.Rows(i).Height = _rowHeight
+            Next
         End Sub
 
         Private Sub Table_KeyDown(sender As Object, e As KeyEventArgs)

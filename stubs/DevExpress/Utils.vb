@@ -123,6 +123,7 @@ Namespace DevExpress.Utils
         End Property
         Public Property BackColor2 As Color = Color.Empty
         Public Property BorderColor As Color = Color.Empty
+        Public Property GradientMode As System.Drawing.Drawing2D.LinearGradientMode = System.Drawing.Drawing2D.LinearGradientMode.Horizontal
         Public Property Image As Image
         Public Property ImageAlign As ContentAlignment = ContentAlignment.MiddleLeft
         Protected Sub OnChanged()
@@ -134,8 +135,8 @@ Namespace DevExpress.Utils
             If Options.UseForeColor AndAlso Not _fore.IsEmpty Then c.ForeColor = _fore
             If Options.UseBackColor AndAlso Not _back.IsEmpty Then c.BackColor = _back
         End Sub
-        Friend Function Alignment(vertical As VertAlignment) As ContentAlignment
-            Dim h As HorzAlignment = If(Options.UseTextOptions, TextOptions.HAlignment, HorzAlignment.Default)
+        Friend Function Alignment(horizontal As HorzAlignment, vertical As VertAlignment) As ContentAlignment
+            Dim h As HorzAlignment = If(Options.UseTextOptions AndAlso TextOptions.HAlignment <> HorzAlignment.Default, TextOptions.HAlignment, horizontal)
             Dim v As VertAlignment = If(Options.UseTextOptions AndAlso TextOptions.VAlignment <> VertAlignment.Default, TextOptions.VAlignment, vertical)
             Dim col As Integer = If(h = HorzAlignment.Center, 1, If(h = HorzAlignment.Far, 2, 0))
             Dim row As Integer = If(v = VertAlignment.Top, 0, If(v = VertAlignment.Bottom, 2, 1))

@@ -1,7 +1,8 @@
 ' Stand-in for the EnterpriseDT.Net.Ftp FTP client library, which cannot be had here.
-' It offers only the members the program calls (DataModule1's sync and ayarform's connection
-' test) and hands the real work to the FluentFTP package: connect, exists, size, delete,
-' download and upload, with progress reported through BytesTransferred.
+' It offers only the members the program calls (DataModule1's sync, ayarform's connection
+' test and settings backups) and hands the real work to the FluentFTP package: connect, exists,
+' size, delete, download and upload, folders and their file lists, with progress reported
+' through BytesTransferred.
 ' Remote paths arrive as the program writes them ("\Flag\007.gnc") and go to the server with
 ' "/" instead of "\". Local paths with "\" are turned to the system's separator off Windows.
 ' A failed connect or transfer throws, as the callers expect.
@@ -103,6 +104,23 @@ Namespace EnterpriseDT.Net.Ftp
         Public Sub DeleteFile(remoteFile As String)
             Baglanti().DeleteFile(UzakYol(remoteFile))
         End Sub
+
+        Public Function DirectoryExists(remoteDirectory As String) As Boolean
+            Return Baglanti().DirectoryExists(UzakYol(remoteDirectory))
+        End Function
+
+        Public Sub CreateDirectory(remoteDirectory As String)
+            Baglanti().CreateDirectory(UzakYol(remoteDirectory))
+        End Sub
+
+        ''' <summary>The names (without their folder) of the files in a folder on the server.</summary>
+        Public Function GetFiles(remoteDirectory As String) As String()
+            Dim adlar As New List(Of String)
+            For Each oge As FtpListItem In Baglanti().GetListing(UzakYol(remoteDirectory))
+                If oge.Type = FtpObjectType.File Then adlar.Add(oge.Name)
+            Next
+            Return adlar.ToArray()
+        End Function
 
         Public Sub DownloadFile(localPath As String, remoteFile As String)
             Dim c As FtpClient = Baglanti()

@@ -27,12 +27,14 @@ Module Program
             Dim p As String = Ayarlar.Deger("Cihaz", "Port")
             If p <> "" Then port = CInt(p)
             Dim sunucu As New WebSocketServer(System.Net.IPAddress.Loopback, port)
+            ' A program that ends without closing its link is reported by the library as Fatal.
             sunucu.Log.Level = LogLevel.Fatal
+            sunucu.Log.Output = Sub(d, f) Logla("iccontrol: " & Split(d.Message, vbLf)(0).Trim)
             sunucu.AddWebSocketService(Of Baglanti)("/")
             sunucu.Start()
-            Console.WriteLine("iccontrol: ws://127.0.0.1:" & port & "/")
+            Logla("iccontrol: ws://127.0.0.1:" & port & "/")
         Catch ex As Exception
-            Console.WriteLine("iccontrol: " & ex.Message)
+            Logla("iccontrol: " & ex.Message)
             Environment.Exit(1)
         End Try
         If args.Length > 0 AndAlso IsNumeric(args(0)) Then
@@ -41,6 +43,14 @@ Module Program
             izle.Start(CInt(args(0)))
         End If
         Threading.Thread.Sleep(Threading.Timeout.Infinite)
+    End Sub
+
+    ''' <summary>Writes to the console; a closed console must not stop the register.</summary>
+    Public Sub Logla(ByVal metin As String)
+        Try
+            Console.WriteLine(metin)
+        Catch
+        End Try
     End Sub
 
     ''' <summary>Ends this process once the program that started it is gone.</summary>
@@ -63,9 +73,9 @@ Public Class Baglanti
 
     Protected Overrides Sub OnMessage(ByVal e As MessageEventArgs)
         If Not e.IsText Then Exit Sub
-        Console.WriteLine("> " & e.Data)
+        Logla("> " & e.Data)
         For Each satir As String In Yazarkasa.Isle(e.Data)
-            Console.WriteLine("< " & satir)
+            Logla("< " & satir)
             Send(satir)
         Next
     End Sub
@@ -81,9 +91,9 @@ Module Ayarlar
     Public Sub Oku(ByVal yol As String)
         dosya = yol
         If Not File.Exists(dosya) Then
-            File.WriteAllText(dosya, Varsayilan(), Text.Encoding.UTF8)
+            File.WriteAllText(dosya, Varsayilan(), New Text.UTF8Encoding(False))
         End If
-        satirlar = New List(Of String)(File.ReadAllLines(dosya, Text.Encoding.UTF8))
+        satirlar = New List(Of String)(File.ReadAllLines(dosya, New Text.UTF8Encoding(False)))
     End Sub
 
     Function Varsayilan() As String
@@ -177,9 +187,9 @@ Module Ayarlar
 
     Sub Kaydet()
         Try
-            File.WriteAllLines(dosya, satirlar.ToArray, Text.Encoding.UTF8)
+            File.WriteAllLines(dosya, satirlar.ToArray, New Text.UTF8Encoding(False))
         Catch ex As Exception
-            Console.WriteLine("iccontrol.ini: " & ex.Message)
+            Logla("iccontrol.ini: " & ex.Message)
         End Try
     End Sub
 End Module

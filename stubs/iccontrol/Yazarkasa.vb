@@ -383,9 +383,9 @@ Module Yazarkasa
                 sb.AppendLine(m.Value)
             Next
             If not1 <> "" Then sb.AppendLine(not1)
-            File.AppendAllText(Path.Combine(Program.klasor, "iccontrol_EJ.txt"), sb.ToString, Text.Encoding.UTF8)
+            File.AppendAllText(Path.Combine(Program.klasor, "iccontrol_EJ.txt"), sb.ToString, New Text.UTF8Encoding(False))
         Catch ex As Exception
-            Console.WriteLine("EJ: " & ex.Message)
+            Logla("EJ: " & ex.Message)
         End Try
     End Sub
 End Module

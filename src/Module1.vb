@@ -1131,7 +1131,7 @@ Module Module1
     ''' <summary>
     ''' The day's receipt file of this till, Haraket\<year>\FIS_dd.MM.yyyy_kkk (the name the sync
     ''' uploads). It holds a DataSet written as XML with its schema: table FIS, a row a receipt, and
-    ''' table FISDETAY, its lines, joined by REF.
+    ''' table FISDETAY, its lines, joined by REF; table KASA, the till's cash movements (satisform.kasahareketi).
     ''' </summary>
     Public Function fisdosyasi(tarih As Date) As String
         Return Application.StartupPath & "\Haraket\" & CStr(tarih.Year) & "\FIS_" & Format(tarih, "dd.MM.yyyy") & "_" & Format(CInt(kasa), "000")
@@ -1152,6 +1152,13 @@ Module Module1
             Dim detay As DataTable = ds.Tables.Add("FISDETAY")
             For Each c In {"REF", "stokkod", "stokack", "barkod", "birim", "kdv", "fiyat", "miktar", "ind", "nettutar"}
                 detay.Columns.Add(c)
+            Next
+        End If
+        ' Table KASA: the till's cash movements of the day (tur "acilis" the opening cash, "gider" money paid out).
+        If Not ds.Tables.Contains("KASA") Then
+            Dim kasatablo As DataTable = ds.Tables.Add("KASA")
+            For Each c In {"tur", "tarih", "tutar", "aciklama", "kul"}
+                kasatablo.Columns.Add(c)
             Next
         End If
     End Sub

@@ -7,7 +7,7 @@ Partial Public Class fislerform
         Me.Close()
     End Sub
 
-    Private Sub fislerform_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub fislerform_Closed(sender As Object, e As EventArgs) Handles Me.Closed
         ' Saves the column layout on every close, whether from the toolbar button or Escape.
         gridayar(2)
     End Sub
@@ -95,7 +95,7 @@ Partial Public Class fislerform
     Sub listfontyukle()
         Try
             GridView1.Appearance.Row.Font = DirectCast(New FontConverter().ConvertFromString(ReadINI("FISLISTFONT", "Value", Application.StartupPath & "\Setting.ini")), Font)
-            GridView1.Appearance.Row.ForeColor = Color.FromName(ReadINI("FISLISTFONT", "Color", Application.StartupPath & "\Setting.ini"))
+            GridView1.Appearance.Row.ForeColor = ColorTranslator.FromHtml(ReadINI("FISLISTFONT", "Color", Application.StartupPath & "\Setting.ini"))
             GridView1.Appearance.EvenRow.ForeColor = GridView1.Appearance.Row.ForeColor
         Catch
         End Try
@@ -114,6 +114,88 @@ Partial Public Class fislerform
             If secim = "Kredi Kartı Satış" And row("ths") <> "kredi" Then Continue For
             data1.Rows.Add(row("tur"), row("fisno"), row("tarih"), row("crkod"), row("unvan"), row("efat"), row("tutar"), row("ind"), row("ths"), row("kul"), row("REF"))
         Next
+    End Sub
+
+    Private Sub RepositoryItemComboBox2_Closed(sender As Object, e As DevExpress.XtraEditors.Controls.ClosedEventArgs) Handles RepositoryItemComboBox2.Closed
+        yukle()
+    End Sub
+
+    ''' <summary>
+    ''' Chooses the list's font and colour and keeps them in Setting.ini's [FISLISTFONT] (the colour as
+    ''' a name or #rrggbb).
+    ''' </summary>
+    Private Sub SimpleButton23_Click(sender As Object, e As EventArgs) Handles SimpleButton23.Click
+        FontDialog1.ShowColor = True
+        FontDialog1.Font = GridView1.Appearance.Row.Font
+        FontDialog1.Color = GridView1.Appearance.Row.ForeColor
+        If FontDialog1.ShowDialog() <> DialogResult.OK Then Return
+        WriteINI("FISLISTFONT", "Value", New FontConverter().ConvertToString(FontDialog1.Font), Application.StartupPath & "\Setting.ini")
+        WriteINI("FISLISTFONT", "Color", ColorTranslator.ToHtml(FontDialog1.Color), Application.StartupPath & "\Setting.ini")
+        listfontyukle()
+    End Sub
+
+    Private Sub BarLargeButtonItem32_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarLargeButtonItem32.ItemClick
+        fisyazdir("2")
+    End Sub
+
+    Private Sub BarLargeButtonItem33_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarLargeButtonItem33.ItemClick
+        fisyazdir("1")
+    End Sub
+
+    ''' <summary>
+    ''' Puts out the chosen receipt with a layout of kind tip ("1" invoice, Rap1; "2" information slip,
+    ''' Rap2) picked in raporformlari, on the screen or the printer as chosen there. An invoice takes
+    ''' paramfatsatiradet lines a page (all on one when not set) and prints paramfatnusha copies.
+    ''' </summary>
+    Sub fisyazdir(tip As String)
+        Dim ref As String = CStr(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "ref"))
+        If ref = "" Then Return
+        Raporacfiletip = tip
+        Dim secim As New raporformlari
+        secim.ShowDialog()
+        secim.Dispose()
+        If rapordosyaadi = "" Then Return
+        Dim satir As Integer = If(tip = "1", CInt(Val(paramfatsatiradet)), 0)
+        Dim ilk As Integer = 0, adet As Integer = 0
+        Do
+            Dim report As New RstRapor()
+            report.LoadLayout(RstRapor.rapordosyasi(tip, rapordosyaadi))
+            adet = report.fisyukle(dataset1, ref, ilk, satir)
+            report.cikti(yazdirmasecimi, If(tip = "1", CInt(Val(paramfatnusha)), 1))
+            ilk += satir
+        Loop While satir > 0 AndAlso ilk < adet
+    End Sub
+
+    ''' <summary>
+    ''' Shows the chosen receipt on the customer screen: writes it to Clidata.rst as the sales screen
+    ''' writes the current sale (satisform.hesapla: tables 0 and 1 the sale slots, 2 the totals).
+    ''' </summary>
+    Private Sub BarLargeButtonItem39_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarLargeButtonItem39.ItemClick
+        Dim ref As String = CStr(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "ref"))
+        If ref = "" Then Return
+        Dim report As New RstRapor()
+        report.fisyukle(dataset1, ref)
+        Dim cli As New DataSet
+        Dim satis As DataTable = cli.Tables.Add("SATIS0")
+        For Each c In {"MACK", "MIKTAR", "BIRIM", "BRFIYAT", "NETTUTAR"}
+            satis.Columns.Add(c)
+        Next
+        For Each r As DataRow In report.Rapordata1.FISDETAY.Rows
+            satis.Rows.Add(r("MACK"), r("MIKTAR"), r("BIRIM"), r("BRFIYAT"), r("NETTUTAR"))
+        Next
+        Dim bos As DataTable = satis.Clone()
+        bos.TableName = "SATIS1"
+        cli.Tables.Add(bos)
+        Dim durum As DataTable = cli.Tables.Add("DURUM")
+        For Each c In {"KONTROL", "KASA", "satvalue", "TOP", "IND", "KDV", "NET"}
+            durum.Columns.Add(c)
+        Next
+        Dim f As DataRow = report.Rapordata1.FIS.Rows(0)
+        durum.Rows.Add("Satista", "Fiş No: " & f("FISNO"), "0", f("TOPLAM"), f("INDTOPLAMI"), f("KDVTOPLAM"), f("NETTOPLAM"))
+        Try
+            cli.WriteXml(Application.StartupPath & "\Clidata.rst", XmlWriteMode.WriteSchema)
+        Catch
+        End Try
     End Sub
 
 End Class

@@ -90,6 +90,13 @@ Public Class raporformlari
             CheckButton1.Tag = "1"
         End If
         dosyayukle()
+        ' Each list starts on the layout that the settings name (the invoice's and the information
+        ' slip's), else on its folder's first by name (RstRapor.rapordosyasi).
+        Dim ayarlar As String() = {"", paramfaturafisi, parambilgifisi, "", ""}
+        Dim listeler As DevExpress.XtraEditors.ListBoxControl() = {l1, l2, l3, l4, l5}
+        For i = 0 To 4
+            listeler(i).SelectedIndex = listeler(i).Items.IndexOf(Path.GetFileNameWithoutExtension(RstRapor.rapordosyasi(CStr(i), ayarlar(i))))
+        Next
     End Sub
     ''' <summary>
     ''' Fills all five lists, even the hidden ones, with file names without extension. A missing or
@@ -153,6 +160,8 @@ Public Class raporformlari
     ''' index is compared with String literals through VB conversion.
     ''' </summary>
     Sub dosyasec()
+        ' With no layout chosen on the shown tab, nothing is done and the form stays open.
+        If XtraTabControl1.SelectedTabPageIndex < 0 OrElse {l1, l2, l3, l4, l5}(XtraTabControl1.SelectedTabPageIndex).SelectedItem Is Nothing Then Return
         If XtraTabControl1.SelectedTabPageIndex = "0" Then
             rapordosyaadi = l1.SelectedItem.ToString
             Raporfiletip = "0"

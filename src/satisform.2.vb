@@ -45,7 +45,7 @@ Partial Public Class satisform
     Dim kdvdata As New DataTable
     Dim HmLastValue As Double = 0
     Private faturakaydettipi As String = "0"
-    Private kasaacilis As Integer = 0
+    Private kasaacilis As Double = 0
     Private sonfistutari As String = ""
     Private hediyecek As String = ""
     Private hediyecekozkod As String = ""

@@ -274,6 +274,8 @@ Partial Public Class satisform
     ''' with the payments of the payment dialog, then starts a new sale.
     ''' </summary>
     Public Sub kaydet()
+        ' An empty sale (an empty return) is not a receipt.
+        If satdataset1.Tables(satvalue).Rows.Count = 0 Then Return
         Dim iade As Boolean = iadecek.CheckState = CheckState.Checked
         Dim ref As String = Guid.NewGuid.ToString
         fislerioku(dataset1, Now)
@@ -302,6 +304,7 @@ Partial Public Class satisform
         Next
         IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(fisdosyasi(Now)))
         dataset1.WriteXml(fisdosyasi(Now), XmlWriteMode.WriteSchema)
+        bilgifisiotoyazdir(ref)
 
         sonfistutari = netlabel2.Text
         sonfistutartex.Text = sonfistutari

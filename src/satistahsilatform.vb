@@ -158,11 +158,14 @@ Public Class satistahsilatform
             kkkalantutar.SelectAll()
             Return
         End If
+        ' Cash above the balance is change: only the balance is booked, the rest is handed back.
+        tahsilatgirilenNakit = CDbl(kkkalantutar.Text)
+        tahsilatparaustu = Math.Max(0, Math.Round(tahsilatgirilenNakit - CDbl(kalantutar.Text), 2))
         ' Each press adds to the running cash total instead of replacing it.
-        tahsilatnakit = tahsilatnakit + CDbl(kkkalantutar.Text)
+        tahsilatnakit = Math.Round(tahsilatnakit + tahsilatgirilenNakit - tahsilatparaustu, 2)
         SimpleButton2.Text = "Nakit (F2)" & vbCrLf & Format(tahsilatnakit, "n2")
 
-        odenentutar.Text = tahsilatnakit + tahsilatbanka + tahsilatveresiye
+        odenentutar.Text = Math.Round(tahsilatnakit + tahsilatbanka + tahsilatveresiye, 2)
 
         ' The field is refilled with the remaining balance, so the next press books the rest. For
         ' example, a total of 100 with 40 paid in cash leaves 60.
@@ -198,7 +201,7 @@ Public Class satistahsilatform
         tahsilatbanka = tahsilatbanka + CDbl(kkkalantutar.Text)
         SimpleButton6.Text = "Kredi Kartı (F4)" & vbCrLf & Format(tahsilatbanka, "n2")
 
-        odenentutar.Text = tahsilatnakit + tahsilatbanka + tahsilatveresiye
+        odenentutar.Text = Math.Round(tahsilatnakit + tahsilatbanka + tahsilatveresiye, 2)
 
         kkkalantutar.Text = fistutar - (tahsilatnakit + tahsilatbanka + tahsilatveresiye)
 
@@ -233,7 +236,7 @@ Public Class satistahsilatform
         tahsilatveresiye = tahsilatveresiye + CDbl(kkkalantutar.Text)
         SimpleButton1.Text = "Veresiye (F4)" & vbCrLf & Format(tahsilatveresiye, "n2")
 
-        odenentutar.Text = tahsilatnakit + tahsilatbanka + tahsilatveresiye
+        odenentutar.Text = Math.Round(tahsilatnakit + tahsilatbanka + tahsilatveresiye, 2)
 
         kkkalantutar.Text = fistutar - (tahsilatnakit + tahsilatbanka + tahsilatveresiye)
 
@@ -248,8 +251,9 @@ Public Class satistahsilatform
         kkkalantutar.SelectAll()
     End Sub
 
-    Private Sub kkkalantutar_TextChanged(sender As Object, e As EventArgs)
-        paraustuhesaplama()
+    Private Sub kkkalantutar_TextChanged(sender As Object, e As EventArgs) Handles kkkalantutar.TextChanged
+        ' While the amount is being typed it may not be a number yet ("", "-").
+        If IsNumeric(kkkalantutar.Text) Then paraustuhesaplama()
     End Sub
 
     ''' <summary>

@@ -449,7 +449,7 @@ Public Class satistahsilatform2
             paraustulabel.Text = "0,00"
         End If
     End Sub
-    Private Sub kkkalantutar_TextChanged(sender As Object, e As EventArgs)
+    Private Sub kkkalantutar_TextChanged(sender As Object, e As EventArgs) Handles kkkalantutar.TextChanged
         paraustuhesaplama()
     End Sub
     Private Sub SimpleButton6_Click(sender As Object, e As EventArgs) Handles SimpleButton6.Click

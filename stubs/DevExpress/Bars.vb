@@ -74,7 +74,6 @@ Namespace DevExpress.XtraBars
         Public Property AllowRightClickInMenu As Boolean = True
         Public Property Border As DevExpress.XtraEditors.Controls.BorderStyles
         Public Property Description As String = ""
-        Public Property Tag As Object
         Public ReadOnly Property ImageOptions As New BarItemImageOptions
         Public ReadOnly Property Appearance As New DevExpress.Utils.AppearanceObject
 
@@ -119,10 +118,6 @@ Namespace DevExpress.XtraBars
                 UpdateViews()
             End Set
         End Property
-
-        Public Sub PerformClick()
-            OnClick(Nothing)
-        End Sub
 
         Protected Friend Overridable Sub OnClick(link As BarItemLink)
             RaiseEvent ItemClick(Me, New ItemClickEventArgs(Me, link))
@@ -226,7 +221,6 @@ Namespace DevExpress.XtraBars
     Public Partial Class BarCheckItem
         Inherits BarItem
         Private _checked As Boolean
-        Public Event CheckedChanged As ItemClickEventHandler
 
         Public Property Checked As Boolean
             Get
@@ -236,7 +230,6 @@ Namespace DevExpress.XtraBars
                 If _checked = value Then Return
                 _checked = value
                 UpdateViews()
-                RaiseEvent CheckedChanged(Me, New ItemClickEventArgs(Me, Nothing))
             End Set
         End Property
 
@@ -306,19 +299,9 @@ Namespace DevExpress.XtraBars
     Public Partial Class BarEditItem
         Inherits BarItem
         Private _value As Object
-        Private _edit As RepositoryItem
         Public Property EditWidth As Integer
         Public Property Size As Size
-        Public Event EditValueChanged As EventHandler
-
         Public Property Edit As RepositoryItem
-            Get
-                Return _edit
-            End Get
-            Set(value As RepositoryItem)
-                _edit = value
-            End Set
-        End Property
 
         Public Property EditValue As Object
             Get
@@ -328,7 +311,6 @@ Namespace DevExpress.XtraBars
                 If Object.Equals(_value, value) Then Return
                 _value = value
                 UpdateViews()
-                RaiseEvent EditValueChanged(Me, EventArgs.Empty)
             End Set
         End Property
 
@@ -372,10 +354,12 @@ Namespace DevExpress.XtraBars
         End Sub
 
         ' Called by the editor control when the user changes it.
+        Friend Showing As Boolean
+
         Friend Sub SetValueFromEditor(sender As Object, value As Object)
-            If Object.Equals(_value, value) Then Return
+            If Showing OrElse Object.Equals(_value, value) Then Return
             EditValue = value
-            If _edit IsNot Nothing Then _edit.RaiseEditValueChanged(sender, EventArgs.Empty)
+            If Edit IsNot Nothing Then Edit.RaiseEditValueChanged(sender, EventArgs.Empty)
         End Sub
     End Class
 
@@ -386,11 +370,6 @@ Namespace DevExpress.XtraBars
         End Sub
         Public ReadOnly Property Item As BarItem
         Public Property BeginGroup As Boolean
-        Public ReadOnly Property Caption As String
-            Get
-                Return Item.Caption
-            End Get
-        End Property
     End Class
 
     Public Partial Class BarItemLinkCollection
@@ -471,7 +450,6 @@ Namespace DevExpress.XtraBars
     ' A toolbar: its links become one ToolStrip, placed by its manager in the dock control of its DockStyle.
     Public Partial Class Bar
         Inherits Component
-        Private _visible As Boolean = True
         Friend Strip As ToolStrip
         Public Property BarName As String = ""
         Public Property Text As String = ""
@@ -488,21 +466,10 @@ Namespace DevExpress.XtraBars
             AddHandler ItemLinks.Changed, Sub() If Strip IsNot Nothing Then BarStrips.Refill(Strip, ItemLinks)
         End Sub
 
-        Public Property Visible As Boolean
-            Get
-                Return _visible
-            End Get
-            Set(value As Boolean)
-                _visible = value
-                If Strip IsNot Nothing Then Strip.Visible = value
-            End Set
-        End Property
-
         Friend Function BuildStrip() As ToolStrip
             If Strip Is Nothing Then
                 Strip = BarStrips.NewStrip()
                 Strip.Dock = System.Windows.Forms.DockStyle.Top
-                Strip.Visible = _visible
             End If
             BarStrips.Refill(Strip, ItemLinks)
             Return Strip
@@ -518,10 +485,27 @@ Namespace DevExpress.XtraBars
         End Sub
     End Class
 
-    ' The control at a form's edge that holds the docked bars' strips.
+    ' The control at a form's edge that holds the docked bars' strips; a top or bottom one is as high as its strips, a side one without strips takes no room.
     Public Partial Class BarDockControl
         Inherits Panel
         Public Property Manager As BarManager
+
+        Friend Sub Fit()
+            Dim h = 0
+            For Each c As Control In Controls
+                If TypeOf c Is ToolStrip Then h += Math.Max(c.Height, c.PreferredSize.Height)
+            Next
+            If Dock = DockStyle.Top OrElse Dock = DockStyle.Bottom Then
+                If Height <> h Then Height = h
+            ElseIf h = 0 AndAlso Width <> 0 Then
+                Width = 0
+            End If
+        End Sub
+
+        Protected Overrides Sub OnSizeChanged(e As EventArgs)
+            MyBase.OnSizeChanged(e)
+            If Manager IsNot Nothing AndAlso Manager.Built Then Fit()
+        End Sub
     End Class
 
     Public Partial Class BarDockControls
@@ -533,8 +517,8 @@ Namespace DevExpress.XtraBars
         Inherits Component
         Implements ISupportInitialize
         Private _initializing As Boolean
-        Private _built As Boolean
         Private _form As Control
+        Friend Built As Boolean
 
         Public Sub New()
         End Sub
@@ -594,8 +578,8 @@ Namespace DevExpress.XtraBars
         End Function
 
         Private Sub Build()
-            If _form Is Nothing OrElse _built OrElse Bars.Count = 0 Then Return
-            _built = True
+            If _form Is Nothing OrElse Built OrElse Bars.Count = 0 Then Return
+            Built = True
             Dim ordered = Bars.OrderBy(Function(b) b.DockRow).ThenBy(Function(b) b.DockCol).ToList()
             For Each b In ordered
                 b.Manager = Me
@@ -603,24 +587,12 @@ Namespace DevExpress.XtraBars
                 Dim strip = b.BuildStrip()
                 dc.Controls.Add(strip)
                 strip.BringToFront()
-                AddHandler strip.SizeChanged, Sub() FitDock(dc)
+                AddHandler strip.SizeChanged, Sub() dc.Fit()
             Next
             For Each dc In DockControls
-                FitDock(dc)
+                If dc.Manager Is Nothing Then dc.Manager = Me
+                dc.Fit()
             Next
-        End Sub
-
-        ' A top or bottom dock control is as high as its strips; a side one without strips takes no room.
-        Private Sub FitDock(dc As BarDockControl)
-            Dim h = 0
-            For Each c As Control In dc.Controls
-                If TypeOf c Is ToolStrip Then h += Math.Max(c.Height, c.PreferredSize.Height)
-            Next
-            If dc.Dock = DockStyle.Top OrElse dc.Dock = DockStyle.Bottom Then
-                dc.Height = h
-            ElseIf h = 0 Then
-                dc.Width = 0
-            End If
         End Sub
     End Class
 
@@ -651,7 +623,7 @@ Namespace DevExpress.XtraBars
         End Function
 
         Friend Function NewStrip() As ToolStrip
-            Return New ToolStrip With {.GripStyle = ToolStripGripStyle.Hidden, .AutoSize = True, .CanOverflow = True, .ShowItemToolTips = True, .RenderMode = ToolStripRenderMode.System}
+            Return New BarStrip With {.GripStyle = ToolStripGripStyle.Hidden, .AutoSize = True, .CanOverflow = True, .ShowItemToolTips = True, .RenderMode = ToolStripRenderMode.System}
         End Function
 
         Friend Sub Refill(strip As ToolStrip, links As IEnumerable(Of BarItemLink))
@@ -698,16 +670,13 @@ Namespace DevExpress.XtraBars
             If TypeOf edit Is RepositoryItemProgressBar Then
                 Return New BarProgressView With {.Height = 18}
             ElseIf TypeOf edit Is RepositoryItemComboBox Then
-                Dim cb As New ComboBox With {.DropDownStyle = ComboBoxStyle.DropDown}
-                For Each o In DirectCast(edit, RepositoryItemComboBox).Items
-                    cb.Items.Add(o)
-                Next
-                AddHandler cb.SelectionChangeCommitted, Sub() item.SetValueFromEditor(cb, cb.SelectedItem)
-                AddHandler cb.Leave, Sub() If cb.SelectedIndex < 0 Then item.SetValueFromEditor(cb, cb.Text)
-                AddHandler cb.DropDownClosed, Sub()
-                                                  If cb.SelectedItem IsNot Nothing Then item.SetValueFromEditor(cb, cb.SelectedItem)
-                                                  DirectCast(edit, RepositoryItemComboBox).RaiseClosed(cb, New DevExpress.XtraEditors.Controls.ClosedEventArgs(DevExpress.XtraEditors.Controls.PopupCloseMode.Normal))
-                                              End Sub
+                ' The in-place editor is a ComboBoxEdit, the sender of the repository item's Closed event.
+                Dim rc = DirectCast(edit, RepositoryItemComboBox)
+                Dim cb As New DevExpress.XtraEditors.ComboBoxEdit()
+                cb.Properties.TextEditStyle = rc.TextEditStyle
+                cb.Properties.Items.AddRange(rc.Items.ToArray())
+                AddHandler cb.EditValueChanged, Sub() item.SetValueFromEditor(cb, If(cb.SelectedItem, cb.EditValue))
+                AddHandler cb.Closed, Sub(s, e) rc.RaiseClosed(cb, e)
                 Return cb
             ElseIf TypeOf edit Is RepositoryItemCheckEdit Then
                 Dim ch As New CheckBox With {.Text = DirectCast(edit, RepositoryItemCheckEdit).Caption, .Height = 20}
@@ -721,6 +690,15 @@ Namespace DevExpress.XtraBars
         End Function
 
         Friend Sub Show(item As BarEditItem, editor As Control, value As Object)
+            item.Showing = True
+            Try
+                ShowValue(item, editor, value)
+            Finally
+                item.Showing = False
+            End Try
+        End Sub
+
+        Private Sub ShowValue(item As BarEditItem, editor As Control, value As Object)
             If TypeOf editor Is BarProgressView Then
                 Dim pb = DirectCast(item.Edit, RepositoryItemProgressBar)
                 DirectCast(editor, BarProgressView).SetValue(value, pb.Minimum, pb.Maximum, pb.ShowTitle)
@@ -747,12 +725,26 @@ Namespace DevExpress.XtraBars
         End Sub
     End Module
 
+    ' The strip of a bar, ribbon or status bar; a form's scaling leaves its height to its items.
+    Friend Class BarStrip
+        Inherits ToolStrip
+        Public Sub New()
+            MyBase.New()
+        End Sub
+        Protected Overrides Sub ScaleControl(factor As SizeF, specified As BoundsSpecified)
+            MyBase.ScaleControl(New SizeF(factor.Width, 1.0F), specified)
+        End Sub
+    End Class
+
     ' The panel that holds a bar editor and its caption; it asks for the size it was given.
     Friend Class BarEditBox
         Inherits Panel
         Public Overrides Function GetPreferredSize(proposedSize As Size) As Size
             Return Size
         End Function
+        Protected Overrides Sub ScaleControl(factor As SizeF, specified As BoundsSpecified)
+            MyBase.ScaleControl(New SizeF(1.0F, 1.0F), specified)
+        End Sub
     End Class
 
     ' A plain progress bar that can show its percentage as a title.

@@ -16,8 +16,6 @@ Namespace DevExpress.XtraEditors
     Public Enum LabelAutoSizeMode
         [Default]
         None
-        Horizontal
-        Vertical
     End Enum
 
     Public Enum SplitFixedPanel
@@ -181,7 +179,7 @@ Namespace DevExpress.XtraEditors
             End Get
             Set(value As LabelAutoSizeMode)
                 _autoSizeMode = value
-                AutoSize = (value = LabelAutoSizeMode.Default OrElse value = LabelAutoSizeMode.Horizontal)
+                AutoSize = (value = LabelAutoSizeMode.Default)
             End Set
         End Property
         Public Shadows Property BorderStyle As DevExpress.XtraEditors.Controls.BorderStyles

@@ -11,18 +11,13 @@ Namespace DevExpress.XtraEditors.Controls
     Public Enum BorderStyles
         [Default]
         NoBorder
-        Simple
-        Flat
-        HotFlat
         UltraFlat
-        Style3D
         Office2003
     End Enum
 
     Public Enum TextEditStyles
         Standard
         DisableTextEditor
-        HideTextEditor
     End Enum
 
     Public Enum CheckStyles
@@ -31,9 +26,7 @@ Namespace DevExpress.XtraEditors.Controls
     End Enum
 
     Public Enum StyleIndeterminate
-        Inactive
         Grayed
-        Checked
         Unchecked
     End Enum
 
@@ -42,24 +35,11 @@ Namespace DevExpress.XtraEditors.Controls
         Broken
     End Enum
 
-    Public Enum PopupCloseMode
-        Normal
-        Cancel
-        Immediate
-        CloseUpKey
-        ButtonClick
-    End Enum
-
     Public Partial Class EditorButton
-        Public Sub New()
-        End Sub
         Public Sub New(kind As ButtonPredefines)
             Me.Kind = kind
         End Sub
-        Public Property Kind As ButtonPredefines = ButtonPredefines.Ellipsis
-        Public Property Caption As String = ""
-        Public Property Visible As Boolean = True
-        Public Property Enabled As Boolean = True
+        Public Property Kind As ButtonPredefines
     End Class
 
     Public Partial Class EditorButtonCollection
@@ -73,8 +53,6 @@ Namespace DevExpress.XtraEditors.Controls
 
     ' An item of an image combo box: its Description is shown, its Value is the editor's value.
     Public Partial Class ImageComboBoxItem
-        Public Sub New()
-        End Sub
         Public Sub New(description As String, value As Object, imageIndex As Integer)
             Me.Description = description
             Me.Value = value
@@ -89,15 +67,12 @@ Namespace DevExpress.XtraEditors.Controls
     End Class
 
     Public Partial Class RadioGroupItem
-        Public Sub New()
-        End Sub
         Public Sub New(value As Object, description As String)
             Me.Value = value
             Me.Description = description
         End Sub
         Public Property Value As Object
         Public Property Description As String = ""
-        Public Property Enabled As Boolean = True
         Public Overrides Function ToString() As String
             Return Description
         End Function
@@ -105,8 +80,6 @@ Namespace DevExpress.XtraEditors.Controls
 
     ' An item of an image list box: shown by its Description, its Value is the list's SelectedValue.
     Public Partial Class ImageListBoxItem
-        Public Sub New()
-        End Sub
         Public Sub New(value As Object, description As String, imageIndex As Integer)
             Me.Value = value
             Me.Description = description
@@ -123,10 +96,6 @@ Namespace DevExpress.XtraEditors.Controls
 
     Public Partial Class ClosedEventArgs
         Inherits EventArgs
-        Public Sub New(closeMode As PopupCloseMode)
-            Me.CloseMode = closeMode
-        End Sub
-        Public ReadOnly Property CloseMode As PopupCloseMode
     End Class
 
     Public Delegate Sub ClosedEventHandler(sender As Object, e As ClosedEventArgs)

@@ -21,7 +21,6 @@ Namespace DevExpress.XtraEditors
                 Return _properties
             End Get
         End Property
-        Public Property BorderStyle As BorderStyles = BorderStyles.Default
         Public Property EditValue As Object
             Get
                 Return Text
@@ -152,7 +151,7 @@ Namespace DevExpress.XtraEditors
             If _drop IsNot Nothing AndAlso _drop.Visible Then ClosePopup() Else ShowPopup()
         End Sub
         Private Sub OnDropClosed(sender As Object, e As ToolStripDropDownClosedEventArgs) Handles _drop.Closed
-            Dim args As New ClosedEventArgs(PopupCloseMode.Normal)
+            Dim args As New ClosedEventArgs()
             RaiseEvent Closed(Me, args)
             Properties.RaiseClosed(Me, args)
         End Sub
@@ -168,7 +167,6 @@ Namespace DevExpress.XtraEditors
     ' A check box whose Properties.Caption is its text.
     Public Partial Class CheckEdit
         Inherits CheckBox
-        Public Event EditValueChanged As EventHandler
         Public Sub New()
             AddHandler Properties.Changed, Sub(s, e) ApplyProperties()
             AddHandler Properties.Appearance.Changed, Sub(s, e) ApplyProperties()
@@ -202,11 +200,6 @@ Namespace DevExpress.XtraEditors
         Protected Overrides Sub OnHandleCreated(e As EventArgs)
             MyBase.OnHandleCreated(e)
             ApplyProperties()
-        End Sub
-        Protected Overrides Sub OnCheckStateChanged(e As EventArgs)
-            MyBase.OnCheckStateChanged(e)
-            RaiseEvent EditValueChanged(Me, EventArgs.Empty)
-            Properties.RaiseEditValueChanged(Me, EventArgs.Empty)
         End Sub
     End Class
 
@@ -274,7 +267,7 @@ Namespace DevExpress.XtraEditors
         End Sub
         Protected Overrides Sub OnDropDownClosed(e As EventArgs)
             MyBase.OnDropDownClosed(e)
-            Dim args As New ClosedEventArgs(PopupCloseMode.Normal)
+            Dim args As New ClosedEventArgs()
             RaiseEvent Closed(Me, args)
             _properties.RaiseClosed(Me, args)
         End Sub
@@ -333,7 +326,6 @@ Namespace DevExpress.XtraEditors
         Private _value As Object
         Private _index As Integer = -1
         Private _building As Boolean
-        Public Event EditValueChanged As EventHandler
         Public Event SelectedIndexChanged As EventHandler
         Public Sub New()
             AddHandler Properties.Changed, Sub(s, e) BuildButtons()
@@ -375,7 +367,6 @@ Namespace DevExpress.XtraEditors
                 DirectCast(Controls(i), RadioButton).Checked = (i = index)
             Next
             _building = False
-            RaiseEvent EditValueChanged(Me, EventArgs.Empty)
             If changed Then RaiseEvent SelectedIndexChanged(Me, EventArgs.Empty)
         End Sub
         ' Lays the items out one under another when they fit, else side by side.
@@ -419,7 +410,6 @@ Namespace DevExpress.XtraEditors
     ' A date field.
     Public Partial Class DateEdit
         Inherits DateTimePicker
-        Public Event EditValueChanged As EventHandler
         Public ReadOnly Property Properties As New RepositoryItemDateEdit
         Public Sub New()
             Format = DateTimePickerFormat.Short
@@ -440,10 +430,6 @@ Namespace DevExpress.XtraEditors
                 If v IsNot Nothing AndAlso Not TypeOf v Is DBNull AndAlso IsDate(v) Then Value = CDate(v)
             End Set
         End Property
-        Protected Overrides Sub OnValueChanged(e As EventArgs)
-            MyBase.OnValueChanged(e)
-            RaiseEvent EditValueChanged(Me, EventArgs.Empty)
-        End Sub
     End Class
 
     Public Partial Class ListBoxControl

@@ -15,10 +15,8 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property AllowFocused As Boolean = True
         Public Property NullText As String = ""
         Public Property AllowNullInput As DevExpress.Utils.DefaultBoolean = DevExpress.Utils.DefaultBoolean.Default
-        Public Property Tag As Object
         Public ReadOnly Property Appearance As New DevExpress.Utils.AppearanceObject
         Public ReadOnly Property AppearanceDisabled As New DevExpress.Utils.AppearanceObject
-        Public ReadOnly Property AppearanceFocused As New DevExpress.Utils.AppearanceObject
         Public ReadOnly Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel
         Public Property BorderStyle As DevExpress.XtraEditors.Controls.BorderStyles = DevExpress.XtraEditors.Controls.BorderStyles.Default
         Public Property [ReadOnly] As Boolean
@@ -59,7 +57,6 @@ Namespace DevExpress.XtraEditors.Repository
         Private _maxLength As Integer
         Private _passwordChar As Char = ChrW(0)
         Public ReadOnly Property Mask As New DevExpress.XtraEditors.Mask.MaskProperties
-        Public ReadOnly Property DisplayFormat As New DevExpress.Utils.FormatInfo
         Public ReadOnly Property EditFormat As New DevExpress.Utils.FormatInfo
         Public Property MaxLength As Integer
             Get
@@ -193,9 +190,6 @@ Namespace DevExpress.XtraEditors.Mask
     Public Enum MaskType
         None
         Numeric
-        DateTime
-        RegEx
-        Simple
     End Enum
 
     Public Partial Class MaskProperties

@@ -20,6 +20,7 @@ Namespace DevExpress.XtraGrid
         Private _init As Integer
         Private _building As Boolean
         Private _rowHeight As Integer = 22
+        Private _focused As Integer
 
         Public ReadOnly Property ViewCollection As New List(Of BaseView)
         Public ReadOnly Property RepositoryItems As New DevExpress.XtraEditors.Repository.RepositoryItemCollection
@@ -46,6 +47,7 @@ Namespace DevExpress.XtraGrid
             _footer.Dock = DockStyle.Bottom
             _footer.TextAlign = ContentAlignment.MiddleRight
             _footer.BorderStyle = BorderStyle.FixedSingle
+            _footer.Padding = New Padding(0, 0, 6, 0)
             _footer.Visible = False
             Controls.Add(_caption)
             Controls.Add(_footer)
@@ -57,6 +59,7 @@ Namespace DevExpress.XtraGrid
             AddHandler _table.RowHeaderMouseDoubleClick, AddressOf Table_RowHeaderMouseDoubleClick
             AddHandler _table.KeyDown, AddressOf Table_KeyDown
             AddHandler _table.RowsAdded, AddressOf Table_RowsAdded
+            AddHandler _table.CurrentCellChanged, Sub(s, e) If _table.CurrentCell IsNot Nothing Then _focused = _table.CurrentCell.RowIndex
             AddHandler _table.ColumnWidthChanged, AddressOf Table_ColumnWidthChanged
             AddHandler _table.ColumnDisplayIndexChanged, AddressOf Table_ColumnDisplayIndexChanged
         End Sub
@@ -100,6 +103,11 @@ Namespace DevExpress.XtraGrid
             If _init > 0 Then _init -= 1
             RefreshView()
         End Sub
+
+        ' Focus goes to the rows, so the view's keys work at once.
+        Public Shadows Function Focus() As Boolean
+            Return _table.Focus()
+        End Function
 
         Friend ReadOnly Property Table As DataGridView
             Get
@@ -160,12 +168,14 @@ Namespace DevExpress.XtraGrid
 
         Friend Property FocusedRow As Integer
             Get
+                If _list Is Nothing OrElse _list.Count = 0 Then Return InvalidRowHandle
                 If _table.CurrentCell IsNot Nothing Then Return _table.CurrentCell.RowIndex
-                If _list IsNot Nothing AndAlso _list.Count > 0 Then Return 0
-                Return InvalidRowHandle
+                Return Math.Min(Math.Max(_focused, 0), _list.Count - 1)
             End Get
             Set(value As Integer)
-                If value < 0 OrElse value >= _table.Rows.Count Then Return
+                If _list Is Nothing OrElse value < 0 OrElse value >= _list.Count Then Return
+                _focused = value
+                If value >= _table.Rows.Count Then Return
                 For Each c As DataGridViewColumn In _table.Columns
                     If c.Visible Then
                         Try

@@ -1,13 +1,5 @@
 ' Stand-in for DevExpress LookAndFeel and skins (not served here): a skin is a name and two colours, shown plainly on the open forms.
 Namespace DevExpress.LookAndFeel
-    Public Enum LookAndFeelStyle
-        Flat
-        UltraFlat
-        Style3D
-        Office2003
-        Skin
-    End Enum
-
     Public Partial Class UserLookAndFeel
         Private Shared ReadOnly _default As New UserLookAndFeel
         Private _skinName As String = ""
@@ -17,9 +9,6 @@ Namespace DevExpress.LookAndFeel
             End Get
         End Property
         Public Property UseDefaultLookAndFeel As Boolean = True
-        Public Property UseWindowsXPTheme As Boolean
-        Public Property Style As LookAndFeelStyle = LookAndFeelStyle.Skin
-        Public Event StyleChanged As EventHandler
         Public Property SkinName As String
             Get
                 If UseDefaultLookAndFeel AndAlso Me IsNot _default Then Return _default.SkinName
@@ -28,7 +17,6 @@ Namespace DevExpress.LookAndFeel
             Set(value As String)
                 _skinName = If(value, "")
                 If Me IsNot _default Then Return
-                RaiseEvent StyleChanged(Me, EventArgs.Empty)
                 ' The default look is the program's look: every open form takes the skin's colours.
                 For Each f As Form In Application.OpenForms
                     Dim xf = TryCast(f, DevExpress.XtraEditors.XtraForm)

@@ -32,7 +32,8 @@ Namespace DevExpress.XtraReports.UI
         Friend ReadOnly Property Title As String
             Get
                 If Layout IsNot Nothing AndAlso Layout.Title <> "" Then Return Layout.Title
-                If LayoutFile <> "" Then Return Path.GetFileNameWithoutExtension(LayoutFile)
+                Dim n As String = LayoutFile.Replace("\"c, "/"c)
+                If n <> "" Then Return Path.GetFileNameWithoutExtension(n.Substring(n.LastIndexOf("/"c) + 1))
                 Return "Rapor"
             End Get
         End Property
@@ -62,7 +63,7 @@ Namespace DevExpress.XtraReports.UI
             Dim folder As String = Path.Combine(Application.StartupPath, "Print")
             Directory.CreateDirectory(folder)
             Dim name As String = Title
-            For Each c As Char In Path.GetInvalidFileNameChars()
+            For Each c As Char In "\/:*?""<>|" & New String(Path.GetInvalidFileNameChars())
                 name = name.Replace(c, "_"c)
             Next
             Dim file As String = Path.Combine(folder, name & "_" & DateTime.Now.ToString("yyyyMMdd_HHmmss_fff") & ".txt")

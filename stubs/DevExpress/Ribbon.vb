@@ -96,6 +96,12 @@ Namespace DevExpress.XtraBars.Ribbon
             BarStrips.Refill(_strip, QuickToolbarItemLinks)
             Height = _strip.Height
         End Sub
+
+        ' Stays as high as its strip (also when the form scales it).
+        Protected Overrides Sub OnSizeChanged(e As EventArgs)
+            MyBase.OnSizeChanged(e)
+            If _strip IsNot Nothing AndAlso Height <> _strip.Height Then Height = _strip.Height
+        End Sub
     End Class
 
     ' The ribbon's status bar: its item links as one ToolStrip docked at the bottom of the form.
@@ -117,6 +123,11 @@ Namespace DevExpress.XtraBars.Ribbon
                                               BarStrips.Refill(_strip, ItemLinks)
                                               Height = _strip.Height
                                           End Sub
+        End Sub
+
+        Protected Overrides Sub OnSizeChanged(e As EventArgs)
+            MyBase.OnSizeChanged(e)
+            If _strip IsNot Nothing AndAlso Height <> _strip.Height Then Height = _strip.Height
         End Sub
     End Class
 End Namespace

@@ -29,11 +29,6 @@ Namespace DevExpress.Utils
     Public Enum Trimming
         [Default]
         None
-        Character
-        Word
-        EllipsisCharacter
-        EllipsisWord
-        EllipsisPath
     End Enum
 
     Public Partial Class TextOptions
@@ -57,14 +52,11 @@ Namespace DevExpress.Utils
         None
         Numeric
         DateTime
-        Custom
     End Enum
 
     Public Enum EditorShowMode
         [Default]
-        MouseDown
         MouseUp
-        Click
     End Enum
 
     Public Partial Class FormatInfo

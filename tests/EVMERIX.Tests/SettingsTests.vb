@@ -26,7 +26,7 @@ Public Class SettingsTests
         Try
             Assert.True(f.Panel1.Visible)
             f.servissifretex.Text = "1453"
-            CallByName(f, "SimpleButton10_Click", CallType.Method, Nothing, EventArgs.Empty)
+            f.SimpleButton10.PerformClick()
             Assert.False(f.Panel1.Visible)
             Assert.Equal("007", f.ayar_kasa.EditValue)
         Finally
@@ -41,7 +41,7 @@ Public Class SettingsTests
         Try
             Ortam.MesajlariKapat(f)
             f.servissifretex.Text = "1234"
-            CallByName(f, "SimpleButton10_Click", CallType.Method, Nothing, EventArgs.Empty)
+            f.SimpleButton10.PerformClick()
             Assert.True(f.Panel1.Visible)
             Assert.Contains(Ortam.Mesajlar, Function(m) m.Contains("Servis Şifresi Hatalı"))
         Finally
@@ -61,7 +61,7 @@ Public Class SettingsTests
         f.musekrancek.CheckState = CheckState.Checked
         f.gnctime.EditValue = "600"
         f.bilgifis.SelectedIndex = f.bilgifis.Properties.Items.IndexOf("Bilgi")
-        CallByName(f, "SimpleButton1_Click", CallType.Method, Nothing, EventArgs.Empty)
+        f.SimpleButton1.PerformClick()
 
         Assert.Equal("003", Module1.kasa)
         Assert.Equal("10.0.0.5", Module1.Data_Serverip)
@@ -87,7 +87,7 @@ Public Class SettingsTests
         Dim once As String = File.ReadAllText(Ini)
         Dim f = Ac()
         f.ayar_kasa.EditValue = "003"
-        CallByName(f, "SimpleButton4_Click", CallType.Method, Nothing, EventArgs.Empty)
+        f.SimpleButton4.PerformClick()
         Assert.Equal(once, File.ReadAllText(Ini))
         Assert.False(File.Exists(Path.Combine(Ortam.Klasor, "PosParametre.ini")))
     End Sub
@@ -109,16 +109,16 @@ Public Class SettingsTests
             f.ServerUser.Text = "kasa"
             f.ServerPassword.Text = "sifre"
 
-            CallByName(f, "SimpleButton3_Click", CallType.Method, Nothing, EventArgs.Empty)
+            f.SimpleButton3.PerformClick()
             Dim kopya As String = Path.GetFileName(Directory.GetFiles(Path.Combine(sunucu, "Yedek")).Single())
             Assert.Matches("^Setting_007_\d\d\.\d\d\.\d{4}_\d\d\.\d\d\.ini$", kopya)
 
             Module1.WriteINI("Setting", "kasa", "009", Ini)
-            CallByName(f, "SimpleButton7_Click", CallType.Method, Nothing, EventArgs.Empty)
+            f.SimpleButton7.PerformClick()
             Assert.True(f.GroupControl3.Visible)
             Assert.Equal(kopya, f.ftpliste.Items(0).ToString())
             f.ftpliste.SelectedIndex = 0
-            CallByName(f, "SimpleButton8_Click", CallType.Method, Nothing, EventArgs.Empty)
+            f.SimpleButton8.PerformClick()
 
             Assert.Equal("007", Module1.ReadINI("Setting", "kasa", Ini))
             Assert.Equal("007", f.ayar_kasa.EditValue)

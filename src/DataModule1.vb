@@ -141,8 +141,8 @@ Module DataModule1
     End Sub
 
     ''' <summary>
-    ''' Every file in Temp is copied into Data with overwrite, including the downloaded archive and
-    ''' the flag file. A file that fails to copy is skipped so the rest still arrive.
+    ''' Every file in Temp but the label files (*.bar) is copied into Data with overwrite, including
+    ''' the downloaded archive and the flag file. A file that fails to copy is skipped so the rest still arrive.
     ''' </summary>
     Sub tumdosyaalrial()
 
@@ -152,6 +152,8 @@ Module DataModule1
             Dim files() As FileInfo
             files = dir.GetFiles("*.*")
             For Each klasor In files
+                ' Label files are left to GncOkForm, which keeps only the new ones and says so.
+                If LCase(klasor.Extension) = ".bar" Then Continue For
                 Try
                     IO.File.Copy(Application.StartupPath & "\Temp\" & klasor.Name, Application.StartupPath & "\Data\" & klasor.Name, True)
                 Catch
@@ -218,6 +220,8 @@ Module DataModule1
                 ' resolves to StartupPath\Data\x and is logged and skipped rather than written
                 ' outside Temp.
                 Dim zip1 As Ionic.Zip.ZipFile = Ionic.Zip.ZipFile.Read(Application.StartupPath & "\Temp\" & "Data.dbsz")
+                AddHandler zip1.ExtractProgress, AddressOf ExtractProgress
+                AddHandler zip1.ZipError, AddressOf ZipError
                 Dim acilisklasor As String = Path.GetFullPath(Application.StartupPath & "\Temp")
                 ' The appended separator turns "...\Temp" into "...\Temp\", so a sibling folder
                 ' such as "...\TempX\a" cannot pass the StartsWith check.
@@ -717,6 +721,10 @@ Module DataModule1
 
         Application.DoEvents()
 
+        ' Entries extracted one at a time report EntriesTotal 0, and an empty entry has no bytes
+        ' to transfer; CInt then throws, and as in Ftp1_BytesTransferred the Catch drops that
+        ' progress event instead of stopping the extraction.
+        Try
         If e.EventType = Ionic.Zip.ZipProgressEventType.Reading_Started Then
             RaiseEvent Server_Progress(0)
         ElseIf e.EventType = Ionic.Zip.ZipProgressEventType.Extracting_BeforeExtractEntry Then
@@ -727,6 +735,8 @@ Module DataModule1
             Dim i = Fix((e.BytesTransferred / e.TotalBytesToTransfer) * 100)
             RaiseEvent Server_Progress(CInt(i))
         End If
+        Catch
+        End Try
     End Sub
 
     ''' <summary>

@@ -11,6 +11,8 @@ Public Class GncOkForm
             ' Get reference of all files in that directory
             Dim getFiles() As FileInfo = Dir.GetFiles("*.*")
             For Each filename In getFiles
+                ' Label files are copied below, only when they are new.
+                If LCase(filename.Extension) = ".bar" Then Continue For
                 Try
                     ' Overwrites existing files, and a failed copy skips only that file.
                     File.Copy(Application.StartupPath + "\Temp\" + filename.Name, Application.StartupPath + "\Data\" + filename.Name, True)

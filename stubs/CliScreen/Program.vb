@@ -18,10 +18,10 @@ Public Class Ekran
     Inherits Form
 
     Private ReadOnly klasor As String
-    Private ReadOnly baslik As New Label With {.Dock = DockStyle.Top, .Height = 70, .TextAlign = ContentAlignment.MiddleCenter, .Font = New Font(FontFamily.GenericSansSerif, 26, FontStyle.Bold), .ForeColor = Color.White}
-    Private ReadOnly liste As New ListView With {.Dock = DockStyle.Fill, .View = View.Details, .FullRowSelect = True, .HeaderStyle = ColumnHeaderStyle.Nonclickable, .Font = New Font(FontFamily.GenericSansSerif, 14)}
-    Private ReadOnly alt As New Label With {.Dock = DockStyle.Bottom, .Height = 40, .TextAlign = ContentAlignment.MiddleRight, .Font = New Font(FontFamily.GenericSansSerif, 13), .ForeColor = Color.White}
-    Private ReadOnly toplam As New Label With {.Dock = DockStyle.Bottom, .Height = 80, .TextAlign = ContentAlignment.MiddleRight, .Font = New Font(FontFamily.GenericSansSerif, 34, FontStyle.Bold), .ForeColor = Color.Yellow}
+    Private ReadOnly baslik As New Label With {.Dock = DockStyle.Top, .Height = 40, .TextAlign = ContentAlignment.MiddleCenter, .Font = New Font(FontFamily.GenericSansSerif, 18, FontStyle.Bold), .ForeColor = Color.White}
+    Private ReadOnly liste As New ListView With {.Dock = DockStyle.Fill, .View = View.Details, .FullRowSelect = True, .HeaderStyle = ColumnHeaderStyle.Nonclickable, .Font = New Font(FontFamily.GenericSansSerif, 11)}
+    Private ReadOnly alt As New Label With {.Dock = DockStyle.Bottom, .Height = 22, .TextAlign = ContentAlignment.MiddleRight, .Font = New Font(FontFamily.GenericSansSerif, 10), .ForeColor = Color.White}
+    Private ReadOnly toplam As New Label With {.Dock = DockStyle.Bottom, .Height = 48, .TextAlign = ContentAlignment.MiddleRight, .Font = New Font(FontFamily.GenericSansSerif, 24, FontStyle.Bold), .ForeColor = Color.Yellow}
     Private WithEvents zamanlayici As New Timer With {.Interval = 500}
     Private sonyazma As Date = Date.MinValue
     Private ReadOnly sahip As Integer
@@ -31,10 +31,10 @@ Public Class Ekran
         Me.sahip = sahip
         Text = "Müşteri Ekranı"
         BackColor = Color.FromArgb(20, 40, 80)
-        liste.Columns.Add("Ürün", 380)
-        liste.Columns.Add("Miktar", 90, HorizontalAlignment.Right)
-        liste.Columns.Add("Fiyat", 120, HorizontalAlignment.Right)
-        liste.Columns.Add("Tutar", 140, HorizontalAlignment.Right)
+        liste.Columns.Add("Ürün", 270)
+        liste.Columns.Add("Miktar", 100, HorizontalAlignment.Right)
+        liste.Columns.Add("Fiyat", 100, HorizontalAlignment.Right)
+        liste.Columns.Add("Tutar", 110, HorizontalAlignment.Right)
         Controls.Add(liste)
         Controls.Add(baslik)
         Controls.Add(alt)
@@ -44,13 +44,27 @@ Public Class Ekran
             FormBorderStyle = FormBorderStyle.None
             StartPosition = FormStartPosition.Manual
             Bounds = ekran.Bounds
+            For Each c As Control In Controls
+                c.Font = New Font(c.Font.FontFamily, c.Font.Size * 2, c.Font.Style)
+                If c.Dock <> DockStyle.Fill Then c.Height *= 2
+            Next
+            For i = 1 To 3
+                liste.Columns(i).Width *= 2
+            Next
         Else
             StartPosition = FormStartPosition.Manual
-            Size = New Size(780, 560)
+            ' A small window in the top right corner, where the sales screen, centred, leaves room.
+            Size = New Size(620, 224)
             Location = New Point(ekran.WorkingArea.Right - Width, ekran.WorkingArea.Top)
         End If
         goster(Nothing)
         zamanlayici.Start()
+    End Sub
+
+    ' The product column takes what the others leave.
+    Protected Overrides Sub OnResize(e As EventArgs)
+        MyBase.OnResize(e)
+        If liste.Columns.Count = 4 Then liste.Columns(0).Width = Math.Max(100, liste.ClientSize.Width - liste.Columns(1).Width - liste.Columns(2).Width - liste.Columns(3).Width - 4)
     End Sub
 
     Private Function ayar(anahtar As String) As String

@@ -66,7 +66,13 @@ Namespace DevExpress.XtraReports.UI
             For Each c As Char In "\/:*?""<>|" & New String(Path.GetInvalidFileNameChars())
                 name = name.Replace(c, "_"c)
             Next
-            Dim file As String = Path.Combine(folder, name & "_" & DateTime.Now.ToString("yyyyMMdd_HHmmss_fff") & ".txt")
+            Dim stamp As String = name & "_" & DateTime.Now.ToString("yyyyMMdd_HHmmss_fff")
+            Dim file As String = Path.Combine(folder, stamp & ".txt")
+            Dim n As Integer = 1
+            While System.IO.File.Exists(file)
+                n += 1
+                file = Path.Combine(folder, stamp & "_" & n & ".txt")
+            End While
             System.IO.File.WriteAllText(file, RenderText() & Environment.NewLine, New System.Text.UTF8Encoding(False))
             Console.WriteLine("Print: " & file)
             Return file

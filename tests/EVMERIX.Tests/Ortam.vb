@@ -24,6 +24,11 @@ Module Ortam
         Module1.ayaroku()
     End Sub
 
+    ''' <summary>Runs a form's own event handler, as the user's action on its control would.</summary>
+    Public Sub Isle(form As Object, handler As String, Optional e As Object = Nothing)
+        form.GetType().GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance).Invoke(form, {form, If(e, EventArgs.Empty)})
+    End Sub
+
     ''' <summary>The texts of the message boxes closed by Kapatici, newest last.</summary>
     Public Mesajlar As New List(Of String)
     Private WithEvents kapatici As New Timer With {.Interval = 150}

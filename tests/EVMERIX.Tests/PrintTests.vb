@@ -28,6 +28,11 @@ Public Class PrintTests
         ds.WriteXml(Module1.fisdosyasi(Now), XmlWriteMode.WriteSchema)
     End Sub
 
+    ''' <summary>Calls the form's (Private) handler as its event does.</summary>
+    Private Sub Cagir(f As Form, ad As String, sender As Object)
+        f.GetType().GetMethod(ad, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {sender, Nothing})
+    End Sub
+
     Private Function Ac() As fislerform
         Dim f As New fislerform
         f.Show()
@@ -60,7 +65,7 @@ Public Class PrintTests
             Assert.Equal({"1", "2", "3"}, Satirlar(f))
             For Each secim In {"İade Fişleri", "Satış Fişleri", "Kredi Kartı Satış"}
                 f.BarEditItem4.EditValue = secim
-                CallByName(f, "RepositoryItemComboBox2_Closed", CallType.Method, f.RepositoryItemComboBox2, Nothing)
+                Cagir(f, "RepositoryItemComboBox2_Closed", f.RepositoryItemComboBox2)
                 Assert.Equal(If(secim = "İade Fişleri", {"3"}, If(secim = "Satış Fişleri", {"1", "2"}, {"2"})), Satirlar(f))
             Next
         Finally
@@ -76,7 +81,7 @@ Public Class PrintTests
         Try
             f.GridView1.FocusedRowHandle = 0
             tamam.Start()
-            CallByName(f, "BarLargeButtonItem32_ItemClick", CallType.Method, f.BarLargeButtonItem32, Nothing)
+            Cagir(f, "BarLargeButtonItem32_ItemClick", f.BarLargeButtonItem32)
             tamam.Stop()
             Dim sayfa As String = Assert.Single(Sayfalar())
             For Each metin In {"BİLGİ FİŞİ", "Fiş No  : 1", "Deneme Ltd", "Çay 500 gr", "Şeker 1 kg", "91,00", "Toplam : 121,00", "KDV : 16,10", "GENEL TOPLAM : 121,00", "Nakit 121,00"}
@@ -95,7 +100,7 @@ Public Class PrintTests
         Try
             f.GridView1.FocusedRowHandle = 0
             tamam.Start()
-            CallByName(f, "BarLargeButtonItem33_ItemClick", CallType.Method, f.BarLargeButtonItem33, Nothing)
+            Cagir(f, "BarLargeButtonItem33_ItemClick", f.BarLargeButtonItem33)
             tamam.Stop()
             ' Two pages of one line each, two copies of each.
             Dim basilan As List(Of String) = Sayfalar()
@@ -119,7 +124,7 @@ Public Class PrintTests
         Try
             Assert.Equal({False, True, False, False, False}, f.XtraTabControl1.TabPages.Select(Function(p) p.PageVisible).ToArray())
             Assert.Equal("Fatura2", f.l2.SelectedItem)
-            f.CheckButton2.PerformClick()
+            f.CheckButton2.Checked = True
             f.dosyasec()
             Assert.Equal("Fatura2", Module1.rapordosyaadi)
             Assert.Equal("1", Module1.Raporfiletip)
@@ -136,7 +141,7 @@ Public Class PrintTests
         Dim f = Ac()
         Try
             f.GridView1.FocusedRowHandle = 0
-            CallByName(f, "BarLargeButtonItem39_ItemClick", CallType.Method, f.BarLargeButtonItem39, Nothing)
+            Cagir(f, "BarLargeButtonItem39_ItemClick", f.BarLargeButtonItem39)
             Dim cli As New DataSet
             cli.ReadXml(Path.Combine(Ortam.Klasor, "Clidata.rst"), XmlReadMode.ReadSchema)
             Assert.Equal({"Çay 500 gr", "Şeker 1 kg"}, cli.Tables(0).Rows.Cast(Of DataRow).Select(Function(r) CStr(r("MACK"))).ToArray())
@@ -144,5 +149,23 @@ Public Class PrintTests
         Finally
             f.Close()
         End Try
+    End Sub
+
+    <Fact>
+    Public Sub BilgiFisiOtomatikseKayittanSonraYazdirilir()
+        Hazirla("[BILGIFISIOTO]" & vbLf & "Bilgifisioto=1" & vbLf)
+        girisuser = "KASIYER"
+        Using f As New satisform
+            f.Show()
+            Application.DoEvents()
+            f.urunekle("8690504000028")
+            ' A return is saved at once, without the payment dialog.
+            f.iadecek.CheckState = CheckState.Checked
+            Cagir(f, "SimpleButton6_Click", f.SimpleButton6)
+            Dim sayfa As String = Assert.Single(Sayfalar())
+            For Each metin In {"BİLGİ FİŞİ", "İade", "Ekmek 350 g", "GENEL TOPLAM : 10,00"}
+                Assert.Contains(metin, sayfa)
+            Next
+        End Using
     End Sub
 End Class

@@ -40,10 +40,9 @@ Public Class Ekran
         Controls.Add(alt)
         Controls.Add(toplam)
         Dim ekran As Screen = Screen.AllScreens(Screen.AllScreens.Length - 1)
+        StartPosition = FormStartPosition.Manual
         If ayar("CliFuulScreen") = "1" Then
-            FormBorderStyle = FormBorderStyle.None
-            StartPosition = FormStartPosition.Manual
-            Bounds = ekran.Bounds
+            ' Full screen, all twice as large.
             For Each c As Control In Controls
                 c.Font = New Font(c.Font.FontFamily, c.Font.Size * 2, c.Font.Style)
                 If c.Dock <> DockStyle.Fill Then c.Height *= 2
@@ -51,8 +50,9 @@ Public Class Ekran
             For i = 1 To 3
                 liste.Columns(i).Width *= 2
             Next
+            FormBorderStyle = FormBorderStyle.None
+            Bounds = ekran.Bounds
         Else
-            StartPosition = FormStartPosition.Manual
             ' A small window in the top right corner, where the sales screen, centred, leaves room.
             Size = New Size(620, 224)
             Location = New Point(ekran.WorkingArea.Right - Width, ekran.WorkingArea.Top)

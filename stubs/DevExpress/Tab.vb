@@ -76,6 +76,12 @@ Namespace DevExpress.XtraTab
                     MyBase.TabPages.Insert(i, shown(i))
                 End If
             Next
+            ' Mono leaves the page that becomes selected by a removal unshown: select it again.
+            Dim secili As Integer = SelectedIndex
+            If secili >= 0 Then
+                SelectedIndex = -1
+                SelectedIndex = secili
+            End If
         End Sub
         Public Property SelectedTabPage As XtraTabPage
             Get

@@ -34,6 +34,9 @@ Module ingenicomodul
     Dim denemekalan As Integer = 0
     Dim denemetimer As Threading.Timer
     Dim uictx As Threading.SynchronizationContext
+    ' The port the register program was started for, and the address the link was opened to.
+    Dim iccport As Integer = 0
+    Dim wsadres As String = ""
 
     Private Function iccadres() As String
         Dim adres As String = ""
@@ -98,13 +101,22 @@ Module ingenicomodul
     ''' <summary>
     ''' Runs iccontrol.exe from the program folder (with mono when not on Windows) unless the
     ''' address is not on this machine, something already answers on its port, or the copy started
-    ''' earlier is still running. The program's id goes along, so it can end when the program ends.
+    ''' earlier for the same port is still running (one started for another port is ended). The
+    ''' program's id and the port go along, so it listens where the program looks and ends when
+    ''' the program ends.
     ''' </summary>
     Private Sub programbaslat()
         Try
             Dim adres As New Uri(iccadres())
             If Not adres.IsLoopback Then Exit Sub
-            If iccprocess IsNot Nothing AndAlso Not iccprocess.HasExited Then Exit Sub
+            If iccprocess IsNot Nothing AndAlso Not iccprocess.HasExited Then
+                If iccport = adres.Port Then Exit Sub
+                Try
+                    iccprocess.Kill()
+                    iccprocess.WaitForExit(2000)
+                Catch
+                End Try
+            End If
             Dim tcp As New Net.Sockets.TcpClient
             Try
                 If tcp.ConnectAsync(adres.Host, adres.Port).Wait(500) Then Exit Sub
@@ -120,15 +132,23 @@ Module ingenicomodul
             Dim psi As New ProcessStartInfo
             If Type.GetType("Mono.Runtime") IsNot Nothing Then
                 psi.FileName = "mono"
-                psi.Arguments = """" & exe & """ " & Process.GetCurrentProcess.Id
+                psi.Arguments = """" & exe & """ " & Process.GetCurrentProcess.Id & " " & adres.Port
             Else
                 psi.FileName = exe
-                psi.Arguments = CStr(Process.GetCurrentProcess.Id)
+                psi.Arguments = Process.GetCurrentProcess.Id & " " & adres.Port
             End If
             psi.UseShellExecute = False
             psi.CreateNoWindow = True
             psi.WorkingDirectory = Application.StartupPath
+            ' Its console echoes the link line by line (OkcLog has that already); only its own
+            ' notices ("iccontrol: ...", such as a port it cannot listen on) are kept.
+            psi.RedirectStandardOutput = True
             iccprocess = Process.Start(psi)
+            AddHandler iccprocess.OutputDataReceived, Sub(s, e)
+                                                          If e.Data IsNot Nothing AndAlso e.Data.StartsWith("iccontrol:") Then OkcLog(e.Data)
+                                                      End Sub
+            iccprocess.BeginOutputReadLine()
+            iccport = adres.Port
             OkcLog("iccontrol başlatıldı: " & exe)
         Catch ex As Exception
             OkcLog("iccontrol başlatılamadı: " & ex.Message)
@@ -140,8 +160,19 @@ Module ingenicomodul
         Try
             SyncLock kilit
                 If deneme > denemekalan Then denemekalan = deneme
-                If ws IsNot Nothing AndAlso (ws.State = WebSocketState.Open Or ws.State = WebSocketState.Connecting) Then Exit Sub
-                ws = New WebSocket(iccadres())
+                If ws IsNot Nothing AndAlso (ws.State = WebSocketState.Open Or ws.State = WebSocketState.Connecting) Then
+                    If wsadres = iccadres() Then Exit Sub
+                    ' The address was changed: the link to the old one is dropped (its events are
+                    ' no longer this socket's, so they are ignored).
+                    Dim eski As WebSocket = ws
+                    ws = Nothing
+                    Try
+                        eski.Close()
+                    Catch
+                    End Try
+                End If
+                wsadres = iccadres()
+                ws = New WebSocket(wsadres)
                 AddHandler ws.Opened, AddressOf ws_Opened
                 AddHandler ws.MessageReceived, AddressOf ws_MessageReceived
                 AddHandler ws.Error, AddressOf ws_Error

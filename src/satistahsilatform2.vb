@@ -35,49 +35,50 @@ Public Class satistahsilatform2
     Dim kredivartutar As Double = 0
     Dim okcfisno As String = ""
     Private Sub SimpleButton17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SimpleButton17.Click
-        ' The keypad buttons have AllowFocus off, so focus stays on kkkalantutar and these
-        ' keystrokes land in the amount field.
-        SendKeys.Send("{,}")
+        ' The keypad buttons have AllowFocus off, so focus stays on kkkalantutar. Each button
+        ' types into the amount field, replacing the selection as a keystroke would (SendKeys
+        ' does not reach the field under Mono).
+        kkkalantutar.SelectedText = ","
     End Sub
 
     Private Sub SimpleButton16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SimpleButton16.Click
-        SendKeys.Send("{0}")
+        kkkalantutar.SelectedText = "0"
     End Sub
 
     Private Sub SimpleButton22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SimpleButton22.Click
-        SendKeys.Send("{1}")
+        kkkalantutar.SelectedText = "1"
     End Sub
 
     Private Sub SimpleButton21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SimpleButton21.Click
-        SendKeys.Send("{2}")
+        kkkalantutar.SelectedText = "2"
     End Sub
 
     Private Sub SimpleButton9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SimpleButton9.Click
-        SendKeys.Send("{3}")
+        kkkalantutar.SelectedText = "3"
     End Sub
 
     Private Sub SimpleButton10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SimpleButton10.Click
-        SendKeys.Send("{4}")
+        kkkalantutar.SelectedText = "4"
     End Sub
 
     Private Sub SimpleButton11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SimpleButton11.Click
-        SendKeys.Send("{5}")
+        kkkalantutar.SelectedText = "5"
     End Sub
 
     Private Sub SimpleButton12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SimpleButton12.Click
-        SendKeys.Send("{6}")
+        kkkalantutar.SelectedText = "6"
     End Sub
 
     Private Sub SimpleButton13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SimpleButton13.Click
-        SendKeys.Send("{7}")
+        kkkalantutar.SelectedText = "7"
     End Sub
 
     Private Sub SimpleButton14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SimpleButton14.Click
-        SendKeys.Send("{8}")
+        kkkalantutar.SelectedText = "8"
     End Sub
 
     Private Sub SimpleButton15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SimpleButton15.Click
-        SendKeys.Send("{9}")
+        kkkalantutar.SelectedText = "9"
     End Sub
 
     Private Sub kredivazgecbuton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles kredivazgecbuton.Click
@@ -178,11 +179,11 @@ Public Class satistahsilatform2
                 bankno = ReadINI("OKCINGENICO", "THSBANKNO" & jj, Application.StartupPath & "\PosParametre.ini")
                 bankkodu = ReadINI("OKCINGENICO", "BANK" & jj, Application.StartupPath & "\PosParametre.ini")
                 rposbankalist.Items.Add(New DevExpress.XtraEditors.Controls.ImageListBoxItem(bankkodu & "<>" & bankno, UCase(Replace(ımageCollection1.Images.Keys(CInt(CDbl(bankno) - 1)), ".jpg", "")), CInt(CDbl(bankno) - 1)))
-            End If
-            ' bankdef is matched against the slot number and then used as a zero-based list index.
-            ' An empty bankdef becomes "0", which matches no slot.
-            If CDbl(bankalistesifi) = jj Then
-                rposbankalist.SelectedIndex = jj
+                ' bankdef, the default slot, selects the item just added for that slot. An empty
+                ' bankdef becomes "0", which matches no slot.
+                If CDbl(bankalistesifi) = jj Then
+                    rposbankalist.SelectedIndex = rposbankalist.Items.Count - 1
+                End If
             End If
         Next
     End Sub
@@ -242,7 +243,7 @@ Public Class satistahsilatform2
         End If
     End Sub
     Private Sub SimpleButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SimpleButton2.Click
-        If CDbl(kkkalantutar.Text) <= 0 Then
+        If Not IsNumeric(kkkalantutar.Text) OrElse CDbl(kkkalantutar.Text) <= 0 Then
             kkkalantutar.Focus()
             kkkalantutar.SelectAll()
             Exit Sub
@@ -255,7 +256,7 @@ Public Class satistahsilatform2
     End Sub
 
     Private Sub SimpleButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SimpleButton1.Click
-        If CDbl(kkkalantutar.Text) <= 0 Then
+        If Not IsNumeric(kkkalantutar.Text) OrElse CDbl(kkkalantutar.Text) <= 0 Then
             kkkalantutar.Focus()
             kkkalantutar.SelectAll()
             Exit Sub
@@ -436,6 +437,8 @@ Public Class satistahsilatform2
     End Sub
     Sub paraustuhesaplama()
         Dim pstu As Double = 0
+        ' An emptied or half-typed amount leaves the change as it was.
+        If Not IsNumeric(kkkalantutar.Text) OrElse Not IsNumeric(netlabel2.Text) Then Exit Sub
         If tahsilatbanka = 0 Then
             ' Change = entered amount − (receipt total − card payments). For example, total 100,
             ' card 40, entered 70 gives 70 − 60 = 10. A zero or negative result shows "0,00".
@@ -453,7 +456,7 @@ Public Class satistahsilatform2
         paraustuhesaplama()
     End Sub
     Private Sub SimpleButton6_Click(sender As Object, e As EventArgs) Handles SimpleButton6.Click
-        If CDbl(kkkalantutar.Text) <= 0 Then
+        If Not IsNumeric(kkkalantutar.Text) OrElse CDbl(kkkalantutar.Text) <= 0 Then
             kkkalantutar.Focus()
             kkkalantutar.SelectAll()
             Exit Sub

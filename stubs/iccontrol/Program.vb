@@ -1,9 +1,10 @@
 ' iccontrol: a stand-in for the control program of the Ingenico cash register (ÖKC). The program
 ' (src/ingenicomodul.vb) starts it from its own folder and talks to it over a WebSocket on
-' 127.0.0.1 (port from iccontrol.ini, default 9190). It acts as one register: it answers a scan,
-' pairs, reports its banks and VAT departments, takes a sale and its payments and closes the
-' receipt. Its register, banks, departments and counters are kept in iccontrol.ini beside the exe
-' (a plain default is written on first start); closed and cancelled receipts go to iccontrol_EJ.txt.
+' 127.0.0.1 (port given by the program, else from iccontrol.ini, default 9190). It acts as one
+' register: it answers a scan, pairs, reports its banks and VAT departments, takes a sale and its
+' payments and closes the receipt. Its register, banks, departments and counters are kept in
+' iccontrol.ini beside the exe (a plain default is written on first start); closed and cancelled
+' receipts go to iccontrol_EJ.txt.
 '
 ' Wire protocol, one text message per line:
 '   program -> register: the commands as the program writes them, fields joined by "|"
@@ -12,7 +13,8 @@
 '     "icc_" (Message, AlertMessage, Error, Cihazlist, Esleme, BankaListClear, BankaList,
 '     DepartmanListClear, DepartmanList, OdemeListesiClear, OdemeListesi, FisBilgileri).
 '
-' Optional argument: the id of the process that started it; it ends itself when that one ends.
+' Optional arguments: the id of the process that started it (it ends itself when that one ends)
+' and the port to listen on (the program passes the port of its [ICC] Adres; it wins over Port).
 Imports System.IO
 Imports WebSocketSharp
 Imports WebSocketSharp.Server
@@ -26,6 +28,7 @@ Module Program
             Ayarlar.Oku(Path.Combine(klasor, "iccontrol.ini"))
             Dim p As String = Ayarlar.Deger("Cihaz", "Port")
             If p <> "" Then port = CInt(p)
+            If args.Length > 1 AndAlso IsNumeric(args(1)) Then port = CInt(args(1))
             Dim sunucu As New WebSocketServer(System.Net.IPAddress.Loopback, port)
             ' A program that ends without closing its link is reported by the library as Fatal.
             sunucu.Log.Level = LogLevel.Fatal
@@ -98,7 +101,7 @@ Module Ayarlar
 
     Function Varsayilan() As String
         Return "; iccontrol.ini: settings of the cash register stand-in (iccontrol.exe)." & vbNewLine &
-            "; Port must match [ICC] Adres in the program's PosParametre.ini (default ws://127.0.0.1:9190/)." & vbNewLine &
+            "; Port is used when started by hand; the program passes the port of its [ICC] Adres." & vbNewLine &
             "[Cihaz]" & vbNewLine &
             "Port=9190" & vbNewLine &
             "Kimlik=ICC1" & vbNewLine &

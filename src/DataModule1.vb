@@ -142,7 +142,8 @@ Module DataModule1
 
     ''' <summary>
     ''' Every file in Temp but the label files (*.bar) is copied into Data with overwrite, including
-    ''' the downloaded archive and the flag file. A file that fails to copy is skipped so the rest still arrive.
+    ''' the downloaded archive and the flag file. A file that fails to copy is skipped so the rest
+    ''' still arrive.
     ''' </summary>
     Sub tumdosyaalrial()
 

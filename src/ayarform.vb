@@ -50,7 +50,10 @@ Partial Public Class ayarform
         ' From here on a change in a field is the user's, and the register tab writes it.
         yukleniyor = False
         servissifretex.Properties.PasswordChar = "*"c
+        ' The Yedekler group's small close button has only an image, and the images are blank here:
+        ' it shows an X, at its designed height so that the X is drawn.
         SimpleButton9.Text = "X"
+        SimpleButton9.Height = 24
         Me.AcceptButton = SimpleButton10
         Me.ActiveControl = servissifretex
     End Sub

@@ -86,6 +86,8 @@ Partial Public Class satisform
     Public Sub listfontyukle()
         Dim stokfont As String = ReadINI("SATLISTFONT", "Value", Application.StartupPath & "\Setting.ini")
         Dim stokrenk As String = ReadINI("SATLISTFONT", "Color", Application.StartupPath & "\Setting.ini")
+        ' With no font kept yet the grid keeps its own (an empty colour name would be transparent).
+        If stokfont = "" Then Return
 
         Dim fontconverter = New FontConverter()
         Try

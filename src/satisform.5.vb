@@ -107,6 +107,9 @@ Partial Public Class satisform
 
     End Sub
     Private Sub satisform_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        ' The main window's close reaches this child first: the main window refuses it and sends the
+        ' sales before the program ends.
+        If e.CloseReason = CloseReason.MdiFormClosing AndAlso satiskapatma = 0 Then Exit Sub
 
         ' A process that cannot be killed or has already exited must not stop the remaining loops.
         On Error Resume Next

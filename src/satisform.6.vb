@@ -35,14 +35,7 @@ Partial Public Class satisform
         Panel1.Visible = False
     End Sub
 
-    ''' <summary>
-    ''' Runs after anaform's Load has read the settings (kasa): the day's receipts, the receipt number
-    ''' and the last receipt's total.
-    ''' </summary>
     Private Sub satisform_Shown(sender As Object, e As EventArgs) Handles Me.Shown
-        fislerioku(dataset1, Now)
-        fisno.Text = dataset1.Tables(0).Rows.Count + 1
-        If dataset1.Tables(0).Rows.Count > 0 Then sonfistutartex.Text = dataset1.Tables(0).Rows(dataset1.Tables(0).Rows.Count - 1).Item("tutar")
         hesapla()
         sifretex.Select()
     End Sub
@@ -90,6 +83,11 @@ Partial Public Class satisform
         End Try
         girisuser = CStr(usercombo.EditValue)
         sifretex.Text = ""
+        ' The day's receipts of this till (kasa is read by anaform after this form's Load and Shown),
+        ' the next receipt number and the last receipt's total.
+        fislerioku(dataset1, Now)
+        fisno.Text = dataset1.Tables(0).Rows.Count + 1
+        If dataset1.Tables(0).Rows.Count > 0 Then sonfistutartex.Text = dataset1.Tables(0).Rows(dataset1.Tables(0).Rows.Count - 1).Item("tutar")
         Panel2.Visible = False
         Panel1.Visible = True
         hesapla()

@@ -275,6 +275,9 @@ Public Class satistahsilatform
         Else
             paraustulabel.Text = "0,00"
         End If
+        ' "Para Üstü" shows only while there is change to give.
+        Label5.Visible = parafark > 0
+        paraustulabel.Visible = parafark > 0
 
     End Sub
 End Class

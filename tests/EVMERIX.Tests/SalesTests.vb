@@ -88,6 +88,7 @@ Public Class SalesTests
             o.Show()
             o.kkkalantutar.Text = "200"
             Assert.Equal("54,50", o.paraustulabel.Text)
+            Assert.True(o.paraustulabel.Visible)
             Cagir(o, "SimpleButton2_Click", Nothing, EventArgs.Empty)
             Assert.Equal("1", tahsilatyapildimi)
             Assert.Equal(145.5, tahsilatnakit)

@@ -127,6 +127,8 @@ Namespace DevExpress.XtraEditors
             If _drop IsNot Nothing AndAlso _drop.Visible Then Return
             If pc.Parent IsNot Nothing AndAlso Not TypeOf pc.Parent Is ToolStripDropDown Then pc.Parent.Controls.Remove(pc)
             pc.Visible = True
+            ' Mono's host keeps the control where the designer placed it: the drop-down shows it from its corner.
+            pc.Location = Point.Empty
             If _drop Is Nothing Then
                 _drop = New ToolStripDropDown With {.Padding = Padding.Empty}
                 Dim host As New ToolStripControlHost(pc) With {.Margin = Padding.Empty, .Padding = Padding.Empty, .AutoSize = False, .Size = pc.Size}

@@ -81,6 +81,8 @@ Module Yazarkasa
                         If Eslenmis(cevap) Then OdemeIptal(Alan(p, 1), cevap)
                     Case "fisiptal"
                         If Eslenmis(cevap) Then FisIptal(cevap)
+                    Case "ZRaporu"
+                        If Eslenmis(cevap) Then ZRaporu(cevap)
                     Case Else
                         cevap.Add("Error|Bilinmeyen komut: " & p(0))
                 End Select
@@ -364,6 +366,17 @@ Module Yazarkasa
         cevap.Add("FisBilgileri|date|" & simdi.ToString("dd.MM.yyyy", tr))
         cevap.Add("FisBilgileri|time|" & simdi.ToString("HH:mm", tr))
         cevap.Add("FisBilgileri|PaymentOk|")
+    End Sub
+
+    ''' <summary>The end of the day: the Z report closes the day's receipts and starts the next Z number.</summary>
+    Sub ZRaporu(ByVal cevap As List(Of String))
+        Dim zno As Integer = 1
+        Integer.TryParse(Ayarlar.Deger("Sayac", "ZNo"), zno)
+        Dim fisler As String = Ayarlar.Deger("Sayac", "FisNo")
+        Ejyaz("Z RAPORU Z NO:" & zno & " FIS SAYISI:" & If(fisler = "", "0", fisler), "")
+        Ayarlar.Yaz("Sayac", "ZNo", CStr(zno + 1))
+        Ayarlar.Yaz("Sayac", "FisNo", "0")
+        cevap.Add("Message|Z Raporu alındı: Z NO " & zno)
     End Sub
 
     ''' <summary>Appends the receipt as printed to the electronic journal file.</summary>

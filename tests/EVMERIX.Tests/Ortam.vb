@@ -7,8 +7,9 @@ Module Ortam
         End Get
     End Property
 
-    ''' <summary>Empties the program folder's settings and data, then lays out the sample data.</summary>
+    ''' <summary>Empties the program folder's settings and data, then lays out the sample data; no message box closer runs.</summary>
     Public Sub Hazirla(Optional ayarlar As String = "[Setting]" & vbLf & "kasa=7" & vbLf & "mgzno=1" & vbLf & "efatcari=C001" & vbLf & "fatturno=A" & vbLf)
+        kapatici.Stop()
         For Each d In {"Data", "Temp", "Haraket", "liste"}
             If Directory.Exists(Path.Combine(Klasor, d)) Then Directory.Delete(Path.Combine(Klasor, d), True)
             Directory.CreateDirectory(Path.Combine(Klasor, d))

@@ -186,7 +186,7 @@ Partial Public Class satisform
         kasaacilistimer.Enabled = False
         fislerioku(dataset1, Now)
         If dataset1.Tables("KASA").Select("tur = 'acilis'").Length > 0 Then Return
-        Dim tutar As String = InputBox("Günün kasa açılış tutarı (kasadaki nakit):", "Kasa Açılış", "0")
+        Dim tutar As String = XtraInputBox.Show("Günün kasa açılış tutarı (kasadaki nakit):", "Kasa Açılış", "0")
         If Not IsNumeric(tutar) Then Return
         kasaacilis = CDbl(tutar)
         kasahareketi("acilis", kasaacilis, "Kasa Açılış")
@@ -194,9 +194,9 @@ Partial Public Class satisform
 
     ''' <summary>"Kasa Giderleri": money paid out of the till, with what it was for.</summary>
     Private Sub SimpleButton24_Click(sender As Object, e As EventArgs) Handles SimpleButton24.Click
-        Dim tutar As String = InputBox("Kasadan ödenen tutar:", "Kasa Giderleri")
+        Dim tutar As String = XtraInputBox.Show("Kasadan ödenen tutar:", "Kasa Giderleri", "")
         If Not IsNumeric(tutar) OrElse CDbl(tutar) <= 0 Then Return
-        kasahareketi("gider", CDbl(tutar), InputBox("Açıklama:", "Kasa Giderleri"))
+        kasahareketi("gider", CDbl(tutar), XtraInputBox.Show("Açıklama:", "Kasa Giderleri", ""))
     End Sub
 
     ''' <summary>

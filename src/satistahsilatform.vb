@@ -44,64 +44,65 @@ Public Class satistahsilatform
     Private Sub SimpleButton17_Click(sender As Object, e As EventArgs) Handles SimpleButton17.Click
 
 
-        ' The keypad buttons have AllowFocus = False, so the sent key goes to the control that
-        ' still has focus, normally the amount field.
-        SendKeys.Send("{,}")
+        ' The keypad buttons have AllowFocus = False, so focus stays on the amount field. Each button
+        ' types into it, replacing the selection as a keystroke would (SendKeys does not reach the
+        ' field under Mono).
+        kkkalantutar.SelectedText = ","
 
     End Sub
 
     Private Sub SimpleButton16_Click(sender As Object, e As EventArgs) Handles SimpleButton16.Click
 
-        SendKeys.Send("{0}")
+        kkkalantutar.SelectedText = "0"
 
     End Sub
 
     Private Sub SimpleButton22_Click(sender As Object, e As EventArgs) Handles SimpleButton22.Click
 
-        SendKeys.Send("{1}")
+        kkkalantutar.SelectedText = "1"
 
     End Sub
 
     Private Sub SimpleButton21_Click(sender As Object, e As EventArgs) Handles SimpleButton21.Click
 
-        SendKeys.Send("{2}")
+        kkkalantutar.SelectedText = "2"
 
 
     End Sub
 
     Private Sub SimpleButton9_Click(sender As Object, e As EventArgs) Handles SimpleButton9.Click
 
-        SendKeys.Send("{3}")
+        kkkalantutar.SelectedText = "3"
 
     End Sub
 
     Private Sub SimpleButton10_Click(sender As Object, e As EventArgs) Handles SimpleButton10.Click
-        SendKeys.Send("{4}")
+        kkkalantutar.SelectedText = "4"
 
     End Sub
 
     Private Sub SimpleButton11_Click(sender As Object, e As EventArgs) Handles SimpleButton11.Click
-        SendKeys.Send("{5}")
+        kkkalantutar.SelectedText = "5"
 
     End Sub
 
     Private Sub SimpleButton12_Click(sender As Object, e As EventArgs) Handles SimpleButton12.Click
-        SendKeys.Send("{6}")
+        kkkalantutar.SelectedText = "6"
 
     End Sub
 
     Private Sub SimpleButton13_Click(sender As Object, e As EventArgs) Handles SimpleButton13.Click
-        SendKeys.Send("{7}")
+        kkkalantutar.SelectedText = "7"
 
     End Sub
 
     Private Sub SimpleButton14_Click(sender As Object, e As EventArgs) Handles SimpleButton14.Click
 
-        SendKeys.Send("{8}")
+        kkkalantutar.SelectedText = "8"
     End Sub
 
     Private Sub SimpleButton15_Click(sender As Object, e As EventArgs) Handles SimpleButton15.Click
-        SendKeys.Send("{9}")
+        kkkalantutar.SelectedText = "9"
 
 
     End Sub

@@ -330,3 +330,20 @@ Namespace DevExpress.XtraEditors
         End Sub
     End Class
 End Namespace
+
+Namespace DevExpress.XtraEditors
+    ' XtraInputBox: asks for one line of text; "" when cancelled (Mono's own InputBox hangs).
+    Public Partial Class XtraInputBox
+        Public Shared Function Show(prompt As String, title As String, defaultResponse As String) As String
+            Using f As New Form With {.Text = title, .FormBorderStyle = FormBorderStyle.FixedDialog, .StartPosition = FormStartPosition.CenterScreen, .ClientSize = New Size(360, 110), .MinimizeBox = False, .MaximizeBox = False}
+                Dim metin As New TextBox With {.Text = defaultResponse, .Bounds = New Rectangle(12, 36, 336, 22)}
+                Dim tamam As New Button With {.Text = "Tamam", .DialogResult = DialogResult.OK, .Bounds = New Rectangle(192, 72, 75, 26)}
+                Dim vazgec As New Button With {.Text = "Vazgeç", .DialogResult = DialogResult.Cancel, .Bounds = New Rectangle(273, 72, 75, 26)}
+                f.Controls.AddRange({New Label With {.Text = prompt, .Bounds = New Rectangle(12, 12, 336, 20)}, metin, tamam, vazgec})
+                f.AcceptButton = tamam
+                f.CancelButton = vazgec
+                Return If(f.ShowDialog() = DialogResult.OK, metin.Text, "")
+            End Using
+        End Function
+    End Class
+End Namespace

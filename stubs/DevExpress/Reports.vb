@@ -49,9 +49,10 @@ Namespace DevExpress.XtraReports.UI
             Return String.Join(Environment.NewLine, lines.Select(Function(l) l.TrimEnd()))
         End Function
 
+        ' Over a modal window the preview is modal too, or it could not be used until that window closes.
         Public Sub ShowPreview()
             Dim f As New ReportPreviewForm(Me)
-            f.Show()
+            If Application.OpenForms.Cast(Of Form).Any(Function(o) o.Modal) Then f.ShowDialog() Else f.Show()
         End Sub
 
         ' No printer here: the page goes to a text file in the Print folder beside the program.

@@ -1163,4 +1163,21 @@ Module Module1
         End If
     End Sub
 
+    ''' <summary>
+    ''' Runs sql on Data\dosya (a SQLite file of the head office; a missing file is an error, not a
+    ''' new empty database), with the values as the parameters @p0, @p1 ...
+    ''' </summary>
+    Public Function sorgu(dosya As String, sql As String, ParamArray degerler() As Object) As DataTable
+        Dim tablo As New DataTable
+        Using baglanti As New Data.SQLite.SQLiteConnection("Data Source=" & IO.Path.Combine(Application.StartupPath, "Data", dosya) & ";FailIfMissing=True;Read Only=True")
+            Dim komut As New Data.SQLite.SQLiteCommand(sql, baglanti)
+            For i = 0 To degerler.Length - 1
+                komut.Parameters.AddWithValue("@p" & i, degerler(i))
+            Next
+            baglanti.Open()
+            tablo.Load(komut.ExecuteReader())
+        End Using
+        Return tablo
+    End Function
+
 End Module

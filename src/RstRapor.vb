@@ -62,18 +62,13 @@ Public Class RstRapor
              "CARIUNVAN", f("unvan"), "SATISELEMANI", f("kul"), "TOPLAM", para(top), "INDTOPLAMI", para(ind), "KDVTOPLAM", para(kdv), "NETTOPLAM", para(net), "POSKASA_ACIKLAMA", odeme)
         ' The customer's address and tax numbers, from the customers file when it has them.
         Try
-            Using cn As New System.Data.SQLite.SQLiteConnection("Data Source=" & IO.Path.Combine(Application.StartupPath, "Data", "cari.dbs") & ";FailIfMissing=True;Read Only=True")
-                Dim cari As New DataTable
-                Dim da As New System.Data.SQLite.SQLiteDataAdapter("SELECT ADRES, IL, VD, VNO, TEL FROM CARI WHERE KOD = @kod", cn)
-                da.SelectCommand.Parameters.AddWithValue("@kod", CStr(f("crkod")))
-                da.Fill(cari)
-                If cari.Rows.Count > 0 Then
-                    fis("CARIADRES") = Trim(cari.Rows(0)("ADRES") & " " & cari.Rows(0)("IL"))
-                    fis("VARGIDAIRESI") = cari.Rows(0)("VD")
-                    fis("VERGINO") = cari.Rows(0)("VNO")
-                    fis("CARITEL") = cari.Rows(0)("TEL")
-                End If
-            End Using
+            Dim cari As DataTable = sorgu("cari.dbs", "SELECT ADRES, IL, VD, VNO, TEL FROM CARI WHERE KOD = @p0", CStr(f("crkod")))
+            If cari.Rows.Count > 0 Then
+                fis("CARIADRES") = Trim(cari.Rows(0)("ADRES") & " " & cari.Rows(0)("IL"))
+                fis("VARGIDAIRESI") = cari.Rows(0)("VD")
+                fis("VERGINO") = cari.Rows(0)("VNO")
+                fis("CARITEL") = cari.Rows(0)("TEL")
+            End If
         Catch
         End Try
         Return satirlar.Length

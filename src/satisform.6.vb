@@ -1,4 +1,3 @@
-Imports System.Data.SQLite
 Imports DevExpress.XtraEditors
 
 ''' <summary>
@@ -39,23 +38,6 @@ Partial Public Class satisform
         hesapla()
         sifretex.Select()
     End Sub
-
-    ''' <summary>
-    ''' Runs sql on Data\dosya (a SQLite file of the head office; a missing file is an error, not a
-    ''' new empty database), with the values as the parameters @p0, @p1 ...
-    ''' </summary>
-    Function sorgu(dosya As String, sql As String, ParamArray degerler() As Object) As DataTable
-        Dim tablo As New DataTable
-        Using baglanti As New SQLiteConnection("Data Source=" & IO.Path.Combine(Application.StartupPath, "Data", dosya) & ";FailIfMissing=True;Read Only=True")
-            Dim komut As New SQLiteCommand(sql, baglanti)
-            For i = 0 To degerler.Length - 1
-                komut.Parameters.AddWithValue("@p" & i, degerler(i))
-            Next
-            baglanti.Open()
-            tablo.Load(komut.ExecuteReader())
-        End Using
-        Return tablo
-    End Function
 
     ''' <summary>The users of Data\user.dbs in the login list; before the first sync there are none yet (okctimer tries again).</summary>
     Sub kullaniciyukle()

@@ -11,14 +11,9 @@ Public Class LabelTests
         Return f
     End Function
 
-    ''' <summary>Calls the form's handler (they are Private, out of CallByName's reach) as its event does.</summary>
-    Private Sub Cagir(f As malzemebarkodform, ad As String, e As EventArgs)
-        f.GetType().GetMethod(ad, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {Nothing, e})
-    End Sub
-
     Private Sub Okut(f As malzemebarkodform, barkod As String)
         f.barkodtext.Text = barkod
-        Cagir(f, "barkodtext_KeyDown", New KeyEventArgs(Keys.Enter))
+        Cagir(f, "barkodtext_KeyDown", Nothing, New KeyEventArgs(Keys.Enter))
     End Sub
 
     <Fact>
@@ -61,7 +56,7 @@ Public Class LabelTests
         Dim f = Ac()
         Try
             File.WriteAllText(Path.Combine(Ortam.Klasor, "Data", "ETK_01.12.2026_1.bar"), "U001" & vbLf)
-            Cagir(f, "SimpleButton3_Click", EventArgs.Empty)
+            Cagir(f, "SimpleButton3_Click", Nothing, EventArgs.Empty)
             Dim kodlar = Enumerable.Range(0, f.GridView2.RowCount).Select(Function(i) CStr(f.GridView2.GetRowCellValue(i, "KOD")))
             Assert.Equal({"U003", "U004"}, kodlar.OrderBy(Function(k) k))
         Finally
@@ -76,7 +71,7 @@ Public Class LabelTests
             Okut(f, "8690504000011")
             Okut(f, "4006040000040")
             f.GridView2.FocusedRowHandle = 0
-            Cagir(f, "GridView2_KeyDown", New KeyEventArgs(Keys.Delete))
+            Cagir(f, "GridView2_KeyDown", Nothing, New KeyEventArgs(Keys.Delete))
             Assert.Equal(1, f.GridView2.RowCount)
             Assert.Equal("U004", f.GridView2.GetRowCellValue(0, "KOD"))
         Finally
@@ -92,7 +87,7 @@ Public Class LabelTests
             Assert.Equal(1, f.GridView1.RowCount)
             f.TextEdit1.Text = ""
             f.yerlicombo.EditValue = "2"
-            Cagir(f, "SimpleButton9_Click", EventArgs.Empty)
+            Cagir(f, "SimpleButton9_Click", Nothing, EventArgs.Empty)
             Assert.Equal(2, f.GridView1.RowCount)
         Finally
             f.Close()

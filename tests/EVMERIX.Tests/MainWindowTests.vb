@@ -16,7 +16,7 @@ Public Class MainWindowTests
                            End Sub
         t.Start()
         Dim ana As New anaform
-        Ortam.Isle(ana, "BarButtonItem8_ItemClick_1", New DevExpress.XtraBars.ItemClickEventArgs(ana.BarButtonItem8, Nothing))
+        Cagir(ana, "BarButtonItem8_ItemClick_1", ana, New DevExpress.XtraBars.ItemClickEventArgs(ana.BarButtonItem8, Nothing))
         t.Stop()
         Assert.NotNull(kayit)
         Assert.Contains(Ortam.Mesajlar, Function(m) m.Contains("geçersiz"))
@@ -28,7 +28,7 @@ Public Class MainWindowTests
         acik.Show()
         Dim tema As New temalar
         tema.temaliste.SelectedItem = "Black"
-        Ortam.Isle(tema, "SimpleButton1_Click")
+        Cagir(tema, "SimpleButton1_Click", tema, EventArgs.Empty)
         Assert.Equal(DevExpress.Skins.SkinManager.Default.GetSkin("Black").BackColor.ToArgb(), acik.BackColor.ToArgb())
         DevExpress.LookAndFeel.UserLookAndFeel.Default.SetSkinStyle("DevExpress Style")
         acik.Close()

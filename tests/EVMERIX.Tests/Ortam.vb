@@ -25,9 +25,13 @@ Module Ortam
         Module1.ayaroku()
     End Sub
 
-    ''' <summary>Runs a form's own event handler, as the user's action on its control would.</summary>
-    Public Sub Isle(form As Object, handler As String, Optional e As Object = Nothing)
-        form.GetType().GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance).Invoke(form, {form, If(e, EventArgs.Empty)})
+    ''' <summary>Calls a form's own (Private) handler or method by name with these arguments, as its control would.</summary>
+    Public Sub Cagir(nesne As Object, ad As String, ParamArray degerler() As Object)
+        Try
+            nesne.GetType().GetMethod(ad, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic).Invoke(nesne, degerler)
+        Catch ex As Reflection.TargetInvocationException
+            Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(ex.InnerException).Throw()
+        End Try
     End Sub
 
     ''' <summary>The texts of the message boxes closed by Kapatici, newest last.</summary>

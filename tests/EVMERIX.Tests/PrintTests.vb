@@ -28,11 +28,6 @@ Public Class PrintTests
         ds.WriteXml(Module1.fisdosyasi(Now), XmlWriteMode.WriteSchema)
     End Sub
 
-    ''' <summary>Calls the form's (Private) handler as its event does.</summary>
-    Private Sub Cagir(f As Form, ad As String, sender As Object)
-        f.GetType().GetMethod(ad, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {sender, Nothing})
-    End Sub
-
     Private Function Ac() As fislerform
         Dim f As New fislerform
         f.Show()
@@ -65,7 +60,7 @@ Public Class PrintTests
             Assert.Equal({"1", "2", "3"}, Satirlar(f))
             For Each secim In {"İade Fişleri", "Satış Fişleri", "Kredi Kartı Satış"}
                 f.BarEditItem4.EditValue = secim
-                Cagir(f, "RepositoryItemComboBox2_Closed", f.RepositoryItemComboBox2)
+                Cagir(f, "RepositoryItemComboBox2_Closed", f.RepositoryItemComboBox2, Nothing)
                 Assert.Equal(If(secim = "İade Fişleri", {"3"}, If(secim = "Satış Fişleri", {"1", "2"}, {"2"})), Satirlar(f))
             Next
         Finally
@@ -81,7 +76,7 @@ Public Class PrintTests
         Try
             f.GridView1.FocusedRowHandle = 0
             tamam.Start()
-            Cagir(f, "BarLargeButtonItem32_ItemClick", f.BarLargeButtonItem32)
+            Cagir(f, "BarLargeButtonItem32_ItemClick", f.BarLargeButtonItem32, Nothing)
             tamam.Stop()
             Dim sayfa As String = Assert.Single(Sayfalar())
             For Each metin In {"BİLGİ FİŞİ", "Fiş No  : 1", "Deneme Ltd", "Çay 500 gr", "Şeker 1 kg", "91,00", "Toplam : 121,00", "KDV : 16,10", "GENEL TOPLAM : 121,00", "Nakit 121,00"}
@@ -100,7 +95,7 @@ Public Class PrintTests
         Try
             f.GridView1.FocusedRowHandle = 0
             tamam.Start()
-            Cagir(f, "BarLargeButtonItem33_ItemClick", f.BarLargeButtonItem33)
+            Cagir(f, "BarLargeButtonItem33_ItemClick", f.BarLargeButtonItem33, Nothing)
             tamam.Stop()
             ' Two pages of one line each, two copies of each.
             Dim basilan As List(Of String) = Sayfalar()
@@ -141,7 +136,7 @@ Public Class PrintTests
         Dim f = Ac()
         Try
             f.GridView1.FocusedRowHandle = 0
-            Cagir(f, "BarLargeButtonItem39_ItemClick", f.BarLargeButtonItem39)
+            Cagir(f, "BarLargeButtonItem39_ItemClick", f.BarLargeButtonItem39, Nothing)
             Dim cli As New DataSet
             cli.ReadXml(Path.Combine(Ortam.Klasor, "Clidata.rst"), XmlReadMode.ReadSchema)
             Assert.Equal({"Çay 500 gr", "Şeker 1 kg"}, cli.Tables(0).Rows.Cast(Of DataRow).Select(Function(r) CStr(r("MACK"))).ToArray())
@@ -161,7 +156,7 @@ Public Class PrintTests
             f.urunekle("8690504000028")
             ' A return is saved at once, without the payment dialog.
             f.iadecek.CheckState = CheckState.Checked
-            Cagir(f, "SimpleButton6_Click", f.SimpleButton6)
+            Cagir(f, "SimpleButton6_Click", f.SimpleButton6, Nothing)
             Dim sayfa As String = Assert.Single(Sayfalar())
             For Each metin In {"BİLGİ FİŞİ", "İade", "Ekmek 350 g", "GENEL TOPLAM : 10,00"}
                 Assert.Contains(metin, sayfa)

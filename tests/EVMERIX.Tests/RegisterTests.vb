@@ -6,10 +6,6 @@ Public Class RegisterTests
     ' test run, so that runs side by side do not share a register.
     Shared ReadOnly Adres As String = "ws://127.0.0.1:" & (20000 + Process.GetCurrentProcess.Id Mod 10000) & "/"
 
-    Private Shared Sub Cagir(f As Object, ad As String)
-        f.GetType().GetMethod(ad, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic).Invoke(f, {f, EventArgs.Empty})
-    End Sub
-
     ''' <summary>
     ''' The sales screen, logged in, with the register on, a receipt limit unless none is given and two
     ''' card banks: slot 1 the register's 4th bank, slot 2 its 5th (THSBANKNO 1 and 2). The register
@@ -28,7 +24,7 @@ Public Class RegisterTests
         Application.DoEvents()
         f.usercombo.EditValue = "KASIYER"
         f.sifretex.Text = "1234"
-        Cagir(f, "SimpleButton21_Click")
+        Cagir(f, "SimpleButton21_Click", f, EventArgs.Empty)
         f.kasaacilistimer.Enabled = False
         f.urunekle("U002")
         f.urunekle("U003")
@@ -85,7 +81,7 @@ Public Class RegisterTests
         Return Function(o)
                    If o.kalantutar.Text <> bakiye OrElse o.kkgrup.Text <> "Ödeme Bekleniyor." Then Return False
                    o.kkkalantutar.Text = tutar
-                   Cagir(o, dugme)
+                   Cagir(o, dugme, o, EventArgs.Empty)
                    Return True
                End Function
     End Function
@@ -132,7 +128,7 @@ Public Class RegisterTests
                 Function(o)
                     If Not Mesajlar.Any() Then Return False
                     o.GridView1.FocusedRowHandle = 0
-                    Cagir(o, "SimpleButton5_Click")
+                    Cagir(o, "SimpleButton5_Click", o, EventArgs.Empty)
                     Return True
                 End Function,
                 Function(o)
@@ -153,7 +149,7 @@ Public Class RegisterTests
                 Function(o)
                     If Not Mesajlar.Any() Then Return False
                     o.kkkalantutar.Text = "130,00"
-                    Cagir(o, "SimpleButton1_Click")
+                    Cagir(o, "SimpleButton1_Click", o, EventArgs.Empty)
                     Return True
                 End Function)
             Assert.Contains(Mesajlar, Function(m) m.Contains("Tamamı Veresiye"))

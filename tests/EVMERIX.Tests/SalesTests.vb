@@ -2,15 +2,6 @@
 ' shortcuts, calculator, list font, end of day.
 Public Class SalesTests
 
-    ''' <summary>Calls the form's own (private) handler or method by name, as its control would.</summary>
-    Private Sub Cagir(f As Object, ad As String, ParamArray degerler() As Object)
-        Try
-            f.GetType().GetMethod(ad, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic).Invoke(f, degerler)
-        Catch ex As Reflection.TargetInvocationException
-            Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(ex.InnerException).Throw()
-        End Try
-    End Sub
-
     ''' <summary>Opens the sales screen on the sample data as anaform does (Load, then Shown).</summary>
     Private Function Ac() As satisform
         girisuser = ""

@@ -40,11 +40,6 @@ Public Class RegisterTests
     ''' </summary>
     Private Sub Ode(f As satisform, ParamArray adimlar() As Func(Of satistahsilatform2, Boolean))
         Mesajlar.Clear()
-        ' Ortam's closer, still running after an earlier test, would close the payment dialog too;
-        ' it is paused meanwhile.
-        Dim ortamkapatici = CType(GetType(Ortam).GetField("_kapatici", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing), Timer)
-        Dim ortamacik = ortamkapatici.Enabled
-        ortamkapatici.Stop()
         Dim sira = 0
         Dim bitis = Now.AddSeconds(20)
         Dim kapatici As New Timer With {.Interval = 100}
@@ -72,7 +67,6 @@ Public Class RegisterTests
         f.tahsilatekraniac()
         adim.Stop()
         kapatici.Stop()
-        ortamkapatici.Enabled = ortamacik
         Assert.Equal(adimlar.Length, sira)
     End Sub
 

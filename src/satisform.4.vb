@@ -292,12 +292,12 @@ Partial Public Class satisform
         fis("ths") = If(iade, "iade", If(tahsilatbanka > 0, "kredi", If(tahsilatveresiye > 0, "veresiye", "nakit")))
         fis("kul") = girisuser
         fis("nakit") = If(iade, netlabel2.Text, tahsilatnakit)
-        fis("banka") = tahsilatbanka
-        fis("veresiye") = tahsilatveresiye
-        fis("puan") = tahsilatpuan
-        fis("okcFNo") = okcFNo
-        fis("okcZNo") = okcZNo
-        fis("okcEJNo") = okcEJNo
+        fis("banka") = If(iade, 0, tahsilatbanka)
+        fis("veresiye") = If(iade, 0, tahsilatveresiye)
+        fis("puan") = If(iade, 0, tahsilatpuan)
+        fis("okcFNo") = If(iade, "", okcFNo)
+        fis("okcZNo") = If(iade, "", okcZNo)
+        fis("okcEJNo") = If(iade, "", okcEJNo)
         dataset1.Tables(0).Rows.Add(fis)
         For Each row As DataRow In satdataset1.Tables(satvalue).Rows
             dataset1.Tables(1).Rows.Add(ref, row("MKOD"), row("MACK"), row("BARKOD"), row("BIRIM"), row("KDV"), row("BRFIYAT"), row("MIKTAR"), row("IND"), row("NETTUTAR"))

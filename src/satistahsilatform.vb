@@ -175,8 +175,8 @@ Public Class satistahsilatform
 
         kalantutar.Text = fistutar - (tahsilatnakit + tahsilatbanka + tahsilatveresiye)
 
-        ' The dialog closes only when paid equals the receipt total exactly. An amount above the
-        ' balance leaves it open.
+        ' The dialog closes only when paid equals the receipt total exactly. Cash above the balance
+        ' has been booked as the balance with the rest as change, so it closes too.
         If CDbl(odenentutar.Text) = CDbl(netlabel2.Text) Then
             ' This flag is set to "1" only on full payment. Esc and Vazgeç close the dialog
             ' without setting it.

@@ -52,6 +52,10 @@ Namespace DevExpress.XtraEditors
             RaiseEvent EditValueChanged(Me, EventArgs.Empty)
             _properties.RaiseEditValueChanged(Me, EventArgs.Empty)
         End Sub
+        ' A field in an open pop-up has no form around it under Mono, where Select would not reach it: it takes the keyboard itself.
+        Protected Overrides Sub [Select](directed As Boolean, forward As Boolean)
+            If GetContainerControl() Is Nothing AndAlso CanFocus Then Focus() Else MyBase.Select(directed, forward)
+        End Sub
         ' A numeric mask lets only digits, signs and separators in.
         Protected Overrides Sub OnKeyPress(e As KeyPressEventArgs)
             If _properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric AndAlso Not Char.IsControl(e.KeyChar) AndAlso Not Char.IsDigit(e.KeyChar) AndAlso ",.-".IndexOf(e.KeyChar) < 0 Then e.Handled = True
@@ -153,6 +157,11 @@ Namespace DevExpress.XtraEditors
             If _drop IsNot Nothing AndAlso _drop.Visible Then ClosePopup() Else ShowPopup()
         End Sub
         Private Sub OnDropClosed(sender As Object, e As ToolStripDropDownClosedEventArgs) Handles _drop.Closed
+            ' Mono's drop-down keeps the keyboard (ToolStrip.KeyboardActive) after Close and drops the keys of fields off it,
+            ' and a field of the closed pop-up keeps the focus: both go back to the edit, so that what the code selects next gets the keys.
+            Dim klavye = GetType(ToolStrip).GetProperty("KeyboardActive", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+            If klavye IsNot Nothing Then klavye.SetValue(_drop, False)
+            If _drop.ContainsFocus AndAlso CanFocus Then Focus()
             Dim args As New ClosedEventArgs()
             RaiseEvent Closed(Me, args)
             Properties.RaiseClosed(Me, args)

@@ -106,13 +106,19 @@ Public Class SalesTests
     End Sub
 
     <Fact>
-    Public Sub IadeHemenIadeFisiOlarakKaydedilir()
+    Public Sub IadeKartliSatistanSonraHemenYalnizKendiTutariylaKaydedilir()
         Using f = Giris()
+            f.urunekle("U001")
+            tahsilatnakit = 0 : tahsilatbanka = 25.5 : tahsilatveresiye = 0 : tahsilatpuan = 0
+            f.kaydet()
             f.urunekle("U002")
             f.iadecek.Checked = True
             Cagir(f, "SimpleButton6_Click", Nothing, EventArgs.Empty)
-            Assert.Equal("iade", f.dataset1.Tables(0).Rows(0)("ths"))
-            Assert.Equal("10,00", f.dataset1.Tables(0).Rows(0)("nakit"))
+            Dim iade As DataRow = f.dataset1.Tables(0).Rows(1)
+            Assert.Equal("iade", iade("ths"))
+            Assert.Equal("10,00", iade("nakit"))
+            Assert.Equal(0.0, CDbl(iade("banka")))
+            Assert.Equal(0.0, CDbl(iade("veresiye")))
             Assert.False(f.iadecek.Checked)
         End Using
     End Sub

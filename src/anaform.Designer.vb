@@ -1083,7 +1083,7 @@ Partial Class anaform
         Me.BarButtonItem8.ImageOptions.Image = CType(resources.GetObject("BarButtonItem8.ImageOptions.Image"), System.Drawing.Image)
         Me.BarButtonItem8.ImageOptions.LargeImage = CType(resources.GetObject("BarButtonItem8.ImageOptions.LargeImage"), System.Drawing.Image)
         Me.BarButtonItem8.Name = "BarButtonItem8"
-        Me.BarButtonItem8.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
+        Me.BarButtonItem8.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
         '
         'BarButtonItem12
         '

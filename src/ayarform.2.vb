@@ -9,8 +9,8 @@ Partial Public Class ayarform
         End Try
 
         Try
-            ' Assigning these controls raises their change handlers further down; while the form
-            ' loads (yukleniyor) they write nothing, so loading leaves the file as it is.
+            ' Assigning these controls raises their change handlers further down. Loading can
+            ' therefore write the same values back to the file.
             fislimittutar.Text = ReadINI("OKCINGENICO", "LIMIT", Application.StartupPath & "\PosParametre.ini")
         Catch
         End Try
@@ -79,8 +79,8 @@ Partial Public Class ayarform
                 rposbanka10.EditValue = ReadINI("OKCINGENICO", "THSBANKNO10", Application.StartupPath & "\PosParametre.ini")
             End If
 
-            ' With no bankdef stored, the first option "1" is shown; it is written once the user
-            ' picks a default.
+            ' With no bankdef stored, the first option "1" is chosen. Its change handler may then
+            ' persist that default.
             If ReadINI("OKCINGENICO", "bankdef", Application.StartupPath & "\PosParametre.ini") = "" Then
                 bankdef.EditValue = "1"
             Else
@@ -254,31 +254,25 @@ Partial Public Class ayarform
     End Sub
 
     Private Sub onflag_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles onflag.CheckedChanged
-        ' Loading puts the stored value in the field; only the user's changes are written.
-        If yukleniyor Then Exit Sub
         ' The CheckState is stored as its number so oku can cast it straight back.
         WriteINI("OKCINGENICO", "ONFLAG", CStr(CInt(onflag.CheckState)), Application.StartupPath & "\PosParametre.ini")
     End Sub
 
     Private Sub satcekmece_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles satcekmece.CheckedChanged
-        If yukleniyor Then Exit Sub
         WriteINI("OKCINGENICO", "CEKMECE", CStr(CInt(satcekmece.CheckState)), Application.StartupPath & "\PosParametre.ini")
     End Sub
 
     Private Sub barkodcek_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles barkodcek.CheckedChanged
-        If yukleniyor Then Exit Sub
         WriteINI("OKCINGENICO", "BARKOD", CStr(CInt(barkodcek.CheckState)), Application.StartupPath & "\PosParametre.ini")
     End Sub
 
     Private Sub fislimittutar_EditValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles fislimittutar.EditValueChanged
-        If yukleniyor Then Exit Sub
         ' The raw text is stored unvalidated on every edit, so partial input is written while
         ' typing.
         WriteINI("OKCINGENICO", "LIMIT", fislimittutar.Text, Application.StartupPath & "\PosParametre.ini")
     End Sub
 
     Private Sub bankdef_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bankdef.SelectedIndexChanged
-        If yukleniyor Then Exit Sub
         ' The RadioGroup's EditValue is stored as text, matching the "1" default that oku assumes.
         WriteINI("OKCINGENICO", "bankdef", CStr(bankdef.EditValue), Application.StartupPath & "\PosParametre.ini")
     End Sub
@@ -296,66 +290,48 @@ Partial Public Class ayarform
     Private Sub posbanka2_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles posbanka2.DropDownClosed
         ' BANKn and BANKBKMIDn are written as a pair; after this handler both keys describe the
         ' same chosen item.
-        If posbanka2.SelectedIndex > -1 Then
-            WriteINI("OKCINGENICO", "BANK2", CStr(posbanka2.SelectedIndex), Application.StartupPath & "\PosParametre.ini")
-            WriteINI("OKCINGENICO", "BANKBKMID2", Split(posbanka2.Text & "#", "#")(1), Application.StartupPath & "\PosParametre.ini")
-        End If
+        WriteINI("OKCINGENICO", "BANK2", CStr(posbanka2.SelectedIndex), Application.StartupPath & "\PosParametre.ini")
+        WriteINI("OKCINGENICO", "BANKBKMID2", Split(posbanka2.Text & "#", "#")(1), Application.StartupPath & "\PosParametre.ini")
     End Sub
 
     Private Sub posbanka3_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles posbanka3.DropDownClosed
-        If posbanka3.SelectedIndex > -1 Then
-            WriteINI("OKCINGENICO", "BANK3", CStr(posbanka3.SelectedIndex), Application.StartupPath & "\PosParametre.ini")
-            WriteINI("OKCINGENICO", "BANKBKMID3", Split(posbanka3.Text & "#", "#")(1), Application.StartupPath & "\PosParametre.ini")
-        End If
+        WriteINI("OKCINGENICO", "BANK3", CStr(posbanka3.SelectedIndex), Application.StartupPath & "\PosParametre.ini")
+        WriteINI("OKCINGENICO", "BANKBKMID3", Split(posbanka3.Text & "#", "#")(1), Application.StartupPath & "\PosParametre.ini")
     End Sub
 
     Private Sub posbanka4_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles posbanka4.DropDownClosed
-        If posbanka4.SelectedIndex > -1 Then
-            WriteINI("OKCINGENICO", "BANK4", CStr(posbanka4.SelectedIndex), Application.StartupPath & "\PosParametre.ini")
-            WriteINI("OKCINGENICO", "BANKBKMID4", Split(posbanka4.Text & "#", "#")(1), Application.StartupPath & "\PosParametre.ini")
-        End If
+        WriteINI("OKCINGENICO", "BANK4", CStr(posbanka4.SelectedIndex), Application.StartupPath & "\PosParametre.ini")
+        WriteINI("OKCINGENICO", "BANKBKMID4", Split(posbanka4.Text & "#", "#")(1), Application.StartupPath & "\PosParametre.ini")
     End Sub
 
     Private Sub posbanka5_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles posbanka5.DropDownClosed
-        If posbanka5.SelectedIndex > -1 Then
-            WriteINI("OKCINGENICO", "BANK5", CStr(posbanka5.SelectedIndex), Application.StartupPath & "\PosParametre.ini")
-            WriteINI("OKCINGENICO", "BANKBKMID5", Split(posbanka5.Text & "#", "#")(1), Application.StartupPath & "\PosParametre.ini")
-        End If
+        WriteINI("OKCINGENICO", "BANK5", CStr(posbanka5.SelectedIndex), Application.StartupPath & "\PosParametre.ini")
+        WriteINI("OKCINGENICO", "BANKBKMID5", Split(posbanka5.Text & "#", "#")(1), Application.StartupPath & "\PosParametre.ini")
     End Sub
 
     Private Sub posbanka6_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles posbanka6.DropDownClosed
-        If posbanka6.SelectedIndex > -1 Then
-            WriteINI("OKCINGENICO", "BANK6", CStr(posbanka6.SelectedIndex), Application.StartupPath & "\PosParametre.ini")
-            WriteINI("OKCINGENICO", "BANKBKMID6", Split(posbanka6.Text & "#", "#")(1), Application.StartupPath & "\PosParametre.ini")
-        End If
+        WriteINI("OKCINGENICO", "BANK6", CStr(posbanka6.SelectedIndex), Application.StartupPath & "\PosParametre.ini")
+        WriteINI("OKCINGENICO", "BANKBKMID6", Split(posbanka6.Text & "#", "#")(1), Application.StartupPath & "\PosParametre.ini")
     End Sub
 
     Private Sub posbanka7_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles posbanka7.DropDownClosed
-        If posbanka7.SelectedIndex > -1 Then
-            WriteINI("OKCINGENICO", "BANK7", CStr(posbanka7.SelectedIndex), Application.StartupPath & "\PosParametre.ini")
-            WriteINI("OKCINGENICO", "BANKBKMID7", Split(posbanka7.Text & "#", "#")(1), Application.StartupPath & "\PosParametre.ini")
-        End If
+        WriteINI("OKCINGENICO", "BANK7", CStr(posbanka7.SelectedIndex), Application.StartupPath & "\PosParametre.ini")
+        WriteINI("OKCINGENICO", "BANKBKMID7", Split(posbanka7.Text & "#", "#")(1), Application.StartupPath & "\PosParametre.ini")
     End Sub
 
     Private Sub posbanka8_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles posbanka8.DropDownClosed
-        If posbanka8.SelectedIndex > -1 Then
-            WriteINI("OKCINGENICO", "BANK8", CStr(posbanka8.SelectedIndex), Application.StartupPath & "\PosParametre.ini")
-            WriteINI("OKCINGENICO", "BANKBKMID8", Split(posbanka8.Text & "#", "#")(1), Application.StartupPath & "\PosParametre.ini")
-        End If
+        WriteINI("OKCINGENICO", "BANK8", CStr(posbanka8.SelectedIndex), Application.StartupPath & "\PosParametre.ini")
+        WriteINI("OKCINGENICO", "BANKBKMID8", Split(posbanka8.Text & "#", "#")(1), Application.StartupPath & "\PosParametre.ini")
     End Sub
 
     Private Sub posbanka9_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles posbanka9.DropDownClosed
-        If posbanka9.SelectedIndex > -1 Then
-            WriteINI("OKCINGENICO", "BANK9", CStr(posbanka9.SelectedIndex), Application.StartupPath & "\PosParametre.ini")
-            WriteINI("OKCINGENICO", "BANKBKMID9", Split(posbanka9.Text & "#", "#")(1), Application.StartupPath & "\PosParametre.ini")
-        End If
+        WriteINI("OKCINGENICO", "BANK9", CStr(posbanka9.SelectedIndex), Application.StartupPath & "\PosParametre.ini")
+        WriteINI("OKCINGENICO", "BANKBKMID9", Split(posbanka9.Text & "#", "#")(1), Application.StartupPath & "\PosParametre.ini")
     End Sub
 
     Private Sub posbanka10_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles posbanka10.DropDownClosed
-        If posbanka10.SelectedIndex > -1 Then
-            WriteINI("OKCINGENICO", "BANK10", CStr(posbanka10.SelectedIndex), Application.StartupPath & "\PosParametre.ini")
-            WriteINI("OKCINGENICO", "BANKBKMID10", Split(posbanka10.Text & "#", "#")(1), Application.StartupPath & "\PosParametre.ini")
-        End If
+        WriteINI("OKCINGENICO", "BANK10", CStr(posbanka10.SelectedIndex), Application.StartupPath & "\PosParametre.ini")
+        WriteINI("OKCINGENICO", "BANKBKMID10", Split(posbanka10.Text & "#", "#")(1), Application.StartupPath & "\PosParametre.ini")
     End Sub
 
     Private Sub rposbanka1_Closed(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.Controls.ClosedEventArgs) Handles rposbanka1.Closed

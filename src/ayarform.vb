@@ -46,23 +46,10 @@ Partial Public Class ayarform
         ' already in the dropdowns.
         bilgifisitasarimyukle()
         ayaryukle()
-
-        ' From here on a change in a field is the user's, and the register tab writes it.
-        yukleniyor = False
-        servissifretex.Properties.PasswordChar = "*"c
         ' The Yedekler group's small close button has only an image, and the images are blank here:
-        ' it shows an X, at its designed height so that the X is drawn.
+        ' it shows an X.
         SimpleButton9.Text = "X"
-        SimpleButton9.Height = 24
-        Me.AcceptButton = SimpleButton10
-        Me.ActiveControl = servissifretex
     End Sub
-
-    ''' <summary>
-    ''' True while the form is built and loaded, so that the values loading puts in the fields are
-    ''' not written back to PosParametre.ini by their change handlers.
-    ''' </summary>
-    Private yukleniyor As Boolean = True
 
     ''' <summary>
     ''' The service password is kept in Setting.ini as [Setting] ServisSifre, as it is typed. A new
@@ -71,7 +58,6 @@ Partial Public Class ayarform
     Private Sub SimpleButton10_Click(sender As System.Object, e As System.EventArgs) Handles SimpleButton10.Click
         If servissifretex.Text = ReadINI("Setting", "ServisSifre", Application.StartupPath & "\Setting.ini") Then
             Panel1.Visible = False
-            Me.AcceptButton = Nothing
         Else
             MsgBox("Servis Şifresi Hatalı")
             servissifretex.Text = ""
@@ -356,8 +342,8 @@ Partial Public Class ayarform
     End Sub
 
     ''' <summary>
-    ''' Shows the Yedekler group with the copies kept in \Yedek on the server, newest first. The
-    ''' copies of every till are listed, so a new till can take over the settings of another.
+    ''' Shows the Yedekler group with the copies kept in \Yedek on the server, as the server lists
+    ''' them. The copies of every till are listed, so a new till can take over the settings of another.
     ''' </summary>
     Private Sub SimpleButton7_Click(sender As System.Object, e As System.EventArgs) Handles SimpleButton7.Click
         Dim yedekler As New List(Of String)
@@ -377,7 +363,6 @@ Partial Public Class ayarform
             If ftp IsNot Nothing Then ftp.Close()
         End Try
 
-        yedekler.Sort(Function(a, b) yedektarihi(b).CompareTo(yedektarihi(a)))
         ftpliste.Items.Clear()
         For Each dosya As String In yedekler
             ftpliste.Items.Add(dosya)
@@ -388,19 +373,6 @@ Partial Public Class ayarform
             MsgBox("Sunucuda Yedek Bulunamadı")
         End If
     End Sub
-
-    ''' <summary>
-    ''' The time in a copy's name, Setting_kkk_dd.MM.yyyy_HH.mm.ini; a name not made so gives the
-    ''' earliest date and goes to the end of the list.
-    ''' </summary>
-    Function yedektarihi(ad As String) As Date
-        Try
-            Dim parca() As String = Split(Replace(ad, ".ini", ""), "_")
-            Return Date.ParseExact(parca(2) & "_" & parca(3), "dd.MM.yyyy_HH.mm", Globalization.CultureInfo.InvariantCulture)
-        Catch
-            Return Date.MinValue
-        End Try
-    End Function
 
     ''' <summary>
     ''' Puts the chosen copy back as Setting.ini, shows it in the dialog and reads the settings
@@ -428,9 +400,7 @@ Partial Public Class ayarform
         File.Copy(gecici, Application.StartupPath & "\Setting.ini", True)
         File.Delete(gecici)
 
-        yukleniyor = True
         ayaryukle()
-        yukleniyor = False
         ayaroku()
         GroupControl3.Visible = False
         MsgBox("Yedek Geri Yüklendi" & vbCrLf & ad)
@@ -462,10 +432,10 @@ Partial Public Class ayarform
     ''' <summary>
     ''' A report layout and where it goes (Ekran "1", Yazıcı "2") belong together: a layout chosen
     ''' while its place is still unset ("0") goes to the screen, and with no layout no place is
-    ''' kept. A place already chosen stays. Values loaded from Setting.ini are shown as they are.
+    ''' kept. A place already chosen stays. Loading reads each layout before its place, so the stored
+    ''' place is shown.
     ''' </summary>
     Sub raporyeri(rapor As DevExpress.XtraEditors.ComboBoxEdit, yer As DevExpress.XtraEditors.RadioGroup)
-        If yukleniyor Then Exit Sub
         If rapor.Text = "" Then
             yer.EditValue = "0"
         ElseIf CStr(yer.EditValue) <> "1" And CStr(yer.EditValue) <> "2" Then

@@ -38,7 +38,7 @@ Module ingenicomodul
     Dim iccport As Integer = 0
     Dim wsadres As String = ""
 
-    Private Function iccadres() As String
+    Public Function iccadres() As String
         Dim adres As String = ""
         Try
             adres = ReadINI("ICC", "Adres", Application.StartupPath & "\PosParametre.ini")

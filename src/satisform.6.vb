@@ -218,18 +218,12 @@ Partial Public Class satisform
             Case Keys.F4
                 topcek.Checked = Not topcek.Checked
                 fiyatlistesi()
-            Case Keys.F5
-                caributton.PerformClick()
-            Case Keys.F6
-                SimpleButton2.PerformClick()
             Case Keys.F11
                 SimpleButton38_Click(sender, e)
             Case Keys.F12
                 SimpleButton18_Click(sender, e)
             Case Keys.Delete
                 SimpleButton3_Click(sender, e)
-            Case Keys.Control Or Keys.T
-                SimpleButton22.PerformClick()
             Case Else
                 Return
         End Select

@@ -237,9 +237,7 @@ Partial Public Class satisform
         If usercombo.Properties.Items.Count = 0 Then kullaniciyukle()
         Dim kapali As Boolean = False
         If ReadINI("OKCINGENICO", "ONFLAG", Application.StartupPath & "\PosParametre.ini") = "1" Then
-            ' The register program's address, as ingenicomodul reads it.
-            Dim adres As String = ReadINI("ICC", "Adres", Application.StartupPath & "\PosParametre.ini")
-            If adres = "" Then adres = "ws://127.0.0.1:9190/"
+            Dim adres As String = ingenicomodul.iccadres()
             Using tcp As New Net.Sockets.TcpClient
                 Try
                     kapali = Not tcp.ConnectAsync(New Uri(adres).Host, New Uri(adres).Port).Wait(300)

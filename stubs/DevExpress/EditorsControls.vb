@@ -37,9 +37,7 @@ Namespace DevExpress.XtraEditors.Controls
 
     Public Partial Class EditorButton
         Public Sub New(kind As ButtonPredefines)
-            Me.Kind = kind
         End Sub
-        Public Property Kind As ButtonPredefines
     End Class
 
     Public Partial Class EditorButtonCollection

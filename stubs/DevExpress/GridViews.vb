@@ -129,10 +129,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Return GetRowCellValue(rowHandle, column.FieldName)
         End Function
 
-        Public Sub MoveFirst()
-            FocusedRowHandle = 0
-        End Sub
-
         Public Sub MoveLast()
             FocusedRowHandle = RowCount - 1
         End Sub

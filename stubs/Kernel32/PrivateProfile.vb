@@ -2,8 +2,7 @@
 ' cannot load. Module1's ReadINI and WriteINI call these two functions as they called the API.
 ' They read and write real INI files: [section] and key=value lines, sections and keys found
 ' without regard to case, lines starting with ";" taken as comments. Text is UTF-8 so Turkish
-' letters survive; a file that is not valid UTF-8 (written by the Windows program) is read in
-' the Turkish Windows code page. Paths may use "\" as the program writes them.
+' letters survive. Paths may use "\" as the program writes them.
 Imports System.IO
 Imports System.Text
 
@@ -102,12 +101,7 @@ Module PrivateProfile
             Return Nothing
         End Try
 
-        Dim metin As String
-        Try
-            metin = New UTF8Encoding(False, True).GetString(veri)
-        Catch ex As DecoderFallbackException
-            metin = Encoding.GetEncoding(1254).GetString(veri)
-        End Try
+        Dim metin As String = New UTF8Encoding(False).GetString(veri)
         If metin.Length > 0 AndAlso metin(0) = ChrW(&HFEFF) Then metin = metin.Substring(1)
 
         Dim satirlar As New List(Of String)(metin.Replace(vbCrLf, vbLf).Replace(vbCr, vbLf).Split(ChrW(10)))

@@ -3,8 +3,7 @@
 ' 127.0.0.1 (port given by the program, else from iccontrol.ini, default 9190). It acts as one
 ' register: it answers a scan, pairs, reports its banks and VAT departments, takes a sale and its
 ' payments and closes the receipt. Its register, banks, departments and counters are kept in
-' iccontrol.ini beside the exe (a plain default is written on first start); closed and cancelled
-' receipts go to iccontrol_EJ.txt.
+' iccontrol.ini beside the exe (a plain default is written on first start).
 '
 ' Wire protocol, one text message per line:
 '   program -> register: the commands as the program writes them, fields joined by "|"

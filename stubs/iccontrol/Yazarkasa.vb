@@ -1,6 +1,7 @@
-' The register itself: pairing, the open receipt, its payments and counters. One command in, the
-' lines to send back out (see Program.vb for the protocol). Amounts are read and written the
-' Turkish way ("1.234,50"), whatever the machine's culture.
+' Stand-in for the Ingenico cash register (a device, not rebuilt here): the register itself,
+' pairing, the open receipt, its payments and counters. One command in, the lines to send back
+' out (see Program.vb for the protocol). Amounts are read and written the Turkish way
+' ("1.234,50"), whatever the machine's culture.
 Imports System.Globalization
 Imports System.IO
 
@@ -180,7 +181,6 @@ Module Yazarkasa
         Dim islem As String = Alan(p, 1)
         If islem = "SatisClear" Then
             If fisacik Then
-                Ejyaz("IPTAL", "Yeni satış: açık fiş iptal edildi")
                 cevap.Add("Message|Açık fiş iptal edildi")
             End If
             FisSifirla()
@@ -325,7 +325,6 @@ Module Yazarkasa
             cevap.Add("Error|İptal edilecek açık fiş yok.")
             Exit Sub
         End If
-        Ejyaz("IPTAL", "Fiş iptal edildi")
         FisSifirla()
         cevap.Add("Message|Fiş iptal edildi")
         cevap.Add("OdemeListesiClear")
@@ -358,7 +357,6 @@ Module Yazarkasa
         Dim ejno As String = Ayarlar.Deger("Sayac", "EJNo")
         If ejno = "" Then ejno = "1"
         Dim simdi As DateTime = DateTime.Now
-        Ejyaz("FIS NO:" & fno & " Z NO:" & zno & " EKU NO:" & ejno, "")
         FisSifirla()
         cevap.Add("FisBilgileri|FNo|" & fno)
         cevap.Add("FisBilgileri|ZNo|" & zno)
@@ -372,33 +370,8 @@ Module Yazarkasa
     Sub ZRaporu(ByVal cevap As List(Of String))
         Dim zno As Integer = 1
         Integer.TryParse(Ayarlar.Deger("Sayac", "ZNo"), zno)
-        Dim fisler As String = Ayarlar.Deger("Sayac", "FisNo")
-        Ejyaz("Z RAPORU Z NO:" & zno & " FIS SAYISI:" & If(fisler = "", "0", fisler), "")
         Ayarlar.Yaz("Sayac", "ZNo", CStr(zno + 1))
         Ayarlar.Yaz("Sayac", "FisNo", "0")
         cevap.Add("Message|Z Raporu alındı: Z NO " & zno)
-    End Sub
-
-    ''' <summary>Appends the receipt as printed to the electronic journal file.</summary>
-    Sub Ejyaz(ByVal baslik As String, ByVal not1 As String)
-        Try
-            Dim sb As New Text.StringBuilder
-            sb.AppendLine("----------------------------------------")
-            sb.AppendLine(DateTime.Now.ToString("dd.MM.yyyy HH:mm:ss", tr) & " " & baslik)
-            For Each s As Satir In satirlar
-                sb.AppendLine(s.Urun & " %" & s.Kdv.ToString(tr) & " " & s.Miktar.ToString(tr) & " x " & Yaz(s.Fiyat) & If(s.Indirim <> 0, " " & s.IndirimAck & " -" & Yaz(s.Indirim), "") & " = " & Yaz(s.Tutar))
-            Next
-            sb.AppendLine("TOPLAM " & Yaz(fistoplam))
-            For Each o As Odeme In odemeler
-                sb.AppendLine(o.Tur & If(o.BankaAd <> "", " " & o.BankaAd, "") & " " & Yaz(o.Tutar))
-            Next
-            For Each m As KeyValuePair(Of String, String) In altmesajlar
-                sb.AppendLine(m.Value)
-            Next
-            If not1 <> "" Then sb.AppendLine(not1)
-            File.AppendAllText(Path.Combine(Program.klasor, "iccontrol_EJ.txt"), sb.ToString, New Text.UTF8Encoding(False))
-        Catch ex As Exception
-            Logla("EJ: " & ex.Message)
-        End Try
     End Sub
 End Module

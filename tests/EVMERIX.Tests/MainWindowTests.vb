@@ -1,27 +1,5 @@
-' The main window's other buttons: registration, theme, print design (issue 12).
+' The main window's other buttons: theme, print design (issue 12).
 Public Class MainWindowTests
-    <Fact>
-    Public Sub KayitHerAnahtariReddeder()
-        Ortam.Hazirla()
-        Dim kayit As Form = Nothing
-        Dim t As New Timer With {.Interval = 200}
-        AddHandler t.Tick, Sub()
-                               Dim f = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.Text = "Program Kayıt")
-                               If f Is Nothing OrElse kayit IsNot Nothing Then Return
-                               kayit = f
-                               f.Controls("anahtar").Text = "AAAA-BBBB-CCCC-DDDD"
-                               Ortam.MesajlariKapat(f)
-                               CType(f.Controls("kaydet"), Button).PerformClick()
-                               f.Close()
-                           End Sub
-        t.Start()
-        Dim ana As New anaform
-        Cagir(ana, "BarButtonItem8_ItemClick_1", ana, New DevExpress.XtraBars.ItemClickEventArgs(ana.BarButtonItem8, Nothing))
-        t.Stop()
-        Assert.NotNull(kayit)
-        Assert.Contains(Ortam.Mesajlar, Function(m) m.Contains("geçersiz"))
-    End Sub
-
     <Fact>
     Public Sub TemaAcikPencerelereUygulanir()
         Dim acik As New fislerform

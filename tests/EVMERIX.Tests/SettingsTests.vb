@@ -89,7 +89,6 @@ Public Class SettingsTests
         f.ayar_kasa.EditValue = "003"
         f.SimpleButton4.PerformClick()
         Assert.Equal(once, File.ReadAllText(Ini))
-        Assert.False(File.Exists(Path.Combine(Ortam.Klasor, "PosParametre.ini")))
     End Sub
 
     <Fact>

@@ -38,6 +38,17 @@ Module ingenicomodul
     Dim iccport As Integer = 0
     Dim wsadres As String = ""
 
+    ''' <summary>True when the register program takes a connection on adres within ms milliseconds.</summary>
+    Public Function iccdinliyor(adres As Uri, ms As Integer) As Boolean
+        Using tcp As New Net.Sockets.TcpClient
+            Try
+                Return tcp.ConnectAsync(adres.Host, adres.Port).Wait(ms)
+            Catch
+                Return False
+            End Try
+        End Using
+    End Function
+
     Public Function iccadres() As String
         Dim adres As String = ""
         Try
@@ -117,13 +128,7 @@ Module ingenicomodul
                 Catch
                 End Try
             End If
-            Dim tcp As New Net.Sockets.TcpClient
-            Try
-                If tcp.ConnectAsync(adres.Host, adres.Port).Wait(500) Then Exit Sub
-            Catch
-            Finally
-                tcp.Close()
-            End Try
+            If iccdinliyor(adres, 500) Then Exit Sub
             Dim exe As String = Path.Combine(Application.StartupPath, "iccontrol.exe")
             If Not File.Exists(exe) Then
                 OkcLog("iccontrol.exe bulunamadı: " & exe)

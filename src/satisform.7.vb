@@ -238,13 +238,11 @@ Partial Public Class satisform
         Dim kapali As Boolean = False
         If ReadINI("OKCINGENICO", "ONFLAG", Application.StartupPath & "\PosParametre.ini") = "1" Then
             Dim adres As String = ingenicomodul.iccadres()
-            Using tcp As New Net.Sockets.TcpClient
-                Try
-                    kapali = Not tcp.ConnectAsync(New Uri(adres).Host, New Uri(adres).Port).Wait(300)
-                Catch
-                    kapali = True
-                End Try
-            End Using
+            Try
+                kapali = Not ingenicomodul.iccdinliyor(New Uri(adres), 300)
+            Catch
+                kapali = True
+            End Try
             Label21.Text = "Yazarkasa programına ulaşılamıyor (" & adres & ")"
         End If
         iccpanel.Height = Label21.Height

@@ -359,7 +359,6 @@ Namespace DevExpress.XtraBars
         Friend Sub SetValueFromEditor(sender As Object, value As Object)
             If Showing OrElse Object.Equals(_value, value) Then Return
             EditValue = value
-            If Edit IsNot Nothing Then Edit.RaiseEditValueChanged(sender, EventArgs.Empty)
         End Sub
     End Class
 

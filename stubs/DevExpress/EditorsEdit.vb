@@ -50,7 +50,6 @@ Namespace DevExpress.XtraEditors
         Protected Overrides Sub OnTextChanged(e As EventArgs)
             MyBase.OnTextChanged(e)
             RaiseEvent EditValueChanged(Me, EventArgs.Empty)
-            _properties.RaiseEditValueChanged(Me, EventArgs.Empty)
         End Sub
         ' A field in an open pop-up has no form around it under Mono, where Select would not reach it: it takes the keyboard itself.
         Protected Overrides Sub [Select](directed As Boolean, forward As Boolean)
@@ -162,9 +161,7 @@ Namespace DevExpress.XtraEditors
             Dim klavye = GetType(ToolStrip).GetProperty("KeyboardActive", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
             If klavye IsNot Nothing Then klavye.SetValue(_drop, False)
             If _drop.ContainsFocus AndAlso CanFocus Then Focus()
-            Dim args As New ClosedEventArgs()
-            RaiseEvent Closed(Me, args)
-            Properties.RaiseClosed(Me, args)
+            RaiseEvent Closed(Me, New ClosedEventArgs())
         End Sub
         Protected Overrides Sub OnKeyDown(e As KeyEventArgs)
             If (Properties.CloseUpKey IsNot Nothing AndAlso e.KeyData = Properties.CloseUpKey.Key) OrElse e.KeyData = Keys.F4 Then
@@ -274,13 +271,10 @@ Namespace DevExpress.XtraEditors
         Protected Overrides Sub OnTextChanged(e As EventArgs)
             MyBase.OnTextChanged(e)
             RaiseEvent EditValueChanged(Me, EventArgs.Empty)
-            _properties.RaiseEditValueChanged(Me, EventArgs.Empty)
         End Sub
         Protected Overrides Sub OnDropDownClosed(e As EventArgs)
             MyBase.OnDropDownClosed(e)
-            Dim args As New ClosedEventArgs()
-            RaiseEvent Closed(Me, args)
-            _properties.RaiseClosed(Me, args)
+            RaiseEvent Closed(Me, New ClosedEventArgs())
         End Sub
     End Class
 

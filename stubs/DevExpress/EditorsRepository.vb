@@ -28,14 +28,10 @@ Namespace DevExpress.XtraEditors.Repository
                 OnChanged()
             End Set
         End Property
-        Public Event EditValueChanged As EventHandler
         ' Tells the editor that shows these settings to take them again.
         Friend Event Changed As EventHandler
         Protected Friend Sub OnChanged()
             RaiseEvent Changed(Me, EventArgs.Empty)
-        End Sub
-        Protected Friend Sub RaiseEditValueChanged(sender As Object, e As EventArgs)
-            RaiseEvent EditValueChanged(sender, e)
         End Sub
         Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
         End Sub

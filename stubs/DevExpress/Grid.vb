@@ -304,7 +304,7 @@ Namespace DevExpress.XtraGrid
             If _table.RowHeadersWidth <> w Then _table.RowHeadersWidth = w
         End Sub
 
-        ' The footer shows the columns' summaries (Sum, Count, Average, Min, Max) over all rows.
+        ' The footer shows the columns' summaries (Sum, Count) over all rows.
         Private Sub UpdateFooter()
             Dim v As GridView = TryCast(_view, GridView)
             If v Is Nothing OrElse Not v.OptionsView.ShowFooter Then Return
@@ -321,12 +321,9 @@ Namespace DevExpress.XtraGrid
                         If o IsNot Nothing AndAlso Not IsDBNull(o) AndAlso Double.TryParse(o.ToString(), d) Then values.Add(d)
                     Next
                     Dim result As Double = 0
-                    Select Case s.SummaryType.ToString()
-                        Case "Sum" : result = values.Sum()
-                        Case "Count" : result = n
-                        Case "Average" : result = If(values.Count > 0, values.Average(), 0)
-                        Case "Min" : result = If(values.Count > 0, values.Min(), 0)
-                        Case "Max" : result = If(values.Count > 0, values.Max(), 0)
+                    Select Case s.SummaryType
+                        Case DevExpress.Data.SummaryItemType.Sum : result = values.Sum()
+                        Case DevExpress.Data.SummaryItemType.Count : result = n
                         Case Else : Continue For
                     End Select
                     Dim text As String
@@ -357,12 +354,8 @@ Namespace DevExpress.XtraGrid
             If e.ColumnIndex <> -1 OrElse e.RowIndex < 0 Then Return
             Dim v As GridView = TryCast(_view, GridView)
             If v Is Nothing Then Return
-            Dim args As New RowIndicatorCustomDrawEventArgs(e.Graphics, e.CellBounds, e.RowIndex, If(_table.RowHeadersDefaultCellStyle.Font, Font))
+            Dim args As New RowIndicatorCustomDrawEventArgs(e.Graphics, e.RowIndex, If(_table.RowHeadersDefaultCellStyle.Font, Font))
             v.RaiseCustomDrawRowIndicator(args)
-            If args.Handled Then
-                e.Handled = True
-                Return
-            End If
             e.PaintBackground(e.ClipBounds, False)
             If args.Info.ImageIndex >= 0 Then e.PaintContent(e.ClipBounds)
             If args.Info.DisplayText <> "" Then

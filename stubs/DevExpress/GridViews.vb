@@ -124,11 +124,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Return GridControl.RowValue(rowHandle, fieldName)
         End Function
 
-        Public Function GetRowCellValue(rowHandle As Integer, column As GridColumn) As Object
-            If column Is Nothing Then Return Nothing
-            Return GetRowCellValue(rowHandle, column.FieldName)
-        End Function
-
         Public Sub MoveLast()
             FocusedRowHandle = RowCount - 1
         End Sub
@@ -189,27 +184,22 @@ Namespace DevExpress.XtraGrid.Views.Grid
     Public Partial Class RowIndicatorCustomDrawEventArgs
         Inherits EventArgs
 
-        Public Sub New(graphics As Graphics, bounds As Rectangle, rowHandle As Integer, font As Font)
+        Public Sub New(graphics As Graphics, rowHandle As Integer, font As Font)
             Me.Graphics = graphics
-            Me.Bounds = bounds
             Me.RowHandle = rowHandle
             Appearance.Font = font
-            Info.Bounds = bounds
         End Sub
 
         Public ReadOnly Property Graphics As Graphics
-        Public ReadOnly Property Bounds As Rectangle
         Public ReadOnly Property RowHandle As Integer
         Public ReadOnly Property Appearance As New DevExpress.Utils.AppearanceObject
         Public ReadOnly Property Info As New IndicatorObjectInfoArgs
-        Public Property Handled As Boolean
     End Class
 
     Public Partial Class IndicatorObjectInfoArgs
         Public Property DisplayText As String = ""
         Public Property ImageIndex As Integer = 0
         Public Property IsRowIndicator As Boolean = True
-        Public Property Bounds As Rectangle
     End Class
 
     Public Partial Class GridViewAppearances

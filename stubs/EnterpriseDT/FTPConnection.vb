@@ -11,12 +11,10 @@ Imports FluentFTP
 Namespace EnterpriseDT.Net.Ftp
 
     Public Enum FTPConnectMode
-        ACTIVE
         PASV
     End Enum
 
     Public Enum FTPTransferType
-        ASCII
         BINARY
     End Enum
 
@@ -63,16 +61,12 @@ Namespace EnterpriseDT.Net.Ftp
         Public Sub Connect()
             Close()
             Dim c As New Istemci(ServerAddress, UserName, Password, ServerPort)
-            If ConnectMode = FTPConnectMode.ACTIVE Then
-                c.Config.DataConnectionType = FtpDataConnectionType.PORT
-            Else
-                c.Config.DataConnectionType = FtpDataConnectionType.PASV
-            End If
+            c.Config.DataConnectionType = FtpDataConnectionType.PASV
             Try
                 c.Connect()
                 ' A session starts in ASCII, and some servers refuse SIZE (used by Exists and
-                ' GetSize) in ASCII, so the chosen type is set at once.
-                c.TurAyarla(VeriTuru())
+                ' GetSize) in ASCII, so binary is set at once.
+                c.TurAyarla(FtpDataType.Binary)
             Catch
                 c.Dispose()
                 Throw
@@ -124,14 +118,14 @@ Namespace EnterpriseDT.Net.Ftp
 
         Public Sub DownloadFile(localPath As String, remoteFile As String)
             Dim c As FtpClient = Baglanti()
-            c.Config.DownloadDataType = VeriTuru()
+            c.Config.DownloadDataType = FtpDataType.Binary
             Dim durum As FtpStatus = c.DownloadFile(YerelYol(localPath), UzakYol(remoteFile), FtpLocalExists.Overwrite, FtpVerify.None, AddressOf Ilerleme)
             If durum = FtpStatus.Failed Then Throw New IO.IOException("Download failed: " & remoteFile)
         End Sub
 
         Public Sub UploadFile(localPath As String, remoteFile As String)
             Dim c As FtpClient = Baglanti()
-            c.Config.UploadDataType = VeriTuru()
+            c.Config.UploadDataType = FtpDataType.Binary
             Dim durum As FtpStatus = c.UploadFile(YerelYol(localPath), UzakYol(remoteFile), FtpRemoteExists.Overwrite, False, FtpVerify.None, AddressOf Ilerleme)
             If durum = FtpStatus.Failed Then Throw New IO.IOException("Upload failed: " & remoteFile)
         End Sub
@@ -139,11 +133,6 @@ Namespace EnterpriseDT.Net.Ftp
         Private Function Baglanti() As FtpClient
             If client Is Nothing OrElse Not client.IsConnected Then Throw New InvalidOperationException("Not connected to the FTP server")
             Return client
-        End Function
-
-        Private Function VeriTuru() As FtpDataType
-            If TransferType = FTPTransferType.ASCII Then Return FtpDataType.ASCII
-            Return FtpDataType.Binary
         End Function
 
         Private Sub Ilerleme(p As FtpProgress)

@@ -84,18 +84,16 @@ Public Class Baglanti
 End Class
 
 ''' <summary>
-''' The settings file, read whole and written back line by line, so comments and order stay.
+''' The settings file, through the INI stand-in (stubs/Kernel32), so comments and order stay.
 ''' </summary>
 Module Ayarlar
     Dim dosya As String
-    Dim satirlar As New List(Of String)
 
     Public Sub Oku(ByVal yol As String)
         dosya = yol
         If Not File.Exists(dosya) Then
             File.WriteAllText(dosya, Varsayilan(), New Text.UTF8Encoding(False))
         End If
-        satirlar = New List(Of String)(File.ReadAllLines(dosya, New Text.UTF8Encoding(False)))
     End Sub
 
     Function Varsayilan() As String
@@ -134,18 +132,9 @@ Module Ayarlar
 
     ''' <summary>The value of a key, "" when the section or the key is missing.</summary>
     Public Function Deger(ByVal bolum As String, ByVal anahtar As String) As String
-        Dim icinde As Boolean = False
-        For Each s As String In satirlar
-            Dim t As String = s.Trim
-            If t.StartsWith("[") Then
-                icinde = String.Equals(t.Trim("["c, "]"c), bolum, StringComparison.OrdinalIgnoreCase)
-            ElseIf icinde AndAlso t.Contains("=") AndAlso Not t.StartsWith(";") Then
-                If String.Equals(t.Substring(0, t.IndexOf("=")).Trim, anahtar, StringComparison.OrdinalIgnoreCase) Then
-                    Return t.Substring(t.IndexOf("=") + 1).Trim
-                End If
-            End If
-        Next
-        Return ""
+        Dim sb As New Text.StringBuilder(1024)
+        GetPrivateProfileString(bolum, anahtar, "", sb, 1024, dosya)
+        Return sb.ToString
     End Function
 
     ''' <summary>Numbered keys of a section in order (Banka1, Banka2, ...) up to the first gap.</summary>
@@ -162,36 +151,6 @@ Module Ayarlar
     End Function
 
     Public Sub Yaz(ByVal bolum As String, ByVal anahtar As String, ByVal deger As String)
-        Dim icinde As Boolean = False
-        Dim son As Integer = -1
-        For i As Integer = 0 To satirlar.Count - 1
-            Dim t As String = satirlar(i).Trim
-            If t.StartsWith("[") Then
-                icinde = String.Equals(t.Trim("["c, "]"c), bolum, StringComparison.OrdinalIgnoreCase)
-                If icinde Then son = i
-            ElseIf icinde Then
-                If t <> "" AndAlso Not t.StartsWith(";") Then son = i
-                If t.Contains("=") AndAlso Not t.StartsWith(";") AndAlso String.Equals(t.Substring(0, t.IndexOf("=")).Trim, anahtar, StringComparison.OrdinalIgnoreCase) Then
-                    satirlar(i) = anahtar & "=" & deger
-                    Kaydet()
-                    Exit Sub
-                End If
-            End If
-        Next
-        If son = -1 Then
-            satirlar.Add("[" & bolum & "]")
-            satirlar.Add(anahtar & "=" & deger)
-        Else
-            satirlar.Insert(son + 1, anahtar & "=" & deger)
-        End If
-        Kaydet()
-    End Sub
-
-    Sub Kaydet()
-        Try
-            File.WriteAllLines(dosya, satirlar.ToArray, New Text.UTF8Encoding(False))
-        Catch ex As Exception
-            Logla("iccontrol.ini: " & ex.Message)
-        End Try
+        If WritePrivateProfileString(bolum, anahtar, deger, dosya) = 0 Then Logla("iccontrol.ini yazılamadı: " & dosya)
     End Sub
 End Module

@@ -10,13 +10,11 @@ Module Yazarkasa
     ReadOnly kilit As New Object
 
     Class Satir
-        Public Barkod As String
         Public Urun As String
         Public Kdv As Decimal
         Public Miktar As Decimal
         Public Fiyat As Decimal
         Public Indirim As Decimal
-        Public IndirimAck As String
         Public Tutar As Decimal
     End Class
 
@@ -33,8 +31,6 @@ Module Yazarkasa
 
     ' The receipt being built (SatisClear .. SatisGonder) and, once sent, being paid.
     Dim satirlar As New List(Of Satir)
-    Dim altmesajlar As New SortedDictionary(Of String, String)
-    Dim barkodyazdir As String = ""
     Dim fisacik As Boolean = False
     Dim fistoplam As Decimal = 0
     Dim odemeler As New List(Of Odeme)
@@ -56,8 +52,7 @@ Module Yazarkasa
                         If Eslenmis(cevap) Then OdemeAl("NAKIT", "1", "", "", Alan(p, 1), "", cevap)
                     Case "Kredi"
                         ' Kredi|bank|transaction type|amount|instalments|: the bank is its position in
-                        ' the list the register reported (1 = first, as the settings form stores it)
-                        ' or its id.
+                        ' the list the register reported (1 = first, as the settings form stores it).
                         If Eslenmis(cevap) Then
                             Dim banka As String = BankaBul(Alan(p, 1))
                             If banka = "" Then
@@ -161,9 +156,6 @@ Module Yazarkasa
         If IsNumeric(anahtar) AndAlso CInt(anahtar) >= 1 AndAlso CInt(anahtar) <= bankalar.Count AndAlso CDbl(anahtar) = CInt(anahtar) Then
             Return bankalar(CInt(anahtar) - 1)
         End If
-        For Each b As String In bankalar
-            If anahtar <> "" AndAlso Split(b, "#").Length > 1 AndAlso Split(b, "#")(1) = anahtar Then Return b
-        Next
         Return ""
     End Function
 
@@ -192,17 +184,15 @@ Module Yazarkasa
         End If
         Select Case islem
             Case "urunbarkoduyazdir"
-                barkodyazdir = Alan(p, 2)
+                ' Whether the register prints the barcodes: it changes nothing here.
             Case "SatisEkle"
                 ' satis|SatisEkle|barcode|name|vat|quantity|unit|price|discount|discount text|
                 Dim s As New Satir
-                s.Barkod = Alan(p, 2)
                 s.Urun = Alan(p, 3)
                 s.Kdv = Tutar(Alan(p, 4))
                 s.Miktar = Tutar(Alan(p, 5))
                 s.Fiyat = Tutar(Alan(p, 7))
                 s.Indirim = Tutar(Alan(p, 8))
-                s.IndirimAck = Alan(p, 9)
                 s.Tutar = Math.Round(s.Miktar * s.Fiyat - s.Indirim, 2)
                 If s.Miktar <= 0 Or s.Tutar < 0 Then
                     Hata("Geçersiz satır: " & s.Urun, cevap)
@@ -232,18 +222,13 @@ Module Yazarkasa
                 cevap.Add("Message|Fiş açıldı: " & satirlar.Count & " satır, toplam " & Yaz(fistoplam))
                 Durum(cevap)
             Case Else
-                If islem.StartsWith("Alt_Mesaj") Then
-                    altmesajlar(islem) = Alan(p, 2)
-                Else
-                    Hata("Bilinmeyen satış komutu: " & islem, cevap)
-                End If
+                ' The receipt's footer lines (Alt_Mesaj...) print on the register alone.
+                If Not islem.StartsWith("Alt_Mesaj") Then Hata("Bilinmeyen satış komutu: " & islem, cevap)
         End Select
     End Sub
 
     Sub FisSifirla()
         satirlar.Clear()
-        altmesajlar.Clear()
-        barkodyazdir = ""
         fisacik = False
         fistoplam = 0
         odemeler.Clear()

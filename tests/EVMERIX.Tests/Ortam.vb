@@ -25,6 +25,27 @@ Module Ortam
         Module1.ayaroku()
     End Sub
 
+    ''' <summary>Serves klasor as the head office's FTP server (user kasa, password sifre) on a free port of this machine, once it takes connections.</summary>
+    Public Function FtpSunucu(klasor As String, ByRef port As Integer) As Process
+        Dim bos As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        bos.Start()
+        port = CType(bos.LocalEndpoint, Net.IPEndPoint).Port
+        bos.Stop()
+        Dim sunucu = Process.Start(New ProcessStartInfo("/usr/bin/python3", "-m pyftpdlib -i 127.0.0.1 -p " & port & " -u kasa -P sifre -d " & klasor & " -w") With {.UseShellExecute = False, .RedirectStandardError = True, .RedirectStandardOutput = True})
+        sunucu.BeginErrorReadLine()
+        sunucu.BeginOutputReadLine()
+        Dim son = Now.AddSeconds(10)
+        Do
+            Try
+                Using t As New Net.Sockets.TcpClient("127.0.0.1", port)
+                End Using
+                Return sunucu
+            Catch When Now < son
+                Threading.Thread.Sleep(100)
+            End Try
+        Loop
+    End Function
+
     ''' <summary>Calls a form's own (Private) handler or method by name with these arguments, as its control would.</summary>
     Public Sub Cagir(nesne As Object, ad As String, ParamArray degerler() As Object)
         Try

@@ -1,8 +1,5 @@
 ' The settings dialog (ayarform): the service password, saving and loading again, closing without
 ' saving, and a backup put back from an FTP server on this machine.
-Imports System.Net
-Imports System.Net.Sockets
-
 Public Class SettingsTests
 
     Private ReadOnly Property Ini As String
@@ -96,11 +93,10 @@ Public Class SettingsTests
         Ortam.Hazirla("[Setting]" & vbLf & "kasa=007" & vbLf & "efatcari=C001" & vbLf & "fatturno=A" & vbLf)
         Dim sunucu As String = Path.Combine(Path.GetTempPath(), "evmerix-yedek-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(sunucu)
-        Dim port As Integer = BosPort()
-        Dim ftpd = Process.Start(New ProcessStartInfo("/usr/bin/python3", "-m pyftpdlib -i 127.0.0.1 -p " & port & " -u kasa -P sifre -w -d " & sunucu) With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True})
+        Dim port As Integer
+        Dim ftpd = Ortam.FtpSunucu(sunucu, port)
         Dim f As ayarform = Nothing
         Try
-            Bekle(port)
             f = Ac()
             Ortam.MesajlariKapat(f)
             f.Serverip.Text = "127.0.0.1"
@@ -128,26 +124,5 @@ Public Class SettingsTests
             ftpd.WaitForExit()
             Directory.Delete(sunucu, True)
         End Try
-    End Sub
-
-    Private Shared Function BosPort() As Integer
-        Dim l As New TcpListener(IPAddress.Loopback, 0)
-        l.Start()
-        Dim port As Integer = CType(l.LocalEndpoint, IPEndPoint).Port
-        l.Stop()
-        Return port
-    End Function
-
-    ''' <summary>Waits until the FTP server takes connections.</summary>
-    Private Shared Sub Bekle(port As Integer)
-        For i As Integer = 1 To 100
-            Try
-                Using c As New TcpClient("127.0.0.1", port)
-                    Return
-                End Using
-            Catch
-                Threading.Thread.Sleep(100)
-            End Try
-        Next
     End Sub
 End Class

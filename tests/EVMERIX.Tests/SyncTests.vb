@@ -19,23 +19,7 @@ Public Class SyncTests
         Directory.CreateDirectory(Path.Combine(sunucuKlasor, "Flag"))
         Directory.CreateDirectory(Path.Combine(sunucuKlasor, "Haraket", yil))
         File.Copy(Path.Combine(Ortam.Klasor, "..", "..", "..", "stubs", "ftpserver", "Data.dbsz"), Path.Combine(sunucuKlasor, "Data.dbsz"))
-        Dim bos As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
-        bos.Start()
-        port = CType(bos.LocalEndpoint, Net.IPEndPoint).Port
-        bos.Stop()
-        sunucu = Process.Start(New ProcessStartInfo("/usr/bin/python3", "-m pyftpdlib -i 127.0.0.1 -p " & port & " -u kasa -P sifre -d " & sunucuKlasor & " -w") With {.UseShellExecute = False, .RedirectStandardError = True, .RedirectStandardOutput = True})
-        sunucu.BeginErrorReadLine()
-        sunucu.BeginOutputReadLine()
-        Dim son = Now.AddSeconds(10)
-        Do
-            Try
-                Using t As New Net.Sockets.TcpClient("127.0.0.1", port)
-                End Using
-                Exit Do
-            Catch When Now < son
-                Threading.Thread.Sleep(100)
-            End Try
-        Loop
+        sunucu = Ortam.FtpSunucu(sunucuKlasor, port)
         For Each ad In {"Server_GuncellemeOkEvent", "Server_GuncellemeEvent", "Server_ProgressEvent"}
             Dim alan = GetType(DataModule1).GetField(ad, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static)
             baglar(alan) = alan.GetValue(Nothing)

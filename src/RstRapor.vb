@@ -37,7 +37,9 @@ Public Class RstRapor
         For i = 0 To satirlar.Length - 1
             Dim r As DataRow = satirlar(i)
             Dim tutar As Double = sayi(r("fiyat")) * sayi(r("miktar"))
-            Dim kdvtutar As Double = sayi(r("nettutar")) - sayi(r("nettutar")) / (1 + sayi(r("kdv")) / 100)
+            ' The line's VAT as the sales screen works it out (satisform.hesapla): the base to two decimals, then its VAT to two decimals.
+            Dim matrah As Double = sayi(para(sayi(r("nettutar")) / (1 + sayi(r("kdv")) / 100)))
+            Dim kdvtutar As Double = sayi(para(matrah * sayi(r("kdv")) / 100))
             top += tutar
             ind += sayi(r("ind"))
             kdv += kdvtutar

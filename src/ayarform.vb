@@ -46,9 +46,6 @@ Partial Public Class ayarform
         ' already in the dropdowns.
         bilgifisitasarimyukle()
         ayaryukle()
-        ' The Yedekler group's small close button has only an image, and the images are blank here:
-        ' it shows an X.
-        SimpleButton9.Text = "X"
     End Sub
 
     ''' <summary>

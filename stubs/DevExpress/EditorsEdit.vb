@@ -49,7 +49,7 @@ Namespace DevExpress.XtraEditors
         End Sub
         Protected Overrides Sub OnTextChanged(e As EventArgs)
             MyBase.OnTextChanged(e)
-            RaiseEvent EditValueChanged(Me, EventArgs.Empty)
+            If Not _properties.IsLoading Then RaiseEvent EditValueChanged(Me, EventArgs.Empty)
         End Sub
         ' A field in an open pop-up has no form around it under Mono, where Select would not reach it: it takes the keyboard itself.
         Protected Overrides Sub [Select](directed As Boolean, forward As Boolean)

@@ -33,9 +33,18 @@ Namespace DevExpress.XtraEditors.Repository
         Protected Friend Sub OnChanged()
             RaiseEvent Changed(Me, EventArgs.Empty)
         End Sub
+        ' Between the designer's BeginInit and EndInit the settings are loading, and the editor raises no change events.
+        Private _loading As Integer
+        Public ReadOnly Property IsLoading As Boolean
+            Get
+                Return _loading > 0
+            End Get
+        End Property
         Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
+            _loading += 1
         End Sub
         Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
+            _loading -= 1
         End Sub
     End Class
 

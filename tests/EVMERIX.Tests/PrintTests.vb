@@ -153,12 +153,15 @@ Public Class PrintTests
         Using f As New satisform
             f.Show()
             Application.DoEvents()
-            f.urunekle("8690504000028")
+            f.urunekle("8690504000011")
+            f.urunekle("4006040000040")
+            ' The slip's VAT is the screen's: each line's base and VAT to two decimals (15,24 unrounded).
+            Assert.Equal("15,23", f.kdvlabel.Text)
             ' A return is saved at once, without the payment dialog.
             f.iadecek.CheckState = CheckState.Checked
             Cagir(f, "SimpleButton6_Click", f.SimpleButton6, Nothing)
             Dim sayfa As String = Assert.Single(Sayfalar())
-            For Each metin In {"BİLGİ FİŞİ", "İade", "Ekmek 350 g", "GENEL TOPLAM : 10,00"}
+            For Each metin In {"BİLGİ FİŞİ", "İade", "Süt 1 L", "Kahve 100 g", "KDV : 15,23", "GENEL TOPLAM : 115,40"}
                 Assert.Contains(metin, sayfa)
             Next
         End Using

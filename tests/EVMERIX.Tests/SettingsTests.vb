@@ -79,6 +79,20 @@ Public Class SettingsTests
     End Sub
 
     <Fact>
+    Public Sub FisLimitiAcilistaKorunur()
+        Ortam.Hazirla()
+        Dim posini As String = Path.Combine(Ortam.Klasor, "PosParametre.ini")
+        File.WriteAllText(posini, "[OKCINGENICO]" & vbLf & "LIMIT=500" & vbLf)
+        Dim f = Ac()
+        Try
+            Assert.Equal("500", f.fislimittutar.Text)
+            Assert.Equal("500", Module1.ReadINI("OKCINGENICO", "LIMIT", posini))
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub VazgecDosyalariOlduguGibiBirakir()
         Ortam.Hazirla()
         Dim once As String = File.ReadAllText(Ini)

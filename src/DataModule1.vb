@@ -178,6 +178,7 @@ Module DataModule1
         RaiseEvent Server_Guncelleme(True)
 
         Dim yenidata As Boolean = False
+        Dim yarim As Boolean = False
         Dim filelist As New List(Of String)
 
         Dim dir As IO.DirectoryInfo
@@ -204,6 +205,8 @@ Module DataModule1
             ' flag folder leads to a download attempt.
             If ftpfilebul(Format(CInt(kasa), "000") & ".gnc") = False Then
 
+                ' Until the archive is unpacked in full, Temp may hold only a part of it.
+                yarim = True
                 filemax = 0
                 ' The archive size is read before the download so progress events have a
                 ' denominator.
@@ -220,7 +223,7 @@ Module DataModule1
                 ' with the Temp folder plus a trailing separator, so an entry named "..\Data\x"
                 ' resolves to StartupPath\Data\x and is logged and skipped rather than written
                 ' outside Temp.
-                Dim zip1 As Ionic.Zip.ZipFile = Ionic.Zip.ZipFile.Read(Application.StartupPath & "\Temp\" & "Data.dbsz")
+                Using zip1 As Ionic.Zip.ZipFile = Ionic.Zip.ZipFile.Read(Application.StartupPath & "\Temp\" & "Data.dbsz")
                 AddHandler zip1.ExtractProgress, AddressOf ExtractProgress
                 AddHandler zip1.ZipError, AddressOf ZipError
                 Dim acilisklasor As String = Path.GetFullPath(Application.StartupPath & "\Temp")
@@ -235,7 +238,8 @@ Module DataModule1
                         ClientLog("GetData:  " & girdi.FileName)
                     End If
                 Next
-                zip1.Dispose()
+                End Using
+                yarim = False
 
                 ' The flag file is written only after extraction has finished. If the download or
                 ' extraction throws, the server flag stays absent and the next run downloads the
@@ -261,9 +265,9 @@ Module DataModule1
             ClientLog("GetData:  " & Err.Description)
         End Try
 
-        ' This runs whether or not the download succeeded, so whatever reached Temp before an
-        ' exception is copied into Data as well.
-        tumdosyaalrial()
+        ' A part of the archive, left by a download or extraction that failed, is not copied into
+        ' Data; the next run downloads it again.
+        If Not yarim Then tumdosyaalrial()
 
         '//Son Hareketi Gönder
         Dim objekt As Object = New Object()
@@ -287,10 +291,9 @@ Module DataModule1
                     SyncLock objekt
 
                         ' Today's receipt file is copied to .tmp and the copy is uploaded, so the
-                        ' upload reads a snapshot rather than the live file. File.Copy here does
-                        ' not overwrite, so a leftover .tmp makes it throw and the Catch skips
-                        ' every remaining day.
-                        System.IO.File.Copy(Application.StartupPath & "\Haraket\" & CStr(Now.Year) & "\" & harakethedef, Application.StartupPath & "\Haraket\" & CStr(Now.Year) & "\" & harakethedef & ".tmp")
+                        ' upload reads a snapshot rather than the live file. A .tmp left by a run
+                        ' that failed is overwritten.
+                        System.IO.File.Copy(Application.StartupPath & "\Haraket\" & CStr(Now.Year) & "\" & harakethedef, Application.StartupPath & "\Haraket\" & CStr(Now.Year) & "\" & harakethedef & ".tmp", True)
                     End SyncLock
                     Dim Info5 As IO.FileInfo = My.Computer.FileSystem.GetFileInfo(Application.StartupPath & "\Haraket\" & CStr(Now.Year) & "\" & harakethedef & ".tmp")
                     filemax = 0

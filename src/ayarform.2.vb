@@ -288,50 +288,68 @@ Partial Public Class ayarform
     End Sub
 
     Private Sub posbanka2_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles posbanka2.DropDownClosed
-        ' BANKn and BANKBKMIDn are written as a pair; after this handler both keys describe the
-        ' same chosen item.
-        WriteINI("OKCINGENICO", "BANK2", CStr(posbanka2.SelectedIndex), Application.StartupPath & "\PosParametre.ini")
-        WriteINI("OKCINGENICO", "BANKBKMID2", Split(posbanka2.Text & "#", "#")(1), Application.StartupPath & "\PosParametre.ini")
+        ' BANKn and BANKBKMIDn are written as a pair, as for list 1 only while an item is selected;
+        ' after this handler both keys describe the same chosen item.
+        If posbanka2.SelectedIndex > -1 Then
+            WriteINI("OKCINGENICO", "BANK2", CStr(posbanka2.SelectedIndex), Application.StartupPath & "\PosParametre.ini")
+            WriteINI("OKCINGENICO", "BANKBKMID2", Split(posbanka2.Text & "#", "#")(1), Application.StartupPath & "\PosParametre.ini")
+        End If
     End Sub
 
     Private Sub posbanka3_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles posbanka3.DropDownClosed
-        WriteINI("OKCINGENICO", "BANK3", CStr(posbanka3.SelectedIndex), Application.StartupPath & "\PosParametre.ini")
-        WriteINI("OKCINGENICO", "BANKBKMID3", Split(posbanka3.Text & "#", "#")(1), Application.StartupPath & "\PosParametre.ini")
+        If posbanka3.SelectedIndex > -1 Then
+            WriteINI("OKCINGENICO", "BANK3", CStr(posbanka3.SelectedIndex), Application.StartupPath & "\PosParametre.ini")
+            WriteINI("OKCINGENICO", "BANKBKMID3", Split(posbanka3.Text & "#", "#")(1), Application.StartupPath & "\PosParametre.ini")
+        End If
     End Sub
 
     Private Sub posbanka4_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles posbanka4.DropDownClosed
-        WriteINI("OKCINGENICO", "BANK4", CStr(posbanka4.SelectedIndex), Application.StartupPath & "\PosParametre.ini")
-        WriteINI("OKCINGENICO", "BANKBKMID4", Split(posbanka4.Text & "#", "#")(1), Application.StartupPath & "\PosParametre.ini")
+        If posbanka4.SelectedIndex > -1 Then
+            WriteINI("OKCINGENICO", "BANK4", CStr(posbanka4.SelectedIndex), Application.StartupPath & "\PosParametre.ini")
+            WriteINI("OKCINGENICO", "BANKBKMID4", Split(posbanka4.Text & "#", "#")(1), Application.StartupPath & "\PosParametre.ini")
+        End If
     End Sub
 
     Private Sub posbanka5_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles posbanka5.DropDownClosed
-        WriteINI("OKCINGENICO", "BANK5", CStr(posbanka5.SelectedIndex), Application.StartupPath & "\PosParametre.ini")
-        WriteINI("OKCINGENICO", "BANKBKMID5", Split(posbanka5.Text & "#", "#")(1), Application.StartupPath & "\PosParametre.ini")
+        If posbanka5.SelectedIndex > -1 Then
+            WriteINI("OKCINGENICO", "BANK5", CStr(posbanka5.SelectedIndex), Application.StartupPath & "\PosParametre.ini")
+            WriteINI("OKCINGENICO", "BANKBKMID5", Split(posbanka5.Text & "#", "#")(1), Application.StartupPath & "\PosParametre.ini")
+        End If
     End Sub
 
     Private Sub posbanka6_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles posbanka6.DropDownClosed
-        WriteINI("OKCINGENICO", "BANK6", CStr(posbanka6.SelectedIndex), Application.StartupPath & "\PosParametre.ini")
-        WriteINI("OKCINGENICO", "BANKBKMID6", Split(posbanka6.Text & "#", "#")(1), Application.StartupPath & "\PosParametre.ini")
+        If posbanka6.SelectedIndex > -1 Then
+            WriteINI("OKCINGENICO", "BANK6", CStr(posbanka6.SelectedIndex), Application.StartupPath & "\PosParametre.ini")
+            WriteINI("OKCINGENICO", "BANKBKMID6", Split(posbanka6.Text & "#", "#")(1), Application.StartupPath & "\PosParametre.ini")
+        End If
     End Sub
 
     Private Sub posbanka7_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles posbanka7.DropDownClosed
-        WriteINI("OKCINGENICO", "BANK7", CStr(posbanka7.SelectedIndex), Application.StartupPath & "\PosParametre.ini")
-        WriteINI("OKCINGENICO", "BANKBKMID7", Split(posbanka7.Text & "#", "#")(1), Application.StartupPath & "\PosParametre.ini")
+        If posbanka7.SelectedIndex > -1 Then
+            WriteINI("OKCINGENICO", "BANK7", CStr(posbanka7.SelectedIndex), Application.StartupPath & "\PosParametre.ini")
+            WriteINI("OKCINGENICO", "BANKBKMID7", Split(posbanka7.Text & "#", "#")(1), Application.StartupPath & "\PosParametre.ini")
+        End If
     End Sub
 
     Private Sub posbanka8_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles posbanka8.DropDownClosed
-        WriteINI("OKCINGENICO", "BANK8", CStr(posbanka8.SelectedIndex), Application.StartupPath & "\PosParametre.ini")
-        WriteINI("OKCINGENICO", "BANKBKMID8", Split(posbanka8.Text & "#", "#")(1), Application.StartupPath & "\PosParametre.ini")
+        If posbanka8.SelectedIndex > -1 Then
+            WriteINI("OKCINGENICO", "BANK8", CStr(posbanka8.SelectedIndex), Application.StartupPath & "\PosParametre.ini")
+            WriteINI("OKCINGENICO", "BANKBKMID8", Split(posbanka8.Text & "#", "#")(1), Application.StartupPath & "\PosParametre.ini")
+        End If
     End Sub
 
     Private Sub posbanka9_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles posbanka9.DropDownClosed
-        WriteINI("OKCINGENICO", "BANK9", CStr(posbanka9.SelectedIndex), Application.StartupPath & "\PosParametre.ini")
-        WriteINI("OKCINGENICO", "BANKBKMID9", Split(posbanka9.Text & "#", "#")(1), Application.StartupPath & "\PosParametre.ini")
+        If posbanka9.SelectedIndex > -1 Then
+            WriteINI("OKCINGENICO", "BANK9", CStr(posbanka9.SelectedIndex), Application.StartupPath & "\PosParametre.ini")
+            WriteINI("OKCINGENICO", "BANKBKMID9", Split(posbanka9.Text & "#", "#")(1), Application.StartupPath & "\PosParametre.ini")
+        End If
     End Sub
 
     Private Sub posbanka10_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles posbanka10.DropDownClosed
-        WriteINI("OKCINGENICO", "BANK10", CStr(posbanka10.SelectedIndex), Application.StartupPath & "\PosParametre.ini")
-        WriteINI("OKCINGENICO", "BANKBKMID10", Split(posbanka10.Text & "#", "#")(1), Application.StartupPath & "\PosParametre.ini")
+        If posbanka10.SelectedIndex > -1 Then
+            WriteINI("OKCINGENICO", "BANK10", CStr(posbanka10.SelectedIndex), Application.StartupPath & "\PosParametre.ini")
+            WriteINI("OKCINGENICO", "BANKBKMID10", Split(posbanka10.Text & "#", "#")(1), Application.StartupPath & "\PosParametre.ini")
+        End If
     End Sub
 
     Private Sub rposbanka1_Closed(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.Controls.ClosedEventArgs) Handles rposbanka1.Closed

@@ -63,8 +63,8 @@ Partial Public Class ayarform
     Sub ayaryukle()
 
         ' A failed read jumps straight to the outer Catch, so every field after it keeps its
-        ' designer default with no message. Only the two CheckState reads that have their own Try
-        ' are isolated this way.
+        ' designer default with no message. Only the CheckState reads, each in its own Try, are
+        ' isolated this way.
         Try
 
             ' All keys come from Setting.ini beside the executable, the same path the save handler
@@ -179,23 +179,24 @@ Partial Public Class ayarform
         ftp.TransferType = EnterpriseDT.Net.Ftp.FTPTransferType.BINARY
 
         ftp.ServerAddress = Serverip.Text 'Sunucu Ip Adres
-        If Trim(ServerPort.Text) <> "" Then
-            ' A port that is not blank but is non-numeric fails in this conversion, before the Try
-            ' below is reached.
-            ftp.ServerPort = ServerPort.Text 'Boş veya Default 21 (Boş olursa default değeri alınır)
-        End If
-        ftp.UserName = ServerUser.Text  'UserName
-        ftp.Password = ServerPassword.Text 'UserPassword
         Try
+            If Trim(ServerPort.Text) <> "" Then
+                ' A port that is not blank but is non-numeric fails in this conversion, and is
+                ' reported as a failed connection.
+                ftp.ServerPort = ServerPort.Text 'Boş veya Default 21 (Boş olursa default değeri alınır)
+            End If
+            ftp.UserName = ServerUser.Text  'UserName
+            ftp.Password = ServerPassword.Text 'UserPassword
             ftp.Connect() 'Sunucuya bağlantı
         Catch
-            ' Err.Description holds the message of the exception caught from Connect.
+            ' Err.Description holds the message of the exception caught from the port or Connect.
             MsgBox("Bağlantı Kurulamadı" & vbCrLf & Err.Description)
             Exit Sub
         End Try
 
         ' This covers the case where Connect returns without throwing but no session is open.
         If ftp.IsConnected = True Then
+            ftp.Close()
             MsgBox("Bağlantı Sağlandı")
         Else
             MsgBox("Bağlantı Kurulamadı")

@@ -247,9 +247,11 @@ Public Class raporformlari
 
     ''' <summary>
     ''' With the handler below, the two buttons act like radio buttons. The checked one is disabled
-    ''' so it can't be clicked off, and Tag keeps "1" for screen or "2" for printer.
+    ''' so it can't be clicked off, and Tag keeps "1" for screen or "2" for printer. Only the button
+    ''' being checked acts; the other's unchecking does nothing more.
     ''' </summary>
     Private Sub CheckButton1_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles CheckButton1.CheckedChanged
+        If Not CheckButton1.Checked Then Return
         CheckButton1.Enabled = False
         CheckButton2.Enabled = True
         CheckButton2.Checked = False
@@ -258,6 +260,7 @@ Public Class raporformlari
     End Sub
 
     Private Sub CheckButton2_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles CheckButton2.CheckedChanged
+        If Not CheckButton2.Checked Then Return
         CheckButton2.Enabled = False
         CheckButton1.Enabled = True
         CheckButton1.Checked = False

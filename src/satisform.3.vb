@@ -94,11 +94,14 @@ Partial Public Class satisform
 
             ' If the font string fails to convert, the colour lines below are skipped as well.
             GridView1.Appearance.Row.Font = DirectCast(fontconverter.ConvertFromString(stokfont), Font)
-            ' An unrecognised colour name does not throw, so the Catch will not report it.
+            ' A missing or unrecognised colour name does not throw but gives a transparent colour,
+            ' so the rows keep their colour then.
             Dim renk As Color = System.Drawing.Color.FromName(stokrenk)
-            GridView1.Appearance.Row.ForeColor = renk
-            ' Even rows have their own appearance, so this keeps alternate rows the same colour.
-            GridView1.Appearance.EvenRow.ForeColor = renk
+            If renk.IsKnownColor Then
+                GridView1.Appearance.Row.ForeColor = renk
+                ' Even rows have their own appearance, so this keeps alternate rows the same colour.
+                GridView1.Appearance.EvenRow.ForeColor = renk
+            End If
 
         Catch ex As Exception
         End Try

@@ -82,8 +82,9 @@ Partial Public Class satisform
             End Try
 
 
-            ' Only lines whose OZKOD1 matches the configured code count toward gift vouchers.
-            If hediyecek = "1" And hediyecekozkod = satdataset1.Tables(satvalue).Rows(i).Item("OZKOD1") Then
+            ' Only lines whose OZKOD1 matches the configured code count toward gift vouchers. A
+            ' product with no OZKOD1 compares as "".
+            If hediyecek = "1" And hediyecekozkod = satdataset1.Tables(satvalue).Rows(i).Item("OZKOD1").ToString Then
                 promiktar = promiktar + satdataset1.Tables(satvalue).Rows(i).Item("NETTUTAR")
             End If
         Next
@@ -209,7 +210,7 @@ Partial Public Class satisform
                     yenirow("urun") = Mid(satdataset1.Tables(satvalue).Rows(i).Item("MACK"), 1, 33)
                 End If
 
-                yenirow("kdv") = Format(CDbl(satdataset1.Tables(satvalue).Rows(i).Item("KDV")), "##")
+                yenirow("kdv") = Format(CDbl(satdataset1.Tables(satvalue).Rows(i).Item("KDV")), "0")
                 ' Each line is sent as quantity 1, priced at its line total.
                 yenirow("miktar") = "1"
                 yenirow("birim") = "0"

@@ -153,8 +153,8 @@ Public Class satistahsilatform
     End Sub
 
     Private Sub SimpleButton2_Click(sender As Object, e As EventArgs) Handles SimpleButton2.Click
-        ' A zero or negative amount only returns focus to the field. Nothing is booked.
-        If CDbl(kkkalantutar.Text) <= 0 Then
+        ' An empty, non-numeric, zero or negative amount only returns focus. Nothing is booked.
+        If Not IsNumeric(kkkalantutar.Text) OrElse CDbl(kkkalantutar.Text) <= 0 Then
             kkkalantutar.Select()
             kkkalantutar.SelectAll()
             Return
@@ -170,10 +170,10 @@ Public Class satistahsilatform
 
         ' The field is refilled with the remaining balance, so the next press books the rest. For
         ' example, a total of 100 with 40 paid in cash leaves 60.
-        kkkalantutar.Text = fistutar - (tahsilatnakit + tahsilatbanka + tahsilatveresiye)
+        kkkalantutar.Text = Math.Round(fistutar - (tahsilatnakit + tahsilatbanka + tahsilatveresiye), 2)
 
 
-        kalantutar.Text = fistutar - (tahsilatnakit + tahsilatbanka + tahsilatveresiye)
+        kalantutar.Text = Math.Round(fistutar - (tahsilatnakit + tahsilatbanka + tahsilatveresiye), 2)
 
         ' The dialog closes only when paid equals the receipt total exactly. Cash above the balance
         ' has been booked as the balance with the rest as change, so it closes too.
@@ -192,7 +192,7 @@ Public Class satistahsilatform
 
     Private Sub SimpleButton6_Click(sender As Object, e As EventArgs) Handles SimpleButton6.Click
 
-        If CDbl(kkkalantutar.Text) <= 0 Then
+        If Not IsNumeric(kkkalantutar.Text) OrElse CDbl(kkkalantutar.Text) <= 0 Then
             kkkalantutar.Select()
             kkkalantutar.SelectAll()
             Return
@@ -204,9 +204,9 @@ Public Class satistahsilatform
 
         odenentutar.Text = Math.Round(tahsilatnakit + tahsilatbanka + tahsilatveresiye, 2)
 
-        kkkalantutar.Text = fistutar - (tahsilatnakit + tahsilatbanka + tahsilatveresiye)
+        kkkalantutar.Text = Math.Round(fistutar - (tahsilatnakit + tahsilatbanka + tahsilatveresiye), 2)
 
-        kalantutar.Text = fistutar - (tahsilatnakit + tahsilatbanka + tahsilatveresiye)
+        kalantutar.Text = Math.Round(fistutar - (tahsilatnakit + tahsilatbanka + tahsilatveresiye), 2)
 
         If CDbl(odenentutar.Text) = CDbl(netlabel2.Text) Then
             tahsilatyapildimi = "1"
@@ -219,7 +219,7 @@ Public Class satistahsilatform
 
     Private Sub SimpleButton1_Click(sender As Object, e As EventArgs) Handles SimpleButton1.Click
 
-        If CDbl(kkkalantutar.Text) <= 0 Then
+        If Not IsNumeric(kkkalantutar.Text) OrElse CDbl(kkkalantutar.Text) <= 0 Then
             kkkalantutar.Select()
             kkkalantutar.SelectAll()
             Return
@@ -239,9 +239,9 @@ Public Class satistahsilatform
 
         odenentutar.Text = Math.Round(tahsilatnakit + tahsilatbanka + tahsilatveresiye, 2)
 
-        kkkalantutar.Text = fistutar - (tahsilatnakit + tahsilatbanka + tahsilatveresiye)
+        kkkalantutar.Text = Math.Round(fistutar - (tahsilatnakit + tahsilatbanka + tahsilatveresiye), 2)
 
-        kalantutar.Text = fistutar - (tahsilatnakit + tahsilatbanka + tahsilatveresiye)
+        kalantutar.Text = Math.Round(fistutar - (tahsilatnakit + tahsilatbanka + tahsilatveresiye), 2)
 
         If CDbl(odenentutar.Text) = CDbl(netlabel2.Text) Then
             tahsilatyapildimi = "1"

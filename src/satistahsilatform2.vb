@@ -412,8 +412,8 @@ Public Class satistahsilatform2
             kkkalantutar.Focus()
             kkkalantutar.SelectAll()
         Catch
-            ' A parse failure or a missing bank selection is only logged, and the totals stay as
-            ' they were.
+            ' A parse failure is only logged, and the totals stay as they were. A card payment made
+            ' with no bank selected is still counted in the card total, but in no bank's amount.
             ClientLog(Err.Description)
         End Try
     End Sub

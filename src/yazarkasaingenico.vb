@@ -46,8 +46,9 @@ Public Class yazarkasaingenico
 
     ''' <summary>
     ''' Each key has its own Try, so a missing or non-numeric value keeps the designer default
-    ''' (LIMIT 1200, boxes unchecked) without skipping the rest. Check values are CheckState
-    ''' numbers: 0 unchecked, 1 checked, 2 grayed.
+    ''' (LIMIT 1200, boxes unchecked, TAKSIT 4, SATISTIPI 1) without skipping the rest, and Tamam
+    ''' saves TAKSIT and SATISTIPI as shown. Check values are CheckState numbers: 0 unchecked,
+    ''' 1 checked, 2 grayed.
     ''' </summary>
     Sub oku()
         Try
@@ -67,6 +68,13 @@ Public Class yazarkasaingenico
         End Try
         Try
             barkodcek.CheckState = CType(CInt(ReadINI("OKCINGENICO", "BARKOD", Application.StartupPath & "\PosParametre.ini")), CheckState)
+        Catch
+        End Try
+        Dim taksit As String = ReadINI("OKCINGENICO", "TAKSIT", Application.StartupPath & "\PosParametre.ini")
+        If taksit <> "" Then taksittex.Text = taksit
+        Try
+            Dim satistipleri() As RadioButton = {RadioButton1, RadioButton2, RadioButton3, RadioButton4}
+            satistipleri(CInt(ReadINI("OKCINGENICO", "SATISTIPI", Application.StartupPath & "\PosParametre.ini"))).Checked = True
         Catch
         End Try
     End Sub

@@ -51,6 +51,11 @@ Public Class SalesTests
     <Fact>
     Public Sub BarkodVeStokKoduIleMiktarliUrunEklerToplamVeKdvHesaplar()
         Using f = Giris()
+            ' A product with no OZKOD1.
+            Using c As New Data.SQLite.SQLiteConnection("Data Source=" & Path.Combine(Ortam.Klasor, "Data", "URUN.dbs"))
+                c.Open()
+                Call New Data.SQLite.SQLiteCommand("UPDATE URUN SET OZKOD1 = NULL WHERE KOD = 'U002'", c).ExecuteNonQuery()
+            End Using
             f.urunekle("8690504000028")
             Cagir(f, "miktartus_Click", f.SimpleButton9, EventArgs.Empty)
             f.urunekle("U003")
@@ -77,6 +82,8 @@ Public Class SalesTests
         Using o As New satistahsilatform With {.Tag = "<>1<>145,50<>0<>"}
             tahsilatnakit = 0 : tahsilatbanka = 0 : tahsilatveresiye = 0 : tahsilatyapildimi = ""
             o.Show()
+            o.kkkalantutar.Text = ""
+            Cagir(o, "SimpleButton2_Click", Nothing, EventArgs.Empty)
             o.kkkalantutar.Text = "200"
             Assert.Equal("54,50", o.paraustulabel.Text)
             Assert.True(o.paraustulabel.Visible)

@@ -82,11 +82,14 @@ Public Class SettingsTests
     Public Sub FisLimitiAcilistaKorunur()
         Ortam.Hazirla()
         Dim posini As String = Path.Combine(Ortam.Klasor, "PosParametre.ini")
-        File.WriteAllText(posini, "[OKCINGENICO]" & vbLf & "LIMIT=500" & vbLf)
+        File.WriteAllText(posini, "[OKCINGENICO]" & vbLf & "LIMIT=500" & vbLf & "BANK2=5" & vbLf)
         Dim f = Ac()
         Try
             Assert.Equal("500", f.fislimittutar.Text)
             Assert.Equal("500", Module1.ReadINI("OKCINGENICO", "LIMIT", posini))
+            ' A bank list closed with nothing chosen (the register's banks not come yet) keeps its bank.
+            Cagir(f, "posbanka2_DropDownClosed", f.posbanka2, EventArgs.Empty)
+            Assert.Equal("5", Module1.ReadINI("OKCINGENICO", "BANK2", posini))
         Finally
             f.Close()
         End Try
@@ -117,6 +120,10 @@ Public Class SettingsTests
             f.ServerPort.Text = CStr(port)
             f.ServerUser.Text = "kasa"
             f.ServerPassword.Text = "sifre"
+            f.ServerPort.Text = "x"
+            f.SimpleButton2.PerformClick()
+            Assert.Contains(Ortam.Mesajlar, Function(m) m.Contains("Bağlantı Kurulamadı"))
+            f.ServerPort.Text = CStr(port)
 
             f.SimpleButton3.PerformClick()
             Dim kopya As String = Path.GetFileName(Directory.GetFiles(Path.Combine(sunucu, "Yedek")).Single())

@@ -92,6 +92,8 @@ Public Class SyncTests
         Next
         File.WriteAllText(Path.Combine(Ortam.Klasor, "Data", "ETK_01.01.2020_1.bar"), "U001" & vbLf)
         Dim bugun = Fis(0), onGun = Fis(10), onBirGun = Fis(11)
+        ' The copy that a failed run left behind.
+        File.WriteAllText(Path.Combine(Ortam.Klasor, "Haraket", yil, bugun & ".tmp"), "<FIS/>")
 
         DataModule1.GNC_Start(True)
         Bekle()

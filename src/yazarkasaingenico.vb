@@ -45,9 +45,9 @@ Public Class yazarkasaingenico
     End Sub
 
     ''' <summary>
-    ''' Each key has its own Try, so a missing or non-numeric value keeps the designer default
-    ''' (LIMIT 1200, boxes unchecked, TAKSIT 4, SATISTIPI 1) without skipping the rest, and Tamam
-    ''' saves TAKSIT and SATISTIPI as shown. Check values are CheckState numbers: 0 unchecked,
+    ''' Each key has its own Try (TAKSIT, plain text, only skips an empty value), so a missing or
+    ''' non-numeric value keeps the designer default (LIMIT 1200, boxes unchecked, TAKSIT 4,
+    ''' SATISTIPI 1) without skipping the rest, and Tamam saves TAKSIT and SATISTIPI as shown. Check values are CheckState numbers: 0 unchecked,
     ''' 1 checked, 2 grayed.
     ''' </summary>
     Sub oku()

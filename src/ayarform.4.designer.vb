@@ -1,4 +1,0 @@
-Partial Class ayarform
-    Inherits DevExpress.XtraEditors.XtraForm
-
-End Class

@@ -1,4 +1,0 @@
-Partial Class fislerform
-    Inherits DevExpress.XtraEditors.XtraForm
-
-End Class

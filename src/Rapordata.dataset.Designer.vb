@@ -2,8 +2,8 @@ Option Strict Off
 Option Explicit On
 
 'The typed DataSet behind the report layouts (RstRapor.Rapordata1): this part holds the DataSet
-'itself and the table and row members that Rapordata.Designer.vb and Rapordata.2.Designer.vb do
-'not. Every column is a String, as in those parts. Only the members that the program and the
+'itself and the table and row members that Rapordata.Designer.vb and
+'Rapordata.infoslip.Designer.vb do not. Every column is a String, as in those parts. Only the members that the program and the
 'typed set itself use are here: the columns of FIS, FISDETAY, bilgifisi_fis and bilgifisi_detay
 'are reached by name, so this part adds no typed column accessors to their tables and rows.
 

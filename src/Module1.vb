@@ -107,10 +107,9 @@ Module Module1
 
 
     ''' <summary>
-    ''' The Integer 0 is converted to "0". ayaroku overwrites it from the INI, with "" when the key
-    ''' is missing.
+    ''' ayaroku overwrites it from the INI, with "" when the key is missing.
     ''' </summary>
-    Public ServerGncTime As String = 0
+    Public ServerGncTime As String = "0"
     Public yetkilistelist As New List(Of String)
 
     ''' <summary>
@@ -209,7 +208,7 @@ Module Module1
         Try
             ' A value that converts to NaN or infinity becomes 0. Text that does not convert at
             ' all ends in the Catch as "0".
-            If Double.IsNaN(donentutar) Or Double.IsInfinity(donentutar) Then donentutar = 0
+            If Double.IsNaN(donentutar) Or Double.IsInfinity(donentutar) Then donentutar = "0"
         Catch
             donentutar = "0"
         End Try
@@ -225,15 +224,15 @@ Module Module1
             ' Rounds to two decimals by formatting with group separators and parsing back with
             ' CDbl in the same culture. In a comma-decimal culture, "1234,567" becomes "1.234,57"
             ' and then 1234.57.
-            tutservis = CDbl(tutservis.ToString("n" & CStr(2)))
+            tutservis = CDbl(tutservis.ToString("n2"))
         Catch
-            tutservis = CDbl("0")
+            tutservis = 0
         End Try
 
         Try
             If Double.IsNaN(tutservis) Or Double.IsInfinity(tutservis) Then tutservis = 0
         Catch
-            tutservis = CDbl("0")
+            tutservis = 0
         End Try
 
         Try
@@ -274,7 +273,6 @@ Module Module1
         Dim saat As Integer = 0
         Dim dakika As Integer = 0
         Dim saniye As Integer = 0
-        Dim saatt As String = ""
         Dim tam As Integer = 0
         Try
             saat = Hour(saatdegeri)
@@ -287,8 +285,7 @@ Module Module1
             dakika = dakika * 65536
             saniye = saniye * 256
             tam = saat + dakika + saniye
-            saatt = CStr(tam)
-            Return saatt
+            Return CStr(tam)
         Catch
             Return "0"
         End Try
@@ -383,30 +380,27 @@ Module Module1
     End Enum
     ''' <summary>
     ''' Encrypts with the fixed key below and returns Base64. Only sifrecoz with the same algorithm,
-    ''' encoding and key reverses it. Empty input returns "" without touching zyzt, and a failed
-    ''' encryption also returns "".
+    ''' encoding and key reverses it. Empty input returns "" without touching sifreleyici, and a
+    ''' failed encryption also returns "".
     ''' </summary>
     Public Function sifrele(tex As String) As String
-        Dim oriText As String = String.Empty
-        Dim sonuc As String = String.Empty
         Dim anahtar As String = String.Empty
         Dim sonsifre As String = ""
         If tex = "" Then Return ""
-        oriText = tex
         anahtar = "ENCRYPTION_KEY_PLACEHOLDER"
 
-        ' zyzt is configured through shared members, so every call sets algorithm, encoding and
-        ' key again before use.
-        zyzt.EncryptionAlgorithm = zyzt.Algorithm.Rijndael
-        zyzt.Encoding = zyzt.EncodingType.BASE_64
-        zyzt.Key = anahtar
+        ' sifreleyici is configured through shared members, so every call sets algorithm, encoding
+        ' and key again before use.
+        sifreleyici.EncryptionAlgorithm = sifreleyici.Algorithm.Rijndael
+        sifreleyici.Encoding = sifreleyici.EncodingType.BASE_64
+        sifreleyici.Key = anahtar
 
-        If zyzt.EncryptString(oriText) = True Then
-            sonsifre = zyzt.Content
+        If sifreleyici.EncryptString(tex) = True Then
+            sonsifre = sifreleyici.Content
         Else
             sonsifre = ""
         End If
-        zyzt.Clear()
+        sifreleyici.Clear()
         Return sonsifre
     End Function
    
@@ -415,25 +409,23 @@ Module Module1
     ''' empty input.
     ''' </summary>
     Public Function sifrecoz(tex As String) As String
-        Dim oriText As String = String.Empty
-        Dim sonuc As String = String.Empty
-        Dim sifrele As String = String.Empty
+        Dim anahtar As String = String.Empty
         Dim sonsifre As String = ""
         If tex = "" Then Return ""
-        sifrele = "ENCRYPTION_KEY_PLACEHOLDER"
-        zyzt.EncryptionAlgorithm = zyzt.Algorithm.Rijndael
-        zyzt.Encoding = zyzt.EncodingType.BASE_64
-        zyzt.Key = sifrele
-        zyzt.Content = tex
-        If zyzt.DecryptString = True Then
+        anahtar = "ENCRYPTION_KEY_PLACEHOLDER"
+        sifreleyici.EncryptionAlgorithm = sifreleyici.Algorithm.Rijndael
+        sifreleyici.Encoding = sifreleyici.EncodingType.BASE_64
+        sifreleyici.Key = anahtar
+        sifreleyici.Content = tex
+        If sifreleyici.DecryptString = True Then
 
-            sonsifre = zyzt.Content
+            sonsifre = sifreleyici.Content
 
         Else
             sonsifre = ""
         End If
 
-        zyzt.Clear()
+        sifreleyici.Clear()
         Return sonsifre
     End Function
     ''' <summary>
@@ -476,16 +468,12 @@ Module Module1
     ''' returns "err" when encryption reports failure and "" when an exception is thrown.
     ''' </summary>
     Public Function cryptkey(tex As String, key As String) As String
-        Dim oriText As String = String.Empty
-        Dim sonuc As String = String.Empty
         Try
-            oriText = tex
-
-            zyzt.EncryptionAlgorithm = zyzt.Algorithm.Rijndael
-            zyzt.Encoding = zyzt.EncodingType.HEX
-            zyzt.Key = key
-            If zyzt.EncryptString(oriText) = True Then
-                Return zyzt.Content
+            sifreleyici.EncryptionAlgorithm = sifreleyici.Algorithm.Rijndael
+            sifreleyici.Encoding = sifreleyici.EncodingType.HEX
+            sifreleyici.Key = key
+            If sifreleyici.EncryptString(tex) = True Then
+                Return sifreleyici.Content
 
             End If
             Return "err"
@@ -498,16 +486,14 @@ Module Module1
     ''' the two cases apart.
     ''' </summary>
     Public Function decrypkey(tex As String, key As String) As String
-        Dim oriText As String = String.Empty
-        Dim sonuc As String = String.Empty
         Try
-            zyzt.EncryptionAlgorithm = zyzt.Algorithm.Rijndael
-            zyzt.Encoding = zyzt.EncodingType.HEX
-            zyzt.Key = key
-            zyzt.Content = tex
-            If zyzt.DecryptString = True Then
+            sifreleyici.EncryptionAlgorithm = sifreleyici.Algorithm.Rijndael
+            sifreleyici.Encoding = sifreleyici.EncodingType.HEX
+            sifreleyici.Key = key
+            sifreleyici.Content = tex
+            If sifreleyici.DecryptString = True Then
 
-                Return zyzt.Content
+                Return sifreleyici.Content
 
             End If
             Return "err"
@@ -611,7 +597,6 @@ Module Module1
             Application.Exit()
 
             Dim myProcess As System.Diagnostics.Process
-            Dim myId As Integer = Process.GetCurrentProcess.Id
             For Each myProcess In Process.GetProcesses
                 If myProcess.ProcessName = "EVMERIX" Then
                     myProcess.Kill()

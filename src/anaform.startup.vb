@@ -9,7 +9,7 @@ Partial Public Class anaform
     Private Sub GncTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GncTimer.Tick
         ' An empty or "0" ServerGncTime falls back to 300 ticks.
         If ServerGncTime = "" Or ServerGncTime = "0" Then
-            ServerGncTime = 300
+            ServerGncTime = "300"
         End If
         timersay += 1
         ' Remaining ticks are shown as mm:ss. For example, 300 minus 1 gives 04:59. Only the

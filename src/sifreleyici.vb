@@ -8,7 +8,7 @@ Imports System.Security.Cryptography
 ''' SHA-256 of the Key text (UTF-8) and the IV the MD5 of it, so the same Key always reverses the
 ''' same text. A wrong key or broken input makes DecryptString return False.
 ''' </summary>
-Public Class zyzt
+Public Class sifreleyici
 
     Public Enum Algorithm
         Rijndael
@@ -24,12 +24,12 @@ Public Class zyzt
     Public Shared Key As String = ""
     Public Shared Content As String = ""
 
-    Private Shared ReadOnly metin As New Global.System.Text.UTF8Encoding(False, True)
+    Private Shared ReadOnly kodlama As New Global.System.Text.UTF8Encoding(False, True)
 
     Public Shared Function EncryptString(ByVal text As String) As Boolean
         Try
             If text Is Nothing Then text = ""
-            Dim veri As Byte() = metin.GetBytes(text)
+            Dim veri As Byte() = kodlama.GetBytes(text)
             Dim sonuc As Byte()
             Using alg As RijndaelManaged = YeniAlgoritma()
                 Using enc As ICryptoTransform = alg.CreateEncryptor()
@@ -64,7 +64,7 @@ Public Class zyzt
             End Using
             ' The strict UTF-8 decoder also turns away most texts that a wrong key lets through the
             ' padding check.
-            Content = metin.GetString(sonuc)
+            Content = kodlama.GetString(sonuc)
             Return True
         Catch
             Return False
@@ -77,7 +77,7 @@ Public Class zyzt
     End Sub
 
     Private Shared Function YeniAlgoritma() As RijndaelManaged
-        Dim anahtar As Byte() = metin.GetBytes(If(Key, ""))
+        Dim anahtar As Byte() = kodlama.GetBytes(If(Key, ""))
         Dim alg As New RijndaelManaged()
         alg.BlockSize = 128
         alg.KeySize = 256

@@ -152,11 +152,11 @@ Module DataModule1
             dir = New DirectoryInfo(Application.StartupPath & "\Temp")
             Dim files() As FileInfo
             files = dir.GetFiles("*.*")
-            For Each klasor In files
+            For Each dosya In files
                 ' Label files are left to GncOkForm, which keeps only the new ones and says so.
-                If LCase(klasor.Extension) = ".bar" Then Continue For
+                If LCase(dosya.Extension) = ".bar" Then Continue For
                 Try
-                    IO.File.Copy(Application.StartupPath & "\Temp\" & klasor.Name, Application.StartupPath & "\Data\" & klasor.Name, True)
+                    IO.File.Copy(Application.StartupPath & "\Temp\" & dosya.Name, Application.StartupPath & "\Data\" & dosya.Name, True)
                 Catch
 
                 End Try
@@ -191,9 +191,9 @@ Module DataModule1
         ' Temp is emptied first so the copy into Data carries only this run's files. When no
         ' download happens, Temp stays empty and nothing is copied. A file that cannot be deleted
         ' is left in place and copied again.
-        For Each klasor In files
+        For Each dosya In files
             Try
-                IO.File.Delete(Application.StartupPath & "\Temp\" & klasor.Name)
+                IO.File.Delete(Application.StartupPath & "\Temp\" & dosya.Name)
             Catch
 
             End Try

@@ -30,9 +30,6 @@ Public Class GncOkForm
         tumdosyaalrial()
         ' Runs once. The 500 ms tick lets the message paint before the copies block the UI thread.
         Timer1.Enabled = False
-        Dim lTime As New Date
-        lTime = Now()
-        Dim et As String = ""
         Dim etl As Int32 = 0
         Try
 
@@ -97,9 +94,7 @@ Public Class GncOkForm
 
             Next
             ' sona de
-            Dim tx As String = Format(lTime.Day, "00") & "." & Format(lTime.Month, "00") & "." & lTime.Year & "  " & Format(lTime.Hour, "00") & ":" & Format(lTime.Minute, "00")
 
-            ' Stores the time of this write, not lTime.
             WriteINI("Setting", "GNCTime", Now(), Application.StartupPath + "\" + "Setting.ini")
 
         Catch

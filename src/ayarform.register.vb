@@ -17,11 +17,9 @@ Partial Public Class ayarform
 
         ' Each value is read in its own Try, so an empty or non-numeric entry leaves only that
         ' control unchanged. CInt of "" throws, and the control keeps its designer state.
-        Dim flag As String = ""
         Try
-            flag = ReadINI("OKCINGENICO", "ONFLAG", Application.StartupPath & "\PosParametre.ini")
             ' The stored number is cast to CheckState: 0 unchecked, 1 checked, 2 indeterminate.
-            onflag.CheckState = CInt(flag)
+            onflag.CheckState = CInt(ReadINI("OKCINGENICO", "ONFLAG", Application.StartupPath & "\PosParametre.ini"))
         Catch
         End Try
 

@@ -21,7 +21,6 @@ Partial Public Class fislerform
     Handles GridView1.CustomDrawRowIndicator
         ' Drawing errors are swallowed so one bad cell cannot break painting of the grid.
         Try
-            Dim view As DevExpress.XtraGrid.Views.Grid.GridView = TryCast(sender, DevExpress.XtraGrid.Views.Grid.GridView)
             ' Clears the indicator's default image so it does not overlap the row number.
             e.Info.ImageIndex = -1
 
@@ -29,20 +28,17 @@ Partial Public Class fislerform
 
                 ' RowHandle is zero-based, so handle 0 shows "1". The check above skips negative
                 ' handles, such as group rows, which get no number.
-                e.Info.DisplayText = CStr(CInt(e.RowHandle.ToString()) + 1)
-                Dim Size As SizeF = e.Graphics.MeasureString(e.Info.DisplayText, e.Appearance.Font)
-                Dim width As Integer = Convert.ToInt32(Size.Width) + 16
+                e.Info.DisplayText = CStr(e.RowHandle + 1)
+                Dim width As Integer = Convert.ToInt32(e.Graphics.MeasureString(e.Info.DisplayText, e.Appearance.Font).Width) + 16
                 ' The width change is posted to run after painting rather than set inside the draw
                 ' handler. It only ever grows, so a wider number is never clipped by a narrower
                 ' one drawn later. For example, text measuring 21 px gives an indicator width of
                 ' 37.
-                BeginInvoke(CType(Function()
-                                      If GridView1.IndicatorWidth < width Then
-                                          GridView1.IndicatorWidth = width
-                                      End If
-
-                                      Return True
-                                  End Function, MethodInvoker))
+                BeginInvoke(New MethodInvoker(Sub()
+                                                  If GridView1.IndicatorWidth < width Then
+                                                      GridView1.IndicatorWidth = width
+                                                  End If
+                                              End Sub))
 
             End If
         Catch

@@ -156,29 +156,28 @@ Public Class raporformlari
         dosyasec()
     End Sub
     ''' <summary>
-    ''' The selected tab index decides which list is read and which Raporfiletip is set. The Integer
-    ''' index is compared with String literals through VB conversion.
+    ''' The selected tab index decides which list is read and which Raporfiletip is set.
     ''' </summary>
     Sub dosyasec()
         ' With no layout chosen on the shown tab, nothing is done and the form stays open.
         If XtraTabControl1.SelectedTabPageIndex < 0 OrElse {l1, l2, l3, l4, l5}(XtraTabControl1.SelectedTabPageIndex).SelectedItem Is Nothing Then Return
-        If XtraTabControl1.SelectedTabPageIndex = "0" Then
+        If XtraTabControl1.SelectedTabPageIndex = 0 Then
             rapordosyaadi = l1.SelectedItem.ToString
             Raporfiletip = "0"
         End If
-        If XtraTabControl1.SelectedTabPageIndex = "1" Then
+        If XtraTabControl1.SelectedTabPageIndex = 1 Then
             rapordosyaadi = l2.SelectedItem.ToString
             Raporfiletip = "1"
         End If
-        If XtraTabControl1.SelectedTabPageIndex = "2" Then
+        If XtraTabControl1.SelectedTabPageIndex = 2 Then
             rapordosyaadi = l3.SelectedItem.ToString
             Raporfiletip = "2"
         End If
-        If XtraTabControl1.SelectedTabPageIndex = "3" Then
+        If XtraTabControl1.SelectedTabPageIndex = 3 Then
             rapordosyaadi = l4.SelectedItem.ToString
             Raporfiletip = "3"
         End If
-        If XtraTabControl1.SelectedTabPageIndex = "4" Then
+        If XtraTabControl1.SelectedTabPageIndex = 4 Then
             rapordosyaadi = l5.SelectedItem.ToString
             Raporfiletip = "4"
         End If

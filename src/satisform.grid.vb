@@ -19,13 +19,12 @@ Partial Public Class satisform
 
     Private Sub GridView1_CustomDrawRowIndicator(sender As System.Object, e As DevExpress.XtraGrid.Views.Grid.RowIndicatorCustomDrawEventArgs) Handles GridView1.CustomDrawRowIndicator
         Try
-            Dim view As DevExpress.XtraGrid.Views.Grid.GridView = TryCast(sender, DevExpress.XtraGrid.Views.Grid.GridView)
             ' Hides the indicator glyph so the row number is not drawn over it.
             e.Info.ImageIndex = -1
             If e.Info.IsRowIndicator AndAlso e.RowHandle > -1 Then
                 ' Row handles are zero-based, so handle 0 is shown as row 1. Negative handles,
                 ' such as group rows or the new-item row, are left unnumbered by the check above.
-                e.Info.DisplayText = (CInt(e.RowHandle.ToString()) + 1)
+                e.Info.DisplayText = CStr(e.RowHandle + 1)
 
                 Dim size As SizeF = e.Graphics.MeasureString(e.Info.DisplayText, e.Appearance.Font)
                 ' Adds 16 pixels of padding to the measured text width. For example, "125"

@@ -250,17 +250,17 @@ Partial Public Class satisform
         For bi = 0 To 48
             bankatutarlari(bi) = 0
         Next
-        Dim ReadMe
+        Dim tahsilatekrani
         If ReadINI("OKCINGENICO", "ONFLAG", Application.StartupPath & "\PosParametre.ini") = "1" Then
-            ReadMe = New satistahsilatform2()
+            tahsilatekrani = New satistahsilatform2()
         Else
-            ReadMe = New satistahsilatform()
+            tahsilatekrani = New satistahsilatform()
         End If
 
         ' The Tag has the format "<>receipt no<>net<>0<>".
-        ReadMe.Tag = "<>" & fisno.Text & "<>" & netlabel2.Text & "<>" & CDbl(0) & "<>"
-        ReadMe.ShowDialog()
-        ReadMe.Dispose()
+        tahsilatekrani.Tag = "<>" & fisno.Text & "<>" & netlabel2.Text & "<>0<>"
+        tahsilatekrani.ShowDialog()
+        tahsilatekrani.Dispose()
         ' The sale is saved only when the dialog sets the flag to "1".
         If tahsilatyapildimi = "1" Then
             kaydet()

@@ -191,7 +191,7 @@ Public Class satistahsilatform2
         ' Timer1 starts enabled at 300 ms, so the sale is sent right after the form opens.
         ' Disabling it first keeps the sale from being resent on later ticks.
         Timer1.Enabled = False
-        OKCSATIS(CInt("1"))
+        OKCSATIS(1)
     End Sub
     Sub OKCSATIS(ByVal tip As Integer)
         Try
@@ -228,9 +228,9 @@ Public Class satistahsilatform2
                     ingenicomodul.Send("satis|Alt_Mesaj2|Teşekkür Ederiz|")
                     ingenicomodul.Send("satis|Alt_Mesaj3|İade İşlemlerinde Bu Fişi Yanınızda Bulundurunuz.|")
                     ingenicomodul.Send("satis|Alt_Mesaj5|Kasiyer:" & girisuser & "|")
-                    For qqq As Integer = 0 To okcdata.Rows.Count - 1
-                        If okcdata.Rows(qqq).Item("urun").ToString <> "" Then
-                            ingenicomodul.Send("satis|SatisEkle|" & okcdata.Rows(qqq).Item("barkod").ToString & "|" & okcdata.Rows(qqq).Item("urun").ToString & "|" & okcdata.Rows(qqq).Item("kdv").ToString & "|" & okcdata.Rows(qqq).Item("miktar").ToString & "|" & 0 & "|" & okcdata.Rows(qqq).Item("fiyat").ToString & "|" & okcdata.Rows(qqq).Item("ind").ToString & "|" & okcdata.Rows(qqq).Item("indack").ToString & "|")
+                    For i As Integer = 0 To okcdata.Rows.Count - 1
+                        If okcdata.Rows(i).Item("urun").ToString <> "" Then
+                            ingenicomodul.Send("satis|SatisEkle|" & okcdata.Rows(i).Item("barkod").ToString & "|" & okcdata.Rows(i).Item("urun").ToString & "|" & okcdata.Rows(i).Item("kdv").ToString & "|" & okcdata.Rows(i).Item("miktar").ToString & "|0|" & okcdata.Rows(i).Item("fiyat").ToString & "|" & okcdata.Rows(i).Item("ind").ToString & "|" & okcdata.Rows(i).Item("indack").ToString & "|")
                         End If
                     Next
                     ingenicomodul.Send("satis|SatisGonder|")

@@ -56,10 +56,8 @@ Public Class yazarkasaingenico
             fislimittutar.Text = ReadINI("OKCINGENICO", "LIMIT", Application.StartupPath & "\PosParametre.ini")
         Catch
         End Try
-        Dim okuyon As String = ""
         Try
-            okuyon = ReadINI("OKCINGENICO", "ONFLAG", Application.StartupPath & "\PosParametre.ini")
-            onflag.CheckState = CType(CInt(okuyon), CheckState)
+            onflag.CheckState = CType(CInt(ReadINI("OKCINGENICO", "ONFLAG", Application.StartupPath & "\PosParametre.ini")), CheckState)
         Catch
         End Try
         Try
@@ -156,9 +154,9 @@ Public Class yazarkasaingenico
     ''' no early exit, so the last matching entry wins.
     ''' </summary>
     Sub cihazsec()
-        Dim datax As String = ReadINI("OKCINGENICO", "INTERFACE", Application.StartupPath & "\PosParametre.ini")
+        Dim arayuz As String = ReadINI("OKCINGENICO", "INTERFACE", Application.StartupPath & "\PosParametre.ini")
         For i As Integer = 0 To ComboBox1.Items.Count - 1
-            If Split(CStr(ComboBox1.Items(i)), "-")(0) = datax Then ComboBox1.SelectedIndex = i
+            If Split(CStr(ComboBox1.Items(i)), "-")(0) = arayuz Then ComboBox1.SelectedIndex = i
         Next
     End Sub
 

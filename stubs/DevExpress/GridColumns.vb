@@ -98,7 +98,7 @@ Namespace DevExpress.XtraGrid.Columns
             _lookup = Nothing
             _format = ""
             Try
-                If DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric AndAlso CObj(DisplayFormat).FormatString <> "" Then _format = CObj(DisplayFormat).FormatString
+                If DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric AndAlso DisplayFormat.FormatString <> "" Then _format = DisplayFormat.FormatString
             Catch
             End Try
             Dim ed As Object = ColumnEdit

@@ -1,4 +1,4 @@
-' Module1's encryption, and the program's start (issues 3 and 4).
+' Module1's encryption, and the program's start.
 Public Class CoreTests
     <Fact>
     Public Sub ProgramAnaPencereIcindeSatisEkraniylaAcilir()

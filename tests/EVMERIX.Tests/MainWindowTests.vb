@@ -1,4 +1,4 @@
-' The main window's other buttons: theme, print design (issue 12).
+' The main window's other buttons: theme, print design.
 Public Class MainWindowTests
     <Fact>
     Public Sub TemaAcikPencerelereUygulanir()

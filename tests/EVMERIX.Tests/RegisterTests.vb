@@ -1,4 +1,4 @@
-' Payment through the cash register (issue 8): the sales screen's Kaydet (F2) with ONFLAG=1 opens
+' Payment through the cash register: the sales screen's Kaydet (F2) with ONFLAG=1 opens
 ' satistahsilatform2, which talks through ingenicomodul to the register's stand-in (stubs/iccontrol,
 ' built into the tests' folder), started and paired as the program does it.
 Public Class RegisterTests
